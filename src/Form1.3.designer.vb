@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CheckBox_24h_r8 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_24h_r6 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_24h_r5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_24h_r4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_24h_r3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_24h_r2 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_24h_r1 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox_r1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_r8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_r7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_r6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_r5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_r4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_r3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_r2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_1820_1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Tmin_1821 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_1820_5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_1820_4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_1820_3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_1820_2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_Tmax_1821 As System.Windows.Forms.TextBox
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_adres_1820_1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_adres_1820_5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_adres_1820_4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_adres_1820_3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_adres_1820_2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Tmax_1820_5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Tmin_1820_5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Tmax_1820_4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Tmin_1820_4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Tmax_1820_3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Tmin_1820_3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Tmax_1820_2 As System.Windows.Forms.TextBox
+End Class
