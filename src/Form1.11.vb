@@ -1,16 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Used only as the maximum length of TextBox_apn, capping it at 28 characters. For example, a
-    ''' 30-character paste keeps its first 28.
-    ''' </summary>
-    Const out2_pulse_pointer = 28
-    ''' <summary>
-    ''' Used only as the maximum length of TextBox_r7, TextBox_r8 and TextBox_1820_1 to _5, capping
-    ''' each at 10 characters.
-    ''' </summary>
-    Const DS_Tmin_pointer = 10
 
     ''' <summary>
     ''' Keeps TextBox_Tmin_1820_1 a whole number from -55 to 125 of at most three characters, with 5

@@ -1,11 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Default for TextBox_port, written back as the text "80" when the entry starts with a
-    ''' non-digit or exceeds six digits.
-    ''' </summary>
-    Const vxod1_norma As Integer = 80
 
     ''' <summary>
     ''' Keeps the field a signed whole number from -55 to 125 while typing. Invalid characters are

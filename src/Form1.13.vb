@@ -1,11 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Upper bound shared by the period and balance fields. Both also reject more than two
-    ''' characters, so their values stay in 0..99.
-    ''' </summary>
-    Private Const r5_text_pointer As Integer = 99
 
 #Region "ïîëÿ ââîäà"
 

@@ -1,14 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Used as the maximum length of the three output labels.
-    ''' </summary>
-    Private Const DS_Tmin_pointer As Integer = 10
-    ''' <summary>
-    ''' Used as the maximum length of TextBox_i3_ok.
-    ''' </summary>
-    Private Const pointer_PULSE_D3 As Integer = 19
 
     ''' <summary>
     ''' Keeps the address entry to at most sixteen uppercase hexadecimal digits.

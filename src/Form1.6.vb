@@ -1,12 +1,8 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Step in seconds for each entry in the alarm and arming delay lists.
-    ''' </summary>
-    Private Const DS_Tmin_pointer As Integer = 10
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' ShowDialog is modal, so the lists fill only after the about dialog closes.
         About.ShowDialog()

@@ -5,11 +5,6 @@ Partial Public Class Form1
     'public
 
 
-    ''' <summary>
-    ''' save_file_php uses this as the largest checksum that still needs a leading zero, so changing
-    ''' it breaks the two-digit checksum in the saved file.
-    ''' </summary>
-    Private Const counter_GPRS_period_st = 15
 
 
     Private Sub save_file_php()
