@@ -1,0 +1,54 @@
+' Drives Form1 as a user would. A modal window (About at Load, the file dialogs, MsgBox) runs its
+' own message loop; a System.Windows.Forms.Timer started before the call ticks inside that loop
+' and answers the window.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Friend Module FormDriver
+
+    ''' <summary>Shows a new Form1 as the program does; Load's About window is closed.</summary>
+    Friend Function StartForm() As Form1
+        Dim form As New Form1()
+        Dim messages = Answer(Sub() form.Show())
+        Assert.Empty(messages)
+        Return form
+    End Function
+
+    ''' <summary>
+    ''' Runs action while answering every modal window it opens: About is closed, a file dialog
+    ''' gets path typed in and accepted (cancelled when path is Nothing), and a message box is
+    ''' read and closed. Returns the texts of the message boxes.
+    ''' </summary>
+    Friend Function Answer(ByVal action As Action, Optional ByVal path As String = Nothing) As List(Of String)
+        Dim messages As New List(Of String)
+        Dim timer As New Timer() With {.Interval = 100}
+        AddHandler timer.Tick,
+            Sub()
+                timer.Stop()
+                For Each window As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    Dim kind = window.GetType().FullName
+                    If TypeOf window Is About AndAlso window.Modal Then
+                        window.Close()
+                    ElseIf kind = "System.Windows.Forms.MessageBox+MessageBoxForm" Then
+                        messages.Add(CStr(window.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(window)))
+                        window.Close()
+                    ElseIf kind = "System.Windows.Forms.CommonDialog+DialogForm" Then
+                        If path Is Nothing Then
+                            CType(window.CancelButton, Button).PerformClick()
+                        Else
+                            window.Controls.OfType(Of ComboBox)().Single(Function(box) box.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                            CType(window.AcceptButton, Button).PerformClick()
+                        End If
+                    End If
+                Next
+                timer.Start()
+            End Sub
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Dispose()
+        End Try
+        Return messages
+    End Function
+
+End Module
