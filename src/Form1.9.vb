@@ -17,14 +17,15 @@ Partial Public Class Form1
         SaveFileDialog1.Filter = strFilter
         SaveFileDialog1.FilterIndex = 2
         ' The default file name comes from the current date and time in the current culture's
-        ' format. Dots and colons are dropped and spaces become "_", so "dd.MM.yyyy HH:mm:ss"
-        ' turns into "ddMMyyyy_HHmmss".
+        ' format. Dots, slashes and colons are dropped and spaces become "_", so
+        ' "dd.MM.yyyy HH:mm:ss" turns into "ddMMyyyy_HHmmss" and "MM/dd/yyyy" into "MMddyyyy".
         Dim strName As String = CStr(Now())
         ' The name is built up character by character, so it must start empty.
         SaveFileDialog1.FileName = ""
         Dim j As Int16
         For j = 1 To Len(strName)
             If Mid(strName, j, 1) = "." Then
+            ElseIf Mid(strName, j, 1) = "/" Then
             ElseIf Mid(strName, j, 1) = ":" Then
             ElseIf Mid(strName, j, 1) = " " Then
                 SaveFileDialog1.FileName = SaveFileDialog1.FileName + "_"
@@ -33,8 +34,8 @@ Partial Public Class Form1
             End If
         Next
         SaveFileDialog1.FileName = SaveFileDialog1.FileName
-        SaveFileDialog1.ShowDialog()
-        If SaveFileDialog1.FileName <> "" Then
+        ' Cancel leaves the proposed name in FileName, so only OK goes on to write the file.
+        If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
 
             Dim file_name As String
 

@@ -15,8 +15,8 @@ Friend Module FormDriver
 
     ''' <summary>
     ''' Runs action while answering every modal window it opens: About is closed, a file dialog
-    ''' gets path typed in and accepted (cancelled when path is Nothing), and a message box is
-    ''' read and closed. Returns the texts of the message boxes.
+    ''' gets path typed in and accepted (accepted as proposed when path is "", cancelled when it
+    ''' is Nothing), and a message box is read and closed. Returns the texts of the message boxes.
     ''' </summary>
     Friend Function Answer(ByVal action As Action, Optional ByVal path As String = Nothing) As List(Of String)
         Dim messages As New List(Of String)
@@ -35,7 +35,7 @@ Friend Module FormDriver
                         If path Is Nothing Then
                             CType(window.CancelButton, Button).PerformClick()
                         Else
-                            window.Controls.OfType(Of ComboBox)().Single(Function(box) box.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                            If path <> "" Then window.Controls.OfType(Of ComboBox)().Single(Function(box) box.DropDownStyle = ComboBoxStyle.DropDown).Text = path
                             CType(window.AcceptButton, Button).PerformClick()
                         End If
                     End If
@@ -49,6 +49,11 @@ Friend Module FormDriver
             timer.Dispose()
         End Try
         Return messages
+    End Function
+
+    ''' <summary>A new empty folder under the temp folder.</summary>
+    Friend Function NewFolder() As String
+        Return Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
     End Function
 
 End Module
