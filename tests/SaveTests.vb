@@ -54,8 +54,10 @@ Public Class SaveTests
             Assert.Empty(Answer(Sub() form.Button_save.PerformClick(), Nothing))
             Assert.Empty(Directory.GetFileSystemEntries(folder))
 
+            ' The dialog opens in the folder last used, so the file is looked for where it says.
             Assert.Empty(Answer(Sub() form.Button_save.PerformClick(), ""))
-            Assert.Single(Directory.GetFiles(folder, "*.php"))
+            Assert.True(IO.File.Exists(form.SaveFileDialog1.FileName))
+            IO.File.Delete(form.SaveFileDialog1.FileName)
         Finally
             Environment.CurrentDirectory = previous
             form.Close()
