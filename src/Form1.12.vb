@@ -230,7 +230,7 @@ Partial Public Class Form1
         ' Typing "-99" also lands here because it is below -55. It is rewritten to the same text,
         ' so no further TextChanged is raised.
         If CInt(massiv) > 125 Or CInt(massiv) < -55 Or Len(massiv) > 3 Then TextBox_Tn.Text = -99
-        If CInt(massiv) <= 125 Or CInt(massiv) >= -55 Then
+        If CInt(massiv) <= 125 And CInt(massiv) >= -55 Then
             ComboBox_out3.SelectedIndex = 0
             ComboBox_out3.Enabled = False
         End If
