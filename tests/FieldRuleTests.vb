@@ -1,13 +1,7 @@
 ' The TextChanged, SelectedIndexChanged and CheckedChanged rules of Form1, driven as a user types,
 ' picks and ticks: one rejected input and one cut at the limit for each family of fields.
 Public Class FieldRuleTests
-    Implements IDisposable
-
-    Private ReadOnly form As Form1 = StartForm()
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        form.Close()
-    End Sub
+    Inherits FormTest
 
     <Fact>
     Public Sub Phone_numbers_keep_digits_after_a_leading_plus_up_to_14()

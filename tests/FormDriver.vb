@@ -5,18 +5,18 @@
 
 Friend Module FormDriver
 
-    ''' <summary>Shows a new Form1 as the program does; Load's About window is closed.</summary>
+    ''' <summary>Shows a new Form1 as the program does; Load's modal About window is closed.</summary>
     Friend Function StartForm() As Form1
         Dim form As New Form1()
-        Dim messages = Answer(Sub() form.Show())
-        Assert.Empty(messages)
+        Assert.Equal({"О программе"}, Answer(Sub() form.Show()))
         Return form
     End Function
 
     ''' <summary>
     ''' Runs action while answering every modal window it opens: About is closed, a file dialog
     ''' gets path typed in and accepted (accepted as proposed when path is "", cancelled when it
-    ''' is Nothing), and a message box is read and closed. Returns the texts of the message boxes.
+    ''' is Nothing), and a message box is read and closed. Returns the title of each About window
+    ''' and the text of each message box, in order.
     ''' </summary>
     Friend Function Answer(ByVal action As Action, Optional ByVal path As String = Nothing) As List(Of String)
         Dim messages As New List(Of String)
@@ -27,6 +27,7 @@ Friend Module FormDriver
                 For Each window As Form In Application.OpenForms.Cast(Of Form)().ToList()
                     Dim kind = window.GetType().FullName
                     If TypeOf window Is About AndAlso window.Modal Then
+                        messages.Add(window.Text)
                         window.Close()
                     ElseIf kind = "System.Windows.Forms.MessageBox+MessageBoxForm" Then
                         messages.Add(CStr(window.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(window)))
@@ -57,3 +58,14 @@ Friend Module FormDriver
     End Function
 
 End Module
+
+''' <summary>Each test of a class that inherits this gets a new started Form1, closed after it.</summary>
+Public MustInherit Class FormTest
+    Implements IDisposable
+
+    Protected ReadOnly form As Form1 = StartForm()
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        form.Close()
+    End Sub
+End Class

@@ -1,6 +1,7 @@
 Imports System.Text.RegularExpressions
 
 Public Class SaveTests
+    Inherits FormTest
 
     ''' <summary>Byte n of the settings image, from its hex text.</summary>
     Private Shared Function ImageByte(ByVal image As String, ByVal n As Integer) As String
@@ -9,44 +10,38 @@ Public Class SaveTests
 
     <Fact>
     Public Sub Save_writes_the_php_file_with_image_and_checksum()
-        Dim form = StartForm()
         Dim file = Path.Combine(NewFolder(), "config.php")
-        Try
-            form.TextBox_phone1.Text = "+79001234567"
-            form.CheckBox_sms2.Checked = False
-            form.TextBox_220_porog.Text = "12.5"
-            form.ComboBox_out1.SelectedIndex = 3
-            form.CheckBox_gprs.Checked = True
-            form.TextBox_Tmin_1820_1.Text = "-20"
+        form.TextBox_phone1.Text = "+79001234567"
+        form.CheckBox_sms2.Checked = False
+        form.TextBox_220_porog.Text = "12.5"
+        form.ComboBox_out1.SelectedIndex = 3
+        form.CheckBox_gprs.Checked = True
+        form.TextBox_Tmin_1820_1.Text = "-20"
 
-            Assert.Empty(Answer(Sub() form.Button_save.PerformClick(), file))
+        Assert.Empty(Answer(Sub() form.Button_save.PerformClick(), file))
 
-            Dim bytes = IO.File.ReadAllBytes(file)
-            Assert.Equal(AscW("<"), CInt(bytes(0)))
-            Dim found = Regex.Match(Text.Encoding.ASCII.GetString(bytes),
-                "^<\?php\r\n//config for oko-u, version 3\.4, [^\r\n]*\r\necho ""UZ([0-9A-F]{2048})([0-9A-F]{2})"";\r\n\?>\r\n$")
-            Assert.True(found.Success)
-            Dim image = found.Groups(1).Value
-            Dim sum = 0
-            For n = 0 To 1023
-                sum = (sum + Convert.ToInt32(ImageByte(image, n), 16)) Mod 256
-            Next
-            Assert.Equal(sum.ToString("X2"), found.Groups(2).Value)
+        Dim bytes = IO.File.ReadAllBytes(file)
+        Assert.Equal(AscW("<"), CInt(bytes(0)))
+        Dim found = Regex.Match(Text.Encoding.ASCII.GetString(bytes),
+            "^<\?php\r\n//config for oko-u, version 3\.4, [^\r\n]*\r\necho ""UZ([0-9A-F]{2048})([0-9A-F]{2})"";\r\n\?>\r\n$")
+        Assert.True(found.Success)
+        Dim image = found.Groups(1).Value
+        Dim sum = 0
+        For n = 0 To 1023
+            sum = (sum + Convert.ToInt32(ImageByte(image, n), 16)) Mod 256
+        Next
+        Assert.Equal(sum.ToString("X2"), found.Groups(2).Value)
 
-            Assert.Equal("21", ImageByte(image, 0))
-            Assert.Equal("FD", ImageByte(image, 1))
-            Assert.Equal("7D", ImageByte(image, 6))
-            Assert.Equal("03", ImageByte(image, 27))
-            Assert.Equal("ATD+79001234567;", Text.Encoding.ASCII.GetString(Enumerable.Range(0, 16).Select(Function(k) Convert.ToByte(ImageByte(image, &H39 + k), 16)).ToArray()))
-            Assert.Equal("6C", ImageByte(image, 296))
-        Finally
-            form.Close()
-        End Try
+        Assert.Equal("21", ImageByte(image, 0))
+        Assert.Equal("FD", ImageByte(image, 1))
+        Assert.Equal("7D", ImageByte(image, 6))
+        Assert.Equal("03", ImageByte(image, 27))
+        Assert.Equal("ATD+79001234567;", Text.Encoding.ASCII.GetString(Enumerable.Range(0, 16).Select(Function(k) Convert.ToByte(ImageByte(image, &H39 + k), 16)).ToArray()))
+        Assert.Equal("6C", ImageByte(image, 296))
     End Sub
 
     <Fact>
     Public Sub Cancel_writes_nothing_and_the_proposed_name_saves()
-        Dim form = StartForm()
         Dim folder = NewFolder()
         Dim previous = Environment.CurrentDirectory
         Environment.CurrentDirectory = folder
@@ -60,21 +55,15 @@ Public Class SaveTests
             IO.File.Delete(form.SaveFileDialog1.FileName)
         Finally
             Environment.CurrentDirectory = previous
-            form.Close()
         End Try
     End Sub
 
     <Fact>
     Public Sub A_field_Save_rejects_stops_it_with_its_message()
-        Dim form = StartForm()
         Dim file = Path.Combine(NewFolder(), "config.php")
-        Try
-            form.TextBox_pin.Text = "123"
-            Assert.Equal({"Неверно указан секретный код"}, Answer(Sub() form.Button_save.PerformClick(), file))
-            Assert.False(IO.File.Exists(file))
-        Finally
-            form.Close()
-        End Try
+        form.TextBox_pin.Text = "123"
+        Assert.Equal({"Неверно указан секретный код"}, Answer(Sub() form.Button_save.PerformClick(), file))
+        Assert.False(IO.File.Exists(file))
     End Sub
 
 End Class
