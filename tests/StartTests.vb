@@ -15,7 +15,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub Help_opens_About_without_blocking_the_main_form()
-        form.Button_help.PerformClick()
+        Assert.Empty(Answer(Sub() form.Button_help.PerformClick()))
         Dim about = Application.OpenForms.OfType(Of About)().Single()
         Assert.True(about.Visible)
         Assert.False(about.Modal)
