@@ -28,23 +28,12 @@ Namespace Scripting
         End Sub
 
         ''' <summary>
-        ''' iomode: 1 reading, 2 writing, 8 appending; only writing and appending are served.
-        ''' format: -2 the system default encoding, -1 Unicode, 0 ASCII.
+        ''' Opens the file for appending (iomode 8) in the system default encoding (format -2), the
+        ''' one way save_file_php opens it.
         ''' </summary>
         Public Function OpenAsTextStream(ByVal iomode As Integer, ByVal format As Integer) As TextStream
-            Dim mode As System.IO.FileMode
-            Select Case iomode
-                Case 2 : mode = System.IO.FileMode.Create
-                Case 8 : mode = System.IO.FileMode.Append
-                Case Else : Throw New NotSupportedException("iomode " & iomode)
-            End Select
-            Dim encoding As Encoding
-            Select Case format
-                Case -1 : encoding = Encoding.Unicode
-                Case 0 : encoding = Encoding.ASCII
-                Case Else : encoding = Encoding.Default
-            End Select
-            Return New TextStream(New System.IO.FileStream(path, mode, System.IO.FileAccess.Write), encoding)
+            If iomode <> 8 OrElse format <> -2 Then Throw New NotSupportedException("iomode " & iomode & ", format " & format)
+            Return New TextStream(New System.IO.FileStream(path, System.IO.FileMode.Append, System.IO.FileAccess.Write), Encoding.Default)
         End Function
     End Class
 
