@@ -40,8 +40,8 @@ Partial Public Class Form1
             End If
             ' The length test counts the sign. So "-55" passes, but "+125" is four characters and
             ' is reset even though 125 is in range. "-56" and "126" fail the range and also become
-            ' 5.
-            If (CInt(text1) > 125) Or (CInt(text1) < -55) Or (Len(text1) > 3) Then
+            ' 5. The length is tested first, so a pasted number too long for CInt is reset too.
+            If (Len(text1) > 3) OrElse (CInt(text1) > 125) OrElse (CInt(text1) < -55) Then
                 ' The nested TextChanged run sees "5", which passes every check, so the recursion
                 ' stops there.
                 TextBox_Tmin_1820_1.Text = 5
@@ -74,7 +74,7 @@ Partial Public Class Form1
             If text1 = "-" Or text1 = "+" Or text1 = "" Then
                 Exit Sub
             End If
-            If (CInt(text1) > 125) Or (CInt(text1) < -55) Or (Len(text1) > 3) Then
+            If (Len(text1) > 3) OrElse (CInt(text1) > 125) OrElse (CInt(text1) < -55) Then
                 TextBox_Tmin_1820_2.Text = 5
             End If
         End If
@@ -105,7 +105,7 @@ Partial Public Class Form1
             If text1 = "-" Or text1 = "+" Or text1 = "" Then
                 Exit Sub
             End If
-            If (CInt(text1) > 125) Or (CInt(text1) < -55) Or (Len(text1) > 3) Then
+            If (Len(text1) > 3) OrElse (CInt(text1) > 125) OrElse (CInt(text1) < -55) Then
                 TextBox_Tmin_1820_3.Text = 5
             End If
         End If
@@ -136,7 +136,7 @@ Partial Public Class Form1
             If text1 = "-" Or text1 = "+" Or text1 = "" Then
                 Exit Sub
             End If
-            If (CInt(text1) > 125) Or (CInt(text1) < -55) Or (Len(text1) > 3) Then
+            If (Len(text1) > 3) OrElse (CInt(text1) > 125) OrElse (CInt(text1) < -55) Then
                 TextBox_Tmin_1820_4.Text = 5
             End If
         End If
@@ -167,7 +167,7 @@ Partial Public Class Form1
             If text1 = "-" Or text1 = "+" Or text1 = "" Then
                 Exit Sub
             End If
-            If (CInt(text1) > 125) Or (CInt(text1) < -55) Or (Len(text1) > 3) Then
+            If (Len(text1) > 3) OrElse (CInt(text1) > 125) OrElse (CInt(text1) < -55) Then
                 TextBox_Tmin_1820_5.Text = 5
             End If
         End If

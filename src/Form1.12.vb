@@ -40,7 +40,7 @@ Partial Public Class Form1
         If massiv = "-" Or massiv = "+" Or massiv = "" Then Exit Sub
         ' Out-of-range values fall back to 5. The length limit also rejects in-range text longer
         ' than three characters, e.g. "+125" or "0012".
-        If CInt(massiv) > 125 Or CInt(massiv) < -55 Or Len(massiv) > 3 Then TextBox_Tmin_1821.Text = 5
+        If Len(massiv) > 3 OrElse CInt(massiv) > 125 OrElse CInt(massiv) < -55 Then TextBox_Tmin_1821.Text = 5
 
     End Sub
 
@@ -68,7 +68,7 @@ Partial Public Class Form1
             End If
         Next i
         If massiv = "-" Or massiv = "+" Or massiv = "" Then Exit Sub
-        If CInt(massiv) > 125 Or CInt(massiv) < -55 Or Len(massiv) > 3 Then TextBox_Tmax_1820_1.Text = 40
+        If Len(massiv) > 3 OrElse CInt(massiv) > 125 OrElse CInt(massiv) < -55 Then TextBox_Tmax_1820_1.Text = 40
 
     End Sub
 
@@ -93,7 +93,7 @@ Partial Public Class Form1
             End If
         Next i
         If massiv = "-" Or massiv = "+" Or massiv = "" Then Exit Sub
-        If CInt(massiv) > 125 Or CInt(massiv) < -55 Or Len(massiv) > 3 Then TextBox_Tmax_1820_2.Text = 40
+        If Len(massiv) > 3 OrElse CInt(massiv) > 125 OrElse CInt(massiv) < -55 Then TextBox_Tmax_1820_2.Text = 40
 
     End Sub
 
@@ -118,7 +118,7 @@ Partial Public Class Form1
             End If
         Next i
         If massiv = "-" Or massiv = "+" Or massiv = "" Then Exit Sub
-        If CInt(massiv) > 125 Or CInt(massiv) < -55 Or Len(massiv) > 3 Then TextBox_Tmax_1820_3.Text = 40
+        If Len(massiv) > 3 OrElse CInt(massiv) > 125 OrElse CInt(massiv) < -55 Then TextBox_Tmax_1820_3.Text = 40
 
     End Sub
 
@@ -143,7 +143,7 @@ Partial Public Class Form1
             End If
         Next i
         If massiv = "-" Or massiv = "+" Or massiv = "" Then Exit Sub
-        If CInt(massiv) > 125 Or CInt(massiv) < -55 Or Len(massiv) > 3 Then TextBox_Tmax_1820_4.Text = 40
+        If Len(massiv) > 3 OrElse CInt(massiv) > 125 OrElse CInt(massiv) < -55 Then TextBox_Tmax_1820_4.Text = 40
 
     End Sub
 
@@ -168,7 +168,7 @@ Partial Public Class Form1
             End If
         Next i
         If massiv = "-" Or massiv = "+" Or massiv = "" Then Exit Sub
-        If CInt(massiv) > 125 Or CInt(massiv) < -55 Or Len(massiv) > 3 Then TextBox_Tmax_1820_5.Text = 40
+        If Len(massiv) > 3 OrElse CInt(massiv) > 125 OrElse CInt(massiv) < -55 Then TextBox_Tmax_1820_5.Text = 40
 
     End Sub
 
@@ -196,7 +196,7 @@ Partial Public Class Form1
             End If
         Next i
         If massiv = "-" Or massiv = "+" Or massiv = "" Then Exit Sub
-        If CInt(massiv) > 125 Or CInt(massiv) < -55 Or Len(massiv) > 3 Then TextBox_Tmax_1821.Text = 40
+        If Len(massiv) > 3 OrElse CInt(massiv) > 125 OrElse CInt(massiv) < -55 Then TextBox_Tmax_1821.Text = 40
 
     End Sub
 
@@ -229,8 +229,8 @@ Partial Public Class Form1
         If massiv = "-" Or massiv = "+" Or massiv = "" Then Exit Sub
         ' Typing "-99" also lands here because it is below -55. It is rewritten to the same text,
         ' so no further TextChanged is raised.
-        If CInt(massiv) > 125 Or CInt(massiv) < -55 Or Len(massiv) > 3 Then TextBox_Tn.Text = -99
-        If CInt(massiv) <= 125 And CInt(massiv) >= -55 Then
+        If Len(massiv) > 3 OrElse CInt(massiv) > 125 OrElse CInt(massiv) < -55 Then TextBox_Tn.Text = -99
+        If Len(massiv) <= 3 AndAlso CInt(massiv) <= 125 AndAlso CInt(massiv) >= -55 Then
             ComboBox_out3.SelectedIndex = 0
             ComboBox_out3.Enabled = False
         End If

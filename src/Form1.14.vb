@@ -94,8 +94,9 @@ Partial Public Class Form1
         Next
         If txt = "" Then Exit Sub
         ' The value times ten must fit in one byte. "25.5" gives 255 and is kept; "25.6" gives 256
-        ' and is replaced by "13.1", as is any entry longer than four characters.
-        If CInt(txt * 10) > 255 Or Len(txt) > 4 Then TextBox_220_porog.Text = "13.1"
+        ' and is replaced by "13.1", as is any entry longer than four characters or that is not a
+        ' number, such as a lone point or two points.
+        If Len(txt) > 4 OrElse Not IsNumeric(txt) OrElse CInt(txt * 10) > 255 Then TextBox_220_porog.Text = "13.1"
     End Sub
 
     Private Sub TextBox_akum_porog_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_akum_porog.TextChanged
@@ -114,7 +115,7 @@ Partial Public Class Form1
         If txt = "" Then Exit Sub
         ' Same one-byte rule as the other threshold. "11.2" gives 112 and is kept; anything above
         ' 255 after multiplying by ten, or longer than four characters, falls back to "11.2".
-        If CInt(txt * 10) > 255 Or Len(txt) > 4 Then TextBox_akum_porog.Text = "11.2"
+        If Len(txt) > 4 OrElse Not IsNumeric(txt) OrElse CInt(txt * 10) > 255 Then TextBox_akum_porog.Text = "11.2"
     End Sub
 
     Private Sub TextBox_out1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_out1.TextChanged
@@ -253,7 +254,7 @@ Partial Public Class Form1
         If txt = "-" Or txt = "+" Or txt = "" Then Exit Sub
         ' Accepted range is -55 to 125 with at most three characters, so "+125" is replaced even
         ' though its value would fit.
-        If CInt(txt) > 125 Or CInt(txt) < -55 Or Len(txt) > 3 Then TextBox_Tn_Radio5.Text = -99
+        If Len(txt) > 3 OrElse CInt(txt) > 125 OrElse CInt(txt) < -55 Then TextBox_Tn_Radio5.Text = -99
     End Sub
 
     Private Sub WebBrowser1_DocumentCompleted(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted

@@ -57,6 +57,13 @@ Public Class FieldRuleTests
         Assert.Equal("-99", form.TextBox_Tn_Radio5.Text)
         form.TextBox_Tmin_1821.Text = "-"
         Assert.Equal("-", form.TextBox_Tmin_1821.Text)
+        ' A pasted number too long for an Integer is reset too.
+        form.TextBox_Tmin_1820_3.Text = "12345678901"
+        Assert.Equal("5", form.TextBox_Tmin_1820_3.Text)
+        form.TextBox_Tmax_1820_4.Text = "-12345678901"
+        Assert.Equal("40", form.TextBox_Tmax_1820_4.Text)
+        form.TextBox_Tn_Radio5.Text = "12345678901"
+        Assert.Equal("-99", form.TextBox_Tn_Radio5.Text)
     End Sub
 
     <Fact>
@@ -68,6 +75,10 @@ Public Class FieldRuleTests
         form.TextBox_akum_porog.Text = "25.5"
         Assert.Equal("25.5", form.TextBox_akum_porog.Text)
         form.TextBox_akum_porog.Text = "30"
+        Assert.Equal("11.2", form.TextBox_akum_porog.Text)
+        form.TextBox_220_porog.Text = "."
+        Assert.Equal("13.1", form.TextBox_220_porog.Text)
+        form.TextBox_akum_porog.Text = "1..2"
         Assert.Equal("11.2", form.TextBox_akum_porog.Text)
     End Sub
 
@@ -85,6 +96,8 @@ Public Class FieldRuleTests
         Assert.Equal("12", form.TextBox_period.Text)
         form.TextBox_balanse.Text = "100"
         Assert.Equal("0", form.TextBox_balanse.Text)
+        form.TextBox_period.Text = "12345678901"
+        Assert.Equal("0", form.TextBox_period.Text)
     End Sub
 
     <Fact>
@@ -122,6 +135,9 @@ Public Class FieldRuleTests
         Assert.True(form.ComboBox_out3.Enabled)
         form.ComboBox_out3.SelectedIndex = 255
         form.TextBox_Tn.Text = "-100"
+        Assert.Equal("-99", form.TextBox_Tn.Text)
+        Assert.Equal(255, form.ComboBox_out3.SelectedIndex)
+        form.TextBox_Tn.Text = "12345678901"
         Assert.Equal("-99", form.TextBox_Tn.Text)
         Assert.Equal(255, form.ComboBox_out3.SelectedIndex)
     End Sub
