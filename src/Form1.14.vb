@@ -114,7 +114,8 @@ Partial Public Class Form1
         Next
         If txt = "" Then Exit Sub
         ' Same one-byte rule as the other threshold. "11.2" gives 112 and is kept; anything above
-        ' 255 after multiplying by ten, or longer than four characters, falls back to "11.2".
+        ' 255 after multiplying by ten, longer than four characters or not a number, falls back to
+        ' "11.2".
         If Len(txt) > 4 OrElse Not IsNumeric(txt) OrElse CInt(txt * 10) > 255 Then TextBox_akum_porog.Text = "11.2"
     End Sub
 
