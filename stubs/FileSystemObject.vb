@@ -33,22 +33,20 @@ Namespace Scripting
         ''' </summary>
         Public Function OpenAsTextStream(ByVal iomode As Integer, ByVal format As Integer) As TextStream
             If iomode <> 8 OrElse format <> -2 Then Throw New NotSupportedException("iomode " & iomode & ", format " & format)
-            Return New TextStream(New System.IO.FileStream(path, System.IO.FileMode.Append, System.IO.FileAccess.Write), Encoding.Default)
+            Return New TextStream(New System.IO.FileStream(path, System.IO.FileMode.Append, System.IO.FileAccess.Write))
         End Function
     End Class
 
     Public Class TextStream
         Private ReadOnly stream As System.IO.Stream
-        Private ReadOnly encoding As Encoding
 
-        Friend Sub New(ByVal stream As System.IO.Stream, ByVal encoding As Encoding)
+        Friend Sub New(ByVal stream As System.IO.Stream)
             Me.stream = stream
-            Me.encoding = encoding
         End Sub
 
-        ''' <summary>Writes the text as it is, with no byte-order mark.</summary>
+        ''' <summary>Writes the text as it is in the system default encoding, with no byte-order mark.</summary>
         Public Sub Write(ByVal text As String)
-            Dim bytes() As Byte = encoding.GetBytes(text)
+            Dim bytes() As Byte = Encoding.Default.GetBytes(text)
             stream.Write(bytes, 0, bytes.Length)
         End Sub
 
