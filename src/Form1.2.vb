@@ -252,7 +252,7 @@ Partial Public Class Form1
         Me.Button_open.BackColor = System.Drawing.SystemColors.ControlLightLight
         Me.Button_open.Location = New System.Drawing.Point(187, 2)
         Me.Button_open.Name = "Button_open"
-        Me.Button_open.Size = New System.Drawing.Size(r8_text_pointer, 38)
+        Me.Button_open.Size = New System.Drawing.Size(132, 38)
         Me.Button_open.TabIndex = 0
         Me.Button_open.Text = "Открыть файл с конфигурацией"
         Me.Button_open.UseVisualStyleBackColor = False
@@ -262,7 +262,7 @@ Partial Public Class Form1
         Me.Button_save.BackColor = System.Drawing.SystemColors.ControlLightLight
         Me.Button_save.Location = New System.Drawing.Point(325, 2)
         Me.Button_save.Name = "Button_save"
-        Me.Button_save.Size = New System.Drawing.Size(Dial_pointer5, 38)
+        Me.Button_save.Size = New System.Drawing.Size(133, 38)
         Me.Button_save.TabIndex = 1
         Me.Button_save.Text = "Сохранить конфигурацию в файл"
         Me.Button_save.UseVisualStyleBackColor = False
@@ -283,18 +283,18 @@ Partial Public Class Form1
         '
         'Text_file_name
         '
-        Me.Text_file_name.Location = New System.Drawing.Point(r3_text_pointer, DS_Tfiltr_pointer)
+        Me.Text_file_name.Location = New System.Drawing.Point(77, 12)
         Me.Text_file_name.Name = "Text_file_name"
         Me.Text_file_name.Size = New System.Drawing.Size(104, 20)
         Me.Text_file_name.TabIndex = 3
         '
         'txtStatus
         '
-        Me.txtStatus.Location = New System.Drawing.Point(699, r4_text_pointer)
+        Me.txtStatus.Location = New System.Drawing.Point(699, 88)
         Me.txtStatus.Multiline = True
         Me.txtStatus.Name = "txtStatus"
         Me.txtStatus.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        Me.txtStatus.Size = New System.Drawing.Size(t1_Tmax_pointer, 144)
+        Me.txtStatus.Size = New System.Drawing.Size(41, 144)
         Me.txtStatus.TabIndex = 4
         Me.txtStatus.Visible = False
         '
@@ -303,7 +303,7 @@ Partial Public Class Form1
         Me.Label_imei.AutoSize = True
         Me.Label_imei.Location = New System.Drawing.Point(218, 69)
         Me.Label_imei.Name = "Label_imei"
-        Me.Label_imei.Size = New System.Drawing.Size(0, DS_Ts_pointer)
+        Me.Label_imei.Size = New System.Drawing.Size(0, 13)
         Me.Label_imei.TabIndex = 5
         '
         'Label_imei_
@@ -311,7 +311,7 @@ Partial Public Class Form1
         Me.Label_imei_.AutoSize = True
         Me.Label_imei_.Location = New System.Drawing.Point(93, 243)
         Me.Label_imei_.Name = "Label_imei_"
-        Me.Label_imei_.Size = New System.Drawing.Size(pointer_PULSE_D5, DS_Ts_pointer)
+        Me.Label_imei_.Size = New System.Drawing.Size(17, 13)
         Me.Label_imei_.TabIndex = 6
         Me.Label_imei_.Text = "хх"
         '
@@ -323,7 +323,7 @@ Partial Public Class Form1
         Me.TabControl1.Controls.Add(Me.TabPage3)
         Me.TabControl1.Controls.Add(Me.TabPage4)
         Me.TabControl1.Controls.Add(Me.TabPage6)
-        Me.TabControl1.Location = New System.Drawing.Point(DS_Tfiltr_pointer, 58)
+        Me.TabControl1.Location = New System.Drawing.Point(12, 58)
         Me.TabControl1.Name = "TabControl1"
         Me.TabControl1.SelectedIndex = 0
         Me.TabControl1.Size = New System.Drawing.Size(681, 313)
@@ -418,9 +418,9 @@ Partial Public Class Form1
         '
         Me.Label59.AutoSize = True
         Me.Label59.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.Label59.Location = New System.Drawing.Point(210, pointer_PULSE_D3)
+        Me.Label59.Location = New System.Drawing.Point(210, 19)
         Me.Label59.Name = "Label59"
-        Me.Label59.Size = New System.Drawing.Size(29, DS_Ts_pointer)
+        Me.Label59.Size = New System.Drawing.Size(29, 13)
         Me.Label59.TabIndex = 75
         Me.Label59.Text = "ВКЛ"
         '
@@ -428,9 +428,9 @@ Partial Public Class Form1
         '
         Me.Label56.AutoSize = True
         Me.Label56.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.Label56.Location = New System.Drawing.Point(300, pointer_PULSE_D3)
+        Me.Label56.Location = New System.Drawing.Point(300, 19)
         Me.Label56.Name = "Label56"
-        Me.Label56.Size = New System.Drawing.Size(44, DS_Ts_pointer)
+        Me.Label56.Size = New System.Drawing.Size(44, 13)
         Me.Label56.TabIndex = 74
         Me.Label56.Text = "Охрана"
         '
@@ -441,7 +441,7 @@ Partial Public Class Form1
         Me.CheckBox_oxrana7.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_oxrana7.Location = New System.Drawing.Point(309, 194)
         Me.CheckBox_oxrana7.Name = "CheckBox_oxrana7"
-        Me.CheckBox_oxrana7.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_oxrana7.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_oxrana7.TabIndex = 73
         Me.CheckBox_oxrana7.UseVisualStyleBackColor = True
         '
@@ -452,7 +452,7 @@ Partial Public Class Form1
         Me.CheckBox_oxrana8.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_oxrana8.Location = New System.Drawing.Point(309, 222)
         Me.CheckBox_oxrana8.Name = "CheckBox_oxrana8"
-        Me.CheckBox_oxrana8.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_oxrana8.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_oxrana8.TabIndex = 72
         Me.CheckBox_oxrana8.UseVisualStyleBackColor = True
         '
@@ -463,7 +463,7 @@ Partial Public Class Form1
         Me.CheckBox_oxrana6.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_oxrana6.Location = New System.Drawing.Point(309, 167)
         Me.CheckBox_oxrana6.Name = "CheckBox_oxrana6"
-        Me.CheckBox_oxrana6.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_oxrana6.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_oxrana6.TabIndex = 71
         Me.CheckBox_oxrana6.UseVisualStyleBackColor = True
         '
@@ -474,7 +474,7 @@ Partial Public Class Form1
         Me.CheckBox_oxrana5.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_oxrana5.Location = New System.Drawing.Point(309, 142)
         Me.CheckBox_oxrana5.Name = "CheckBox_oxrana5"
-        Me.CheckBox_oxrana5.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_oxrana5.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_oxrana5.TabIndex = 70
         Me.CheckBox_oxrana5.UseVisualStyleBackColor = True
         '
@@ -485,7 +485,7 @@ Partial Public Class Form1
         Me.CheckBox_oxrana4.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_oxrana4.Location = New System.Drawing.Point(309, 116)
         Me.CheckBox_oxrana4.Name = "CheckBox_oxrana4"
-        Me.CheckBox_oxrana4.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_oxrana4.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_oxrana4.TabIndex = 69
         Me.CheckBox_oxrana4.UseVisualStyleBackColor = True
         '
@@ -496,7 +496,7 @@ Partial Public Class Form1
         Me.CheckBox_oxrana3.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_oxrana3.Location = New System.Drawing.Point(309, 90)
         Me.CheckBox_oxrana3.Name = "CheckBox_oxrana3"
-        Me.CheckBox_oxrana3.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_oxrana3.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_oxrana3.TabIndex = 68
         Me.CheckBox_oxrana3.UseVisualStyleBackColor = True
         '
@@ -507,7 +507,7 @@ Partial Public Class Form1
         Me.CheckBox_oxrana2.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_oxrana2.Location = New System.Drawing.Point(309, 64)
         Me.CheckBox_oxrana2.Name = "CheckBox_oxrana2"
-        Me.CheckBox_oxrana2.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_oxrana2.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_oxrana2.TabIndex = 67
         Me.CheckBox_oxrana2.UseVisualStyleBackColor = True
         '
@@ -518,17 +518,17 @@ Partial Public Class Form1
         Me.CheckBox_oxrana1.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_oxrana1.Location = New System.Drawing.Point(309, 38)
         Me.CheckBox_oxrana1.Name = "CheckBox_oxrana1"
-        Me.CheckBox_oxrana1.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
-        Me.CheckBox_oxrana1.TabIndex = r2_text_pointer
+        Me.CheckBox_oxrana1.Size = New System.Drawing.Size(15, 14)
+        Me.CheckBox_oxrana1.TabIndex = 66
         Me.CheckBox_oxrana1.UseVisualStyleBackColor = True
         '
         'Label58
         '
         Me.Label58.AutoSize = True
         Me.Label58.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.Label58.Location = New System.Drawing.Point(244, pointer_PULSE_D3)
+        Me.Label58.Location = New System.Drawing.Point(244, 19)
         Me.Label58.Name = "Label58"
-        Me.Label58.Size = New System.Drawing.Size(50, DS_Ts_pointer)
+        Me.Label58.Size = New System.Drawing.Size(50, 13)
         Me.Label58.TabIndex = 65
         Me.Label58.Text = "Питание"
         '
@@ -539,7 +539,7 @@ Partial Public Class Form1
         Me.CheckBox_220V7.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_220V7.Location = New System.Drawing.Point(259, 194)
         Me.CheckBox_220V7.Name = "CheckBox_220V7"
-        Me.CheckBox_220V7.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_220V7.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_220V7.TabIndex = 64
         Me.CheckBox_220V7.UseVisualStyleBackColor = True
         '
@@ -550,7 +550,7 @@ Partial Public Class Form1
         Me.CheckBox_220V8.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_220V8.Location = New System.Drawing.Point(259, 222)
         Me.CheckBox_220V8.Name = "CheckBox_220V8"
-        Me.CheckBox_220V8.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_220V8.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_220V8.TabIndex = 63
         Me.CheckBox_220V8.UseVisualStyleBackColor = True
         '
@@ -561,7 +561,7 @@ Partial Public Class Form1
         Me.CheckBox_220V6.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_220V6.Location = New System.Drawing.Point(259, 167)
         Me.CheckBox_220V6.Name = "CheckBox_220V6"
-        Me.CheckBox_220V6.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_220V6.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_220V6.TabIndex = 62
         Me.CheckBox_220V6.UseVisualStyleBackColor = True
         '
@@ -572,7 +572,7 @@ Partial Public Class Form1
         Me.CheckBox_220V5.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_220V5.Location = New System.Drawing.Point(259, 142)
         Me.CheckBox_220V5.Name = "CheckBox_220V5"
-        Me.CheckBox_220V5.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_220V5.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_220V5.TabIndex = 61
         Me.CheckBox_220V5.UseVisualStyleBackColor = True
         '
@@ -583,8 +583,8 @@ Partial Public Class Form1
         Me.CheckBox_220V4.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_220V4.Location = New System.Drawing.Point(259, 116)
         Me.CheckBox_220V4.Name = "CheckBox_220V4"
-        Me.CheckBox_220V4.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
-        Me.CheckBox_220V4.TabIndex = vxod4_obriv
+        Me.CheckBox_220V4.Size = New System.Drawing.Size(15, 14)
+        Me.CheckBox_220V4.TabIndex = 60
         Me.CheckBox_220V4.UseVisualStyleBackColor = True
         '
         'CheckBox_220V3
@@ -594,7 +594,7 @@ Partial Public Class Form1
         Me.CheckBox_220V3.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_220V3.Location = New System.Drawing.Point(259, 90)
         Me.CheckBox_220V3.Name = "CheckBox_220V3"
-        Me.CheckBox_220V3.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_220V3.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_220V3.TabIndex = 59
         Me.CheckBox_220V3.UseVisualStyleBackColor = True
         '
@@ -605,7 +605,7 @@ Partial Public Class Form1
         Me.CheckBox_220V2.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_220V2.Location = New System.Drawing.Point(259, 64)
         Me.CheckBox_220V2.Name = "CheckBox_220V2"
-        Me.CheckBox_220V2.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_220V2.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_220V2.TabIndex = 58
         Me.CheckBox_220V2.UseVisualStyleBackColor = True
         '
@@ -616,8 +616,8 @@ Partial Public Class Form1
         Me.CheckBox_220V1.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_220V1.Location = New System.Drawing.Point(259, 38)
         Me.CheckBox_220V1.Name = "CheckBox_220V1"
-        Me.CheckBox_220V1.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
-        Me.CheckBox_220V1.TabIndex = Dial_pointer1
+        Me.CheckBox_220V1.Size = New System.Drawing.Size(15, 14)
+        Me.CheckBox_220V1.TabIndex = 57
         Me.CheckBox_220V1.UseVisualStyleBackColor = True
         '
         'CheckBox_oxrana
@@ -625,7 +625,7 @@ Partial Public Class Form1
         Me.CheckBox_oxrana.AutoSize = True
         Me.CheckBox_oxrana.Location = New System.Drawing.Point(581, 258)
         Me.CheckBox_oxrana.Name = "CheckBox_oxrana"
-        Me.CheckBox_oxrana.Size = New System.Drawing.Size(85, pointer_PULSE_D5)
+        Me.CheckBox_oxrana.Size = New System.Drawing.Size(85, 17)
         Me.CheckBox_oxrana.TabIndex = 56
         Me.CheckBox_oxrana.Text = "ВКЛ охрану"
         Me.CheckBox_oxrana.UseVisualStyleBackColor = True
@@ -635,15 +635,15 @@ Partial Public Class Form1
         Me.Label53.AutoSize = True
         Me.Label53.Location = New System.Drawing.Point(509, 172)
         Me.Label53.Name = "Label53"
-        Me.Label53.Size = New System.Drawing.Size(113, DS_Ts_pointer)
-        Me.Label53.TabIndex = r1_text_pointer
+        Me.Label53.Size = New System.Drawing.Size(113, 13)
+        Me.Label53.TabIndex = 55
         Me.Label53.Text = "код смс-управления:"
         '
         'TextBox_pin
         '
         Me.TextBox_pin.Location = New System.Drawing.Point(625, 169)
         Me.TextBox_pin.Name = "TextBox_pin"
-        Me.TextBox_pin.Size = New System.Drawing.Size(t1_Tmax_pointer, 20)
+        Me.TextBox_pin.Size = New System.Drawing.Size(41, 20)
         Me.TextBox_pin.TabIndex = 54
         '
         'CheckBox_sirena_oxr
@@ -651,7 +651,7 @@ Partial Public Class Form1
         Me.CheckBox_sirena_oxr.AutoSize = True
         Me.CheckBox_sirena_oxr.Location = New System.Drawing.Point(309, 258)
         Me.CheckBox_sirena_oxr.Name = "CheckBox_sirena_oxr"
-        Me.CheckBox_sirena_oxr.Size = New System.Drawing.Size(262, pointer_PULSE_D5)
+        Me.CheckBox_sirena_oxr.Size = New System.Drawing.Size(262, 17)
         Me.CheckBox_sirena_oxr.TabIndex = 53
         Me.CheckBox_sirena_oxr.Text = "ВКЛ сигналы сирены при пост/снятии охраны"
         Me.CheckBox_sirena_oxr.UseVisualStyleBackColor = True
@@ -659,9 +659,9 @@ Partial Public Class Form1
         'Label26
         '
         Me.Label26.AutoSize = True
-        Me.Label26.Location = New System.Drawing.Point(pointer_PULSE_D1, 262)
+        Me.Label26.Location = New System.Drawing.Point(21, 262)
         Me.Label26.Name = "Label26"
-        Me.Label26.Size = New System.Drawing.Size(71, DS_Ts_pointer)
+        Me.Label26.Size = New System.Drawing.Size(71, 13)
         Me.Label26.TabIndex = 50
         Me.Label26.Text = "ПО прибора:"
         '
@@ -670,8 +670,8 @@ Partial Public Class Form1
         Me.Label_sw.AutoSize = True
         Me.Label_sw.Location = New System.Drawing.Point(93, 262)
         Me.Label_sw.Name = "Label_sw"
-        Me.Label_sw.Size = New System.Drawing.Size(20, DS_Ts_pointer)
-        Me.Label_sw.TabIndex = t5_Tmax_pointer
+        Me.Label_sw.Size = New System.Drawing.Size(20, 13)
+        Me.Label_sw.TabIndex = 49
         Me.Label_sw.Text = "х.х"
         '
         'Label12
@@ -679,23 +679,23 @@ Partial Public Class Form1
         Me.Label12.AutoSize = True
         Me.Label12.Location = New System.Drawing.Point(495, 195)
         Me.Label12.Name = "Label12"
-        Me.Label12.Size = New System.Drawing.Size(124, DS_Ts_pointer)
-        Me.Label12.TabIndex = t5_Tmin_pointer
+        Me.Label12.Size = New System.Drawing.Size(124, 13)
+        Me.Label12.TabIndex = 48
         Me.Label12.Text = "USSD-запрос баланса:"
         '
         'TextBox_ussd
         '
-        Me.TextBox_ussd.Location = New System.Drawing.Point(625, APN_sim_pointer)
+        Me.TextBox_ussd.Location = New System.Drawing.Point(625, 192)
         Me.TextBox_ussd.Name = "TextBox_ussd"
-        Me.TextBox_ussd.Size = New System.Drawing.Size(t1_Tmax_pointer, 20)
-        Me.TextBox_ussd.TabIndex = t4_Tmax_pointer
+        Me.TextBox_ussd.Size = New System.Drawing.Size(41, 20)
+        Me.TextBox_ussd.TabIndex = 47
         '
         'Label9
         '
         Me.Label9.AutoSize = True
-        Me.Label9.Location = New System.Drawing.Point(counter_GPRS_period_st, 243)
+        Me.Label9.Location = New System.Drawing.Point(15, 243)
         Me.Label9.Name = "Label9"
-        Me.Label9.Size = New System.Drawing.Size(r3_text_pointer, DS_Ts_pointer)
+        Me.Label9.Size = New System.Drawing.Size(77, 13)
         Me.Label9.TabIndex = 8
         Me.Label9.Text = "IMEI прибора:"
         '
@@ -704,8 +704,8 @@ Partial Public Class Form1
         Me.Label11.AutoSize = True
         Me.Label11.Location = New System.Drawing.Point(487, 218)
         Me.Label11.Name = "Label11"
-        Me.Label11.Size = New System.Drawing.Size(142, DS_Ts_pointer)
-        Me.Label11.TabIndex = t4_Tmin_pointer
+        Me.Label11.Size = New System.Drawing.Size(142, 13)
+        Me.Label11.TabIndex = 46
         Me.Label11.Text = "Порог баланса SIM-карты:"
         '
         'TextBox_balanse
@@ -713,7 +713,7 @@ Partial Public Class Form1
         Me.TextBox_balanse.Location = New System.Drawing.Point(635, 215)
         Me.TextBox_balanse.Name = "TextBox_balanse"
         Me.TextBox_balanse.Size = New System.Drawing.Size(32, 20)
-        Me.TextBox_balanse.TabIndex = t3_Tmax_pointer
+        Me.TextBox_balanse.TabIndex = 45
         '
         'Label_ans
         '
@@ -721,7 +721,7 @@ Partial Public Class Form1
         Me.Label_ans.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
         Me.Label_ans.Location = New System.Drawing.Point(406, 7)
         Me.Label_ans.Name = "Label_ans"
-        Me.Label_ans.Size = New System.Drawing.Size(90, DS_Ts_pointer)
+        Me.Label_ans.Size = New System.Drawing.Size(90, 13)
         Me.Label_ans.TabIndex = 44
         Me.Label_ans.Text = "Автоподнятие"
         '
@@ -732,8 +732,8 @@ Partial Public Class Form1
         Me.CheckBox_ans7.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_ans7.Location = New System.Drawing.Point(427, 194)
         Me.CheckBox_ans7.Name = "CheckBox_ans7"
-        Me.CheckBox_ans7.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
-        Me.CheckBox_ans7.TabIndex = t2_Tmax_pointer
+        Me.CheckBox_ans7.Size = New System.Drawing.Size(15, 14)
+        Me.CheckBox_ans7.TabIndex = 43
         Me.CheckBox_ans7.UseVisualStyleBackColor = True
         '
         'CheckBox_ans8
@@ -743,8 +743,8 @@ Partial Public Class Form1
         Me.CheckBox_ans8.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_ans8.Location = New System.Drawing.Point(427, 222)
         Me.CheckBox_ans8.Name = "CheckBox_ans8"
-        Me.CheckBox_ans8.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
-        Me.CheckBox_ans8.TabIndex = t2_Tmin_pointer
+        Me.CheckBox_ans8.Size = New System.Drawing.Size(15, 14)
+        Me.CheckBox_ans8.TabIndex = 42
         Me.CheckBox_ans8.UseVisualStyleBackColor = True
         '
         'CheckBox_ans6
@@ -754,8 +754,8 @@ Partial Public Class Form1
         Me.CheckBox_ans6.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_ans6.Location = New System.Drawing.Point(427, 167)
         Me.CheckBox_ans6.Name = "CheckBox_ans6"
-        Me.CheckBox_ans6.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
-        Me.CheckBox_ans6.TabIndex = t1_Tmax_pointer
+        Me.CheckBox_ans6.Size = New System.Drawing.Size(15, 14)
+        Me.CheckBox_ans6.TabIndex = 41
         Me.CheckBox_ans6.UseVisualStyleBackColor = True
         '
         'CheckBox_ans5
@@ -765,7 +765,7 @@ Partial Public Class Form1
         Me.CheckBox_ans5.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_ans5.Location = New System.Drawing.Point(427, 142)
         Me.CheckBox_ans5.Name = "CheckBox_ans5"
-        Me.CheckBox_ans5.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_ans5.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_ans5.TabIndex = 40
         Me.CheckBox_ans5.UseVisualStyleBackColor = True
         '
@@ -776,7 +776,7 @@ Partial Public Class Form1
         Me.CheckBox_ans4.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_ans4.Location = New System.Drawing.Point(427, 116)
         Me.CheckBox_ans4.Name = "CheckBox_ans4"
-        Me.CheckBox_ans4.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_ans4.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_ans4.TabIndex = 39
         Me.CheckBox_ans4.UseVisualStyleBackColor = True
         '
@@ -787,7 +787,7 @@ Partial Public Class Form1
         Me.CheckBox_ans3.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_ans3.Location = New System.Drawing.Point(427, 90)
         Me.CheckBox_ans3.Name = "CheckBox_ans3"
-        Me.CheckBox_ans3.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_ans3.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_ans3.TabIndex = 38
         Me.CheckBox_ans3.UseVisualStyleBackColor = True
         '
@@ -798,7 +798,7 @@ Partial Public Class Form1
         Me.CheckBox_ans2.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_ans2.Location = New System.Drawing.Point(427, 64)
         Me.CheckBox_ans2.Name = "CheckBox_ans2"
-        Me.CheckBox_ans2.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_ans2.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_ans2.TabIndex = 37
         Me.CheckBox_ans2.UseVisualStyleBackColor = True
         '
@@ -809,8 +809,8 @@ Partial Public Class Form1
         Me.CheckBox_ans1.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_ans1.Location = New System.Drawing.Point(427, 38)
         Me.CheckBox_ans1.Name = "CheckBox_ans1"
-        Me.CheckBox_ans1.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
-        Me.CheckBox_ans1.TabIndex = Charge_pointer
+        Me.CheckBox_ans1.Size = New System.Drawing.Size(15, 14)
+        Me.CheckBox_ans1.TabIndex = 36
         Me.CheckBox_ans1.UseVisualStyleBackColor = True
         '
         'Label_ring
@@ -819,7 +819,7 @@ Partial Public Class Form1
         Me.Label_ring.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
         Me.Label_ring.Location = New System.Drawing.Point(350, 7)
         Me.Label_ring.Name = "Label_ring"
-        Me.Label_ring.Size = New System.Drawing.Size(50, DS_Ts_pointer)
+        Me.Label_ring.Size = New System.Drawing.Size(50, 13)
         Me.Label_ring.TabIndex = 35
         Me.Label_ring.Text = "Звонок"
         '
@@ -830,7 +830,7 @@ Partial Public Class Form1
         Me.CheckBox_ring7.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_ring7.Location = New System.Drawing.Point(370, 194)
         Me.CheckBox_ring7.Name = "CheckBox_ring7"
-        Me.CheckBox_ring7.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_ring7.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_ring7.TabIndex = 34
         Me.CheckBox_ring7.UseVisualStyleBackColor = True
         '
@@ -841,7 +841,7 @@ Partial Public Class Form1
         Me.CheckBox_ring8.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_ring8.Location = New System.Drawing.Point(370, 222)
         Me.CheckBox_ring8.Name = "CheckBox_ring8"
-        Me.CheckBox_ring8.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_ring8.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_ring8.TabIndex = 33
         Me.CheckBox_ring8.UseVisualStyleBackColor = True
         '
@@ -852,7 +852,7 @@ Partial Public Class Form1
         Me.CheckBox_ring6.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_ring6.Location = New System.Drawing.Point(370, 167)
         Me.CheckBox_ring6.Name = "CheckBox_ring6"
-        Me.CheckBox_ring6.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_ring6.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_ring6.TabIndex = 32
         Me.CheckBox_ring6.UseVisualStyleBackColor = True
         '
@@ -863,8 +863,8 @@ Partial Public Class Form1
         Me.CheckBox_ring5.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_ring5.Location = New System.Drawing.Point(370, 142)
         Me.CheckBox_ring5.Name = "CheckBox_ring5"
-        Me.CheckBox_ring5.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
-        Me.CheckBox_ring5.TabIndex = Radio5_Tnagrev_pointer
+        Me.CheckBox_ring5.Size = New System.Drawing.Size(15, 14)
+        Me.CheckBox_ring5.TabIndex = 31
         Me.CheckBox_ring5.UseVisualStyleBackColor = True
         '
         'CheckBox_ring4
@@ -874,8 +874,8 @@ Partial Public Class Form1
         Me.CheckBox_ring4.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_ring4.Location = New System.Drawing.Point(370, 116)
         Me.CheckBox_ring4.Name = "CheckBox_ring4"
-        Me.CheckBox_ring4.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
-        Me.CheckBox_ring4.TabIndex = DS_Tnagrev_pointer
+        Me.CheckBox_ring4.Size = New System.Drawing.Size(15, 14)
+        Me.CheckBox_ring4.TabIndex = 30
         Me.CheckBox_ring4.UseVisualStyleBackColor = True
         '
         'CheckBox_ring3
@@ -885,7 +885,7 @@ Partial Public Class Form1
         Me.CheckBox_ring3.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_ring3.Location = New System.Drawing.Point(370, 90)
         Me.CheckBox_ring3.Name = "CheckBox_ring3"
-        Me.CheckBox_ring3.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_ring3.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_ring3.TabIndex = 29
         Me.CheckBox_ring3.UseVisualStyleBackColor = True
         '
@@ -896,8 +896,8 @@ Partial Public Class Form1
         Me.CheckBox_ring2.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_ring2.Location = New System.Drawing.Point(370, 64)
         Me.CheckBox_ring2.Name = "CheckBox_ring2"
-        Me.CheckBox_ring2.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
-        Me.CheckBox_ring2.TabIndex = out2_pulse_pointer
+        Me.CheckBox_ring2.Size = New System.Drawing.Size(15, 14)
+        Me.CheckBox_ring2.TabIndex = 28
         Me.CheckBox_ring2.UseVisualStyleBackColor = True
         '
         'CheckBox_ring1
@@ -907,8 +907,8 @@ Partial Public Class Form1
         Me.CheckBox_ring1.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_ring1.Location = New System.Drawing.Point(370, 38)
         Me.CheckBox_ring1.Name = "CheckBox_ring1"
-        Me.CheckBox_ring1.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
-        Me.CheckBox_ring1.TabIndex = out1_pulse_pointer
+        Me.CheckBox_ring1.Size = New System.Drawing.Size(15, 14)
+        Me.CheckBox_ring1.TabIndex = 27
         Me.CheckBox_ring1.UseVisualStyleBackColor = True
         '
         'Label_sms
@@ -917,8 +917,8 @@ Partial Public Class Form1
         Me.Label_sms.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
         Me.Label_sms.Location = New System.Drawing.Point(247, 3)
         Me.Label_sms.Name = "Label_sms"
-        Me.Label_sms.Size = New System.Drawing.Size(33, DS_Ts_pointer)
-        Me.Label_sms.TabIndex = radio_g_send_flags_pointer
+        Me.Label_sms.Size = New System.Drawing.Size(33, 13)
+        Me.Label_sms.TabIndex = 26
         Me.Label_sms.Text = "SMS"
         '
         'CheckBox_sms7
@@ -928,7 +928,7 @@ Partial Public Class Form1
         Me.CheckBox_sms7.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_sms7.Location = New System.Drawing.Point(218, 194)
         Me.CheckBox_sms7.Name = "CheckBox_sms7"
-        Me.CheckBox_sms7.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_sms7.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_sms7.TabIndex = 25
         Me.CheckBox_sms7.UseVisualStyleBackColor = True
         '
@@ -939,7 +939,7 @@ Partial Public Class Form1
         Me.CheckBox_sms8.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_sms8.Location = New System.Drawing.Point(218, 222)
         Me.CheckBox_sms8.Name = "CheckBox_sms8"
-        Me.CheckBox_sms8.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_sms8.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_sms8.TabIndex = 24
         Me.CheckBox_sms8.UseVisualStyleBackColor = True
         '
@@ -950,8 +950,8 @@ Partial Public Class Form1
         Me.CheckBox_sms6.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_sms6.Location = New System.Drawing.Point(218, 167)
         Me.CheckBox_sms6.Name = "CheckBox_sms6"
-        Me.CheckBox_sms6.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
-        Me.CheckBox_sms6.TabIndex = Mode2_flags_pointer
+        Me.CheckBox_sms6.Size = New System.Drawing.Size(15, 14)
+        Me.CheckBox_sms6.TabIndex = 23
         Me.CheckBox_sms6.UseVisualStyleBackColor = True
         '
         'CheckBox_sms5
@@ -961,7 +961,7 @@ Partial Public Class Form1
         Me.CheckBox_sms5.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_sms5.Location = New System.Drawing.Point(218, 142)
         Me.CheckBox_sms5.Name = "CheckBox_sms5"
-        Me.CheckBox_sms5.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_sms5.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_sms5.TabIndex = 22
         Me.CheckBox_sms5.UseVisualStyleBackColor = True
         '
@@ -972,8 +972,8 @@ Partial Public Class Form1
         Me.CheckBox_sms4.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_sms4.Location = New System.Drawing.Point(218, 116)
         Me.CheckBox_sms4.Name = "CheckBox_sms4"
-        Me.CheckBox_sms4.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
-        Me.CheckBox_sms4.TabIndex = pointer_PULSE_D1
+        Me.CheckBox_sms4.Size = New System.Drawing.Size(15, 14)
+        Me.CheckBox_sms4.TabIndex = 21
         Me.CheckBox_sms4.UseVisualStyleBackColor = True
         '
         'CheckBox_sms3
@@ -983,7 +983,7 @@ Partial Public Class Form1
         Me.CheckBox_sms3.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_sms3.Location = New System.Drawing.Point(218, 90)
         Me.CheckBox_sms3.Name = "CheckBox_sms3"
-        Me.CheckBox_sms3.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_sms3.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_sms3.TabIndex = 20
         Me.CheckBox_sms3.UseVisualStyleBackColor = True
         '
@@ -994,8 +994,8 @@ Partial Public Class Form1
         Me.CheckBox_sms2.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_sms2.Location = New System.Drawing.Point(218, 64)
         Me.CheckBox_sms2.Name = "CheckBox_sms2"
-        Me.CheckBox_sms2.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
-        Me.CheckBox_sms2.TabIndex = pointer_PULSE_D3
+        Me.CheckBox_sms2.Size = New System.Drawing.Size(15, 14)
+        Me.CheckBox_sms2.TabIndex = 19
         Me.CheckBox_sms2.UseVisualStyleBackColor = True
         '
         'Label_phone
@@ -1003,8 +1003,8 @@ Partial Public Class Form1
         Me.Label_phone.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
         Me.Label_phone.Location = New System.Drawing.Point(37, 3)
         Me.Label_phone.Name = "Label_phone"
-        Me.Label_phone.Size = New System.Drawing.Size(text_out3_pointer, 29)
-        Me.Label_phone.TabIndex = pointer_PULSE_D4
+        Me.Label_phone.Size = New System.Drawing.Size(165, 29)
+        Me.Label_phone.TabIndex = 18
         Me.Label_phone.Text = "телефон, например,+380671234567"
         '
         'Label8
@@ -1012,8 +1012,8 @@ Partial Public Class Form1
         Me.Label8.AutoSize = True
         Me.Label8.Location = New System.Drawing.Point(6, 222)
         Me.Label8.Name = "Label8"
-        Me.Label8.Size = New System.Drawing.Size(89, DS_Ts_pointer)
-        Me.Label8.TabIndex = pointer_PULSE_D5
+        Me.Label8.Size = New System.Drawing.Size(89, 13)
+        Me.Label8.TabIndex = 17
         Me.Label8.Text = "Пользователь-8"
         '
         'Label7
@@ -1021,7 +1021,7 @@ Partial Public Class Form1
         Me.Label7.AutoSize = True
         Me.Label7.Location = New System.Drawing.Point(6, 194)
         Me.Label7.Name = "Label7"
-        Me.Label7.Size = New System.Drawing.Size(89, DS_Ts_pointer)
+        Me.Label7.Size = New System.Drawing.Size(89, 13)
         Me.Label7.TabIndex = 16
         Me.Label7.Text = "Пользователь-7"
         '
@@ -1030,8 +1030,8 @@ Partial Public Class Form1
         Me.Label6.AutoSize = True
         Me.Label6.Location = New System.Drawing.Point(6, 168)
         Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(89, DS_Ts_pointer)
-        Me.Label6.TabIndex = counter_GPRS_period_st
+        Me.Label6.Size = New System.Drawing.Size(89, 13)
+        Me.Label6.TabIndex = 15
         Me.Label6.Text = "Пользователь-6"
         '
         'Label5
@@ -1039,7 +1039,7 @@ Partial Public Class Form1
         Me.Label5.AutoSize = True
         Me.Label5.Location = New System.Drawing.Point(6, 142)
         Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(89, DS_Ts_pointer)
+        Me.Label5.Size = New System.Drawing.Size(89, 13)
         Me.Label5.TabIndex = 14
         Me.Label5.Text = "Пользователь-5"
         '
@@ -1048,8 +1048,8 @@ Partial Public Class Form1
         Me.Label4.AutoSize = True
         Me.Label4.Location = New System.Drawing.Point(6, 116)
         Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(89, DS_Ts_pointer)
-        Me.Label4.TabIndex = DS_Ts_pointer
+        Me.Label4.Size = New System.Drawing.Size(89, 13)
+        Me.Label4.TabIndex = 13
         Me.Label4.Text = "Пользователь-4"
         '
         'Label3
@@ -1057,8 +1057,8 @@ Partial Public Class Form1
         Me.Label3.AutoSize = True
         Me.Label3.Location = New System.Drawing.Point(6, 64)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(89, DS_Ts_pointer)
-        Me.Label3.TabIndex = DS_Tfiltr_pointer
+        Me.Label3.Size = New System.Drawing.Size(89, 13)
+        Me.Label3.TabIndex = 12
         Me.Label3.Text = "Пользователь-2"
         '
         'Label2
@@ -1066,7 +1066,7 @@ Partial Public Class Form1
         Me.Label2.AutoSize = True
         Me.Label2.Location = New System.Drawing.Point(6, 90)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(89, DS_Ts_pointer)
+        Me.Label2.Size = New System.Drawing.Size(89, 13)
         Me.Label2.TabIndex = 11
         Me.Label2.Text = "Пользователь-3"
         '
@@ -1075,8 +1075,8 @@ Partial Public Class Form1
         Me.Label1.AutoSize = True
         Me.Label1.Location = New System.Drawing.Point(6, 38)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(89, DS_Ts_pointer)
-        Me.Label1.TabIndex = DS_Tmin_pointer
+        Me.Label1.Size = New System.Drawing.Size(89, 13)
+        Me.Label1.TabIndex = 10
         Me.Label1.Text = "Пользователь-1"
         '
         'CheckBox_sms1
@@ -1086,7 +1086,7 @@ Partial Public Class Form1
         Me.CheckBox_sms1.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_sms1.Location = New System.Drawing.Point(218, 38)
         Me.CheckBox_sms1.Name = "CheckBox_sms1"
-        Me.CheckBox_sms1.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_sms1.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_sms1.TabIndex = 9
         Me.CheckBox_sms1.UseVisualStyleBackColor = True
         '
@@ -1113,7 +1113,7 @@ Partial Public Class Form1
         '
         'TextBox_phone6
         '
-        Me.TextBox_phone6.Location = New System.Drawing.Point(96, text_out3_pointer)
+        Me.TextBox_phone6.Location = New System.Drawing.Point(96, 165)
         Me.TextBox_phone6.Name = "TextBox_phone6"
         Me.TextBox_phone6.Size = New System.Drawing.Size(103, 20)
         Me.TextBox_phone6.TabIndex = 5
@@ -1204,14 +1204,14 @@ Partial Public Class Form1
         '
         'TextBox_i3_ok
         '
-        Me.TextBox_i3_ok.Location = New System.Drawing.Point(APN_sim_pointer, r3_text_pointer)
+        Me.TextBox_i3_ok.Location = New System.Drawing.Point(192, 77)
         Me.TextBox_i3_ok.Name = "TextBox_i3_ok"
         Me.TextBox_i3_ok.Size = New System.Drawing.Size(131, 20)
         Me.TextBox_i3_ok.TabIndex = 65
         '
         'TextBox_i3_no
         '
-        Me.TextBox_i3_no.Location = New System.Drawing.Point(r1_text_pointer, r3_text_pointer)
+        Me.TextBox_i3_no.Location = New System.Drawing.Point(55, 77)
         Me.TextBox_i3_no.Name = "TextBox_i3_no"
         Me.TextBox_i3_no.Size = New System.Drawing.Size(131, 20)
         Me.TextBox_i3_no.TabIndex = 64
@@ -1246,7 +1246,7 @@ Partial Public Class Form1
         Me.TextBox_out3.Location = New System.Drawing.Point(348, 243)
         Me.TextBox_out3.Name = "TextBox_out3"
         Me.TextBox_out3.Size = New System.Drawing.Size(93, 20)
-        Me.TextBox_out3.TabIndex = Dial_pointer1
+        Me.TextBox_out3.TabIndex = 57
         '
         'TextBox_akum_porog
         '
@@ -1260,14 +1260,14 @@ Partial Public Class Form1
         Me.TextBox_220_porog.Location = New System.Drawing.Point(329, 129)
         Me.TextBox_220_porog.Name = "TextBox_220_porog"
         Me.TextBox_220_porog.Size = New System.Drawing.Size(32, 20)
-        Me.TextBox_220_porog.TabIndex = r1_text_pointer
+        Me.TextBox_220_porog.TabIndex = 55
         '
         'Label55
         '
         Me.Label55.AutoSize = True
-        Me.Label55.Location = New System.Drawing.Point(375, r8_text_pointer)
+        Me.Label55.Location = New System.Drawing.Point(375, 132)
         Me.Label55.Name = "Label55"
-        Me.Label55.Size = New System.Drawing.Size(117, DS_Ts_pointer)
+        Me.Label55.Size = New System.Drawing.Size(117, 13)
         Me.Label55.TabIndex = 54
         Me.Label55.Text = "разряд аккумулятора"
         '
@@ -1283,7 +1283,7 @@ Partial Public Class Form1
         Me.Label54.AutoSize = True
         Me.Label54.Location = New System.Drawing.Point(3, 158)
         Me.Label54.Name = "Label54"
-        Me.Label54.Size = New System.Drawing.Size(t2_Tmin_pointer, DS_Ts_pointer)
+        Me.Label54.Size = New System.Drawing.Size(42, 13)
         Me.Label54.TabIndex = 52
         Me.Label54.Text = "охрана"
         '
@@ -1292,7 +1292,7 @@ Partial Public Class Form1
         Me.CheckBox_output1.AutoSize = True
         Me.CheckBox_output1.Location = New System.Drawing.Point(447, 191)
         Me.CheckBox_output1.Name = "CheckBox_output1"
-        Me.CheckBox_output1.Size = New System.Drawing.Size(91, pointer_PULSE_D5)
+        Me.CheckBox_output1.Size = New System.Drawing.Size(91, 17)
         Me.CheckBox_output1.TabIndex = 51
         Me.CheckBox_output1.Text = "ВКЛ выход-1"
         Me.CheckBox_output1.UseVisualStyleBackColor = True
@@ -1302,7 +1302,7 @@ Partial Public Class Form1
         Me.CheckBox_output2.AutoSize = True
         Me.CheckBox_output2.Location = New System.Drawing.Point(447, 218)
         Me.CheckBox_output2.Name = "CheckBox_output2"
-        Me.CheckBox_output2.Size = New System.Drawing.Size(91, pointer_PULSE_D5)
+        Me.CheckBox_output2.Size = New System.Drawing.Size(91, 17)
         Me.CheckBox_output2.TabIndex = 50
         Me.CheckBox_output2.Text = "ВКЛ выход-2"
         Me.CheckBox_output2.UseVisualStyleBackColor = True
@@ -1312,8 +1312,8 @@ Partial Public Class Form1
         Me.CheckBox_output3.AutoSize = True
         Me.CheckBox_output3.Location = New System.Drawing.Point(447, 245)
         Me.CheckBox_output3.Name = "CheckBox_output3"
-        Me.CheckBox_output3.Size = New System.Drawing.Size(91, pointer_PULSE_D5)
-        Me.CheckBox_output3.TabIndex = t5_Tmax_pointer
+        Me.CheckBox_output3.Size = New System.Drawing.Size(91, 17)
+        Me.CheckBox_output3.TabIndex = 49
         Me.CheckBox_output3.Text = "ВКЛ выход-3"
         Me.CheckBox_output3.UseVisualStyleBackColor = True
         '
@@ -1322,8 +1322,8 @@ Partial Public Class Form1
         Me.Label52.AutoSize = True
         Me.Label52.Location = New System.Drawing.Point(472, 6)
         Me.Label52.Name = "Label52"
-        Me.Label52.Size = New System.Drawing.Size(125, DS_Ts_pointer)
-        Me.Label52.TabIndex = t5_Tmin_pointer
+        Me.Label52.Size = New System.Drawing.Size(125, 13)
+        Me.Label52.TabIndex = 48
         Me.Label52.Text = "код радиопередатчика:"
         '
         'TextBox_tx_code
@@ -1331,15 +1331,15 @@ Partial Public Class Form1
         Me.TextBox_tx_code.Location = New System.Drawing.Point(600, 3)
         Me.TextBox_tx_code.Name = "TextBox_tx_code"
         Me.TextBox_tx_code.Size = New System.Drawing.Size(67, 20)
-        Me.TextBox_tx_code.TabIndex = t4_Tmax_pointer
+        Me.TextBox_tx_code.TabIndex = 47
         '
         'Label51
         '
         Me.Label51.AutoSize = True
         Me.Label51.Location = New System.Drawing.Point(490, 161)
         Me.Label51.Name = "Label51"
-        Me.Label51.Size = New System.Drawing.Size(107, DS_Ts_pointer)
-        Me.Label51.TabIndex = t4_Tmin_pointer
+        Me.Label51.Size = New System.Drawing.Size(107, 13)
+        Me.Label51.TabIndex = 46
         Me.Label51.Text = "счетчик импульсов:"
         '
         'TextBox_pulse
@@ -1347,45 +1347,45 @@ Partial Public Class Form1
         Me.TextBox_pulse.Location = New System.Drawing.Point(600, 158)
         Me.TextBox_pulse.Name = "TextBox_pulse"
         Me.TextBox_pulse.Size = New System.Drawing.Size(67, 20)
-        Me.TextBox_pulse.TabIndex = t3_Tmax_pointer
+        Me.TextBox_pulse.TabIndex = 45
         '
         'TextBox_220_on
         '
-        Me.TextBox_220_on.Location = New System.Drawing.Point(APN_sim_pointer, 129)
+        Me.TextBox_220_on.Location = New System.Drawing.Point(192, 129)
         Me.TextBox_220_on.Name = "TextBox_220_on"
         Me.TextBox_220_on.Size = New System.Drawing.Size(131, 20)
         Me.TextBox_220_on.TabIndex = 44
         '
         'TextBox_220_off
         '
-        Me.TextBox_220_off.Location = New System.Drawing.Point(r1_text_pointer, 129)
+        Me.TextBox_220_off.Location = New System.Drawing.Point(55, 129)
         Me.TextBox_220_off.Name = "TextBox_220_off"
         Me.TextBox_220_off.Size = New System.Drawing.Size(131, 20)
-        Me.TextBox_220_off.TabIndex = t2_Tmax_pointer
+        Me.TextBox_220_off.TabIndex = 43
         '
         'Label50
         '
         Me.Label50.AutoSize = True
-        Me.Label50.Location = New System.Drawing.Point(11, r8_text_pointer)
+        Me.Label50.Location = New System.Drawing.Point(11, 132)
         Me.Label50.Name = "Label50"
-        Me.Label50.Size = New System.Drawing.Size(32, DS_Ts_pointer)
-        Me.Label50.TabIndex = t2_Tmin_pointer
+        Me.Label50.Size = New System.Drawing.Size(32, 13)
+        Me.Label50.TabIndex = 42
         Me.Label50.Text = "220В"
         '
         'ComboBox_vx3_delay
         '
         Me.ComboBox_vx3_delay.FormattingEnabled = True
-        Me.ComboBox_vx3_delay.Location = New System.Drawing.Point(329, r3_text_pointer)
+        Me.ComboBox_vx3_delay.Location = New System.Drawing.Point(329, 77)
         Me.ComboBox_vx3_delay.Name = "ComboBox_vx3_delay"
-        Me.ComboBox_vx3_delay.Size = New System.Drawing.Size(247, pointer_PULSE_D1)
-        Me.ComboBox_vx3_delay.TabIndex = t1_Tmax_pointer
+        Me.ComboBox_vx3_delay.Size = New System.Drawing.Size(247, 21)
+        Me.ComboBox_vx3_delay.TabIndex = 41
         '
         'ComboBox_vx1_delay
         '
         Me.ComboBox_vx1_delay.FormattingEnabled = True
         Me.ComboBox_vx1_delay.Location = New System.Drawing.Point(329, 24)
         Me.ComboBox_vx1_delay.Name = "ComboBox_vx1_delay"
-        Me.ComboBox_vx1_delay.Size = New System.Drawing.Size(247, pointer_PULSE_D1)
+        Me.ComboBox_vx1_delay.Size = New System.Drawing.Size(247, 21)
         Me.ComboBox_vx1_delay.TabIndex = 40
         '
         'Label25
@@ -1393,16 +1393,16 @@ Partial Public Class Form1
         Me.Label25.AutoSize = True
         Me.Label25.Location = New System.Drawing.Point(3, 246)
         Me.Label25.Name = "Label25"
-        Me.Label25.Size = New System.Drawing.Size(t5_Tmin_pointer, DS_Ts_pointer)
+        Me.Label25.Size = New System.Drawing.Size(48, 13)
         Me.Label25.TabIndex = 39
         Me.Label25.Text = "Выход-3"
         '
         'ComboBox_out3
         '
         Me.ComboBox_out3.FormattingEnabled = True
-        Me.ComboBox_out3.Location = New System.Drawing.Point(r1_text_pointer, 243)
+        Me.ComboBox_out3.Location = New System.Drawing.Point(55, 243)
         Me.ComboBox_out3.Name = "ComboBox_out3"
-        Me.ComboBox_out3.Size = New System.Drawing.Size(268, pointer_PULSE_D1)
+        Me.ComboBox_out3.Size = New System.Drawing.Size(268, 21)
         Me.ComboBox_out3.TabIndex = 38
         '
         'Label24
@@ -1410,41 +1410,41 @@ Partial Public Class Form1
         Me.Label24.AutoSize = True
         Me.Label24.Location = New System.Drawing.Point(3, 219)
         Me.Label24.Name = "Label24"
-        Me.Label24.Size = New System.Drawing.Size(t5_Tmin_pointer, DS_Ts_pointer)
+        Me.Label24.Size = New System.Drawing.Size(48, 13)
         Me.Label24.TabIndex = 37
         Me.Label24.Text = "Выход-2"
         '
         'ComboBox_out2
         '
         Me.ComboBox_out2.FormattingEnabled = True
-        Me.ComboBox_out2.Location = New System.Drawing.Point(r1_text_pointer, 216)
+        Me.ComboBox_out2.Location = New System.Drawing.Point(55, 216)
         Me.ComboBox_out2.Name = "ComboBox_out2"
-        Me.ComboBox_out2.Size = New System.Drawing.Size(268, pointer_PULSE_D1)
-        Me.ComboBox_out2.TabIndex = Charge_pointer
+        Me.ComboBox_out2.Size = New System.Drawing.Size(268, 21)
+        Me.ComboBox_out2.TabIndex = 36
         '
         'Label23
         '
         Me.Label23.AutoSize = True
-        Me.Label23.Location = New System.Drawing.Point(3, APN_sim_pointer)
+        Me.Label23.Location = New System.Drawing.Point(3, 192)
         Me.Label23.Name = "Label23"
-        Me.Label23.Size = New System.Drawing.Size(t5_Tmin_pointer, DS_Ts_pointer)
+        Me.Label23.Size = New System.Drawing.Size(48, 13)
         Me.Label23.TabIndex = 35
         Me.Label23.Text = "Выход-1"
         '
         'ComboBox_out1
         '
         Me.ComboBox_out1.FormattingEnabled = True
-        Me.ComboBox_out1.Location = New System.Drawing.Point(r1_text_pointer, 189)
+        Me.ComboBox_out1.Location = New System.Drawing.Point(55, 189)
         Me.ComboBox_out1.Name = "ComboBox_out1"
-        Me.ComboBox_out1.Size = New System.Drawing.Size(268, pointer_PULSE_D1)
+        Me.ComboBox_out1.Size = New System.Drawing.Size(268, 21)
         Me.ComboBox_out1.TabIndex = 34
         '
         'ComboBox_vx3
         '
         Me.ComboBox_vx3.FormattingEnabled = True
-        Me.ComboBox_vx3.Location = New System.Drawing.Point(582, r3_text_pointer)
+        Me.ComboBox_vx3.Location = New System.Drawing.Point(582, 77)
         Me.ComboBox_vx3.Name = "ComboBox_vx3"
-        Me.ComboBox_vx3.Size = New System.Drawing.Size(85, pointer_PULSE_D1)
+        Me.ComboBox_vx3.Size = New System.Drawing.Size(85, 21)
         Me.ComboBox_vx3.TabIndex = 33
         '
         'CheckBox_z4_24h
@@ -1454,7 +1454,7 @@ Partial Public Class Form1
         Me.CheckBox_z4_24h.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_z4_24h.Location = New System.Drawing.Point(329, 105)
         Me.CheckBox_z4_24h.Name = "CheckBox_z4_24h"
-        Me.CheckBox_z4_24h.Size = New System.Drawing.Size(179, pointer_PULSE_D5)
+        Me.CheckBox_z4_24h.Size = New System.Drawing.Size(179, 17)
         Me.CheckBox_z4_24h.TabIndex = 32
         Me.CheckBox_z4_24h.Text = "ВКЛ режим ""круглосуточный"""
         Me.CheckBox_z4_24h.UseVisualStyleBackColor = True
@@ -1464,59 +1464,59 @@ Partial Public Class Form1
         Me.CheckBox_vx2_proxod.AutoSize = True
         Me.CheckBox_vx2_proxod.Location = New System.Drawing.Point(329, 52)
         Me.CheckBox_vx2_proxod.Name = "CheckBox_vx2_proxod"
-        Me.CheckBox_vx2_proxod.Size = New System.Drawing.Size(151, pointer_PULSE_D5)
+        Me.CheckBox_vx2_proxod.Size = New System.Drawing.Size(151, 17)
         Me.CheckBox_vx2_proxod.TabIndex = 29
         Me.CheckBox_vx2_proxod.Text = "ВКЛ режим ""проходной"""
         Me.CheckBox_vx2_proxod.UseVisualStyleBackColor = True
         '
         'TextBox_i4_ok
         '
-        Me.TextBox_i4_ok.Location = New System.Drawing.Point(APN_sim_pointer, 103)
+        Me.TextBox_i4_ok.Location = New System.Drawing.Point(192, 103)
         Me.TextBox_i4_ok.Name = "TextBox_i4_ok"
         Me.TextBox_i4_ok.Size = New System.Drawing.Size(131, 20)
         Me.TextBox_i4_ok.TabIndex = 22
         '
         'TextBox_oxrana_on
         '
-        Me.TextBox_oxrana_on.Location = New System.Drawing.Point(APN_sim_pointer, 155)
+        Me.TextBox_oxrana_on.Location = New System.Drawing.Point(192, 155)
         Me.TextBox_oxrana_on.Name = "TextBox_oxrana_on"
         Me.TextBox_oxrana_on.Size = New System.Drawing.Size(131, 20)
-        Me.TextBox_oxrana_on.TabIndex = pointer_PULSE_D1
+        Me.TextBox_oxrana_on.TabIndex = 21
         '
         'TextBox_i2_ok
         '
-        Me.TextBox_i2_ok.Location = New System.Drawing.Point(APN_sim_pointer, 50)
+        Me.TextBox_i2_ok.Location = New System.Drawing.Point(192, 50)
         Me.TextBox_i2_ok.Name = "TextBox_i2_ok"
         Me.TextBox_i2_ok.Size = New System.Drawing.Size(131, 20)
         Me.TextBox_i2_ok.TabIndex = 20
         '
         'TextBox_i4_no
         '
-        Me.TextBox_i4_no.Location = New System.Drawing.Point(r1_text_pointer, 103)
+        Me.TextBox_i4_no.Location = New System.Drawing.Point(55, 103)
         Me.TextBox_i4_no.Name = "TextBox_i4_no"
         Me.TextBox_i4_no.Size = New System.Drawing.Size(131, 20)
-        Me.TextBox_i4_no.TabIndex = pointer_PULSE_D3
+        Me.TextBox_i4_no.TabIndex = 19
         '
         'TextBox_oxrana_of
         '
-        Me.TextBox_oxrana_of.Location = New System.Drawing.Point(r1_text_pointer, 155)
+        Me.TextBox_oxrana_of.Location = New System.Drawing.Point(55, 155)
         Me.TextBox_oxrana_of.Name = "TextBox_oxrana_of"
         Me.TextBox_oxrana_of.Size = New System.Drawing.Size(131, 20)
-        Me.TextBox_oxrana_of.TabIndex = pointer_PULSE_D4
+        Me.TextBox_oxrana_of.TabIndex = 18
         '
         'TextBox_i2_no
         '
-        Me.TextBox_i2_no.Location = New System.Drawing.Point(r1_text_pointer, 50)
+        Me.TextBox_i2_no.Location = New System.Drawing.Point(55, 50)
         Me.TextBox_i2_no.Name = "TextBox_i2_no"
         Me.TextBox_i2_no.Size = New System.Drawing.Size(131, 20)
-        Me.TextBox_i2_no.TabIndex = pointer_PULSE_D5
+        Me.TextBox_i2_no.TabIndex = 17
         '
         'Label18
         '
         Me.Label18.AutoSize = True
         Me.Label18.Location = New System.Drawing.Point(3, 106)
         Me.Label18.Name = "Label18"
-        Me.Label18.Size = New System.Drawing.Size(40, DS_Ts_pointer)
+        Me.Label18.Size = New System.Drawing.Size(40, 13)
         Me.Label18.TabIndex = 16
         Me.Label18.Text = "Вход-4"
         '
@@ -1526,27 +1526,27 @@ Partial Public Class Form1
         Me.Label17.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
         Me.Label17.Location = New System.Drawing.Point(189, 6)
         Me.Label17.Name = "Label17"
-        Me.Label17.Size = New System.Drawing.Size(193, DS_Ts_pointer)
-        Me.Label17.TabIndex = counter_GPRS_period_st
+        Me.Label17.Size = New System.Drawing.Size(193, 13)
+        Me.Label17.TabIndex = 15
         Me.Label17.Text = "Текст sms при восстановлении"
         '
         'Label16
         '
         Me.Label16.AutoSize = True
         Me.Label16.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.Label16.Location = New System.Drawing.Point(radio_g_send_flags_pointer, 6)
+        Me.Label16.Location = New System.Drawing.Point(26, 6)
         Me.Label16.Name = "Label16"
-        Me.Label16.Size = New System.Drawing.Size(power_220_on, DS_Ts_pointer)
+        Me.Label16.Size = New System.Drawing.Size(160, 13)
         Me.Label16.TabIndex = 14
         Me.Label16.Text = "Текст sms при нарушении"
         '
         'Label15
         '
         Me.Label15.AutoSize = True
-        Me.Label15.Location = New System.Drawing.Point(3, vxod1_norma)
+        Me.Label15.Location = New System.Drawing.Point(3, 80)
         Me.Label15.Name = "Label15"
-        Me.Label15.Size = New System.Drawing.Size(40, DS_Ts_pointer)
-        Me.Label15.TabIndex = DS_Ts_pointer
+        Me.Label15.Size = New System.Drawing.Size(40, 13)
+        Me.Label15.TabIndex = 13
         Me.Label15.Text = "Вход-3"
         '
         'Label14
@@ -1554,29 +1554,29 @@ Partial Public Class Form1
         Me.Label14.AutoSize = True
         Me.Label14.Location = New System.Drawing.Point(3, 53)
         Me.Label14.Name = "Label14"
-        Me.Label14.Size = New System.Drawing.Size(40, DS_Ts_pointer)
-        Me.Label14.TabIndex = DS_Tfiltr_pointer
+        Me.Label14.Size = New System.Drawing.Size(40, 13)
+        Me.Label14.TabIndex = 12
         Me.Label14.Text = "Вход-2"
         '
         'Label13
         '
         Me.Label13.AutoSize = True
-        Me.Label13.Location = New System.Drawing.Point(3, out2_pulse_pointer)
+        Me.Label13.Location = New System.Drawing.Point(3, 28)
         Me.Label13.Name = "Label13"
-        Me.Label13.Size = New System.Drawing.Size(40, DS_Ts_pointer)
+        Me.Label13.Size = New System.Drawing.Size(40, 13)
         Me.Label13.TabIndex = 11
         Me.Label13.Text = "Вход-1"
         '
         'TextBox_i1_ok
         '
-        Me.TextBox_i1_ok.Location = New System.Drawing.Point(APN_sim_pointer, 24)
+        Me.TextBox_i1_ok.Location = New System.Drawing.Point(192, 24)
         Me.TextBox_i1_ok.Name = "TextBox_i1_ok"
         Me.TextBox_i1_ok.Size = New System.Drawing.Size(131, 20)
         Me.TextBox_i1_ok.TabIndex = 1
         '
         'TextBox_i1_no
         '
-        Me.TextBox_i1_no.Location = New System.Drawing.Point(r1_text_pointer, 24)
+        Me.TextBox_i1_no.Location = New System.Drawing.Point(55, 24)
         Me.TextBox_i1_no.Name = "TextBox_i1_no"
         Me.TextBox_i1_no.Size = New System.Drawing.Size(131, 20)
         Me.TextBox_i1_no.TabIndex = 0
@@ -1604,8 +1604,8 @@ Partial Public Class Form1
         Me.CheckBox_gprs.AutoSize = True
         Me.CheckBox_gprs.Location = New System.Drawing.Point(116, 9)
         Me.CheckBox_gprs.Name = "CheckBox_gprs"
-        Me.CheckBox_gprs.Size = New System.Drawing.Size(256, pointer_PULSE_D5)
-        Me.CheckBox_gprs.TabIndex = out2_pulse_pointer
+        Me.CheckBox_gprs.Size = New System.Drawing.Size(256, 17)
+        Me.CheckBox_gprs.TabIndex = 28
         Me.CheckBox_gprs.Text = "ВКЛ передачу данных на сервер через GPRS"
         Me.CheckBox_gprs.UseVisualStyleBackColor = True
         '
@@ -1614,14 +1614,14 @@ Partial Public Class Form1
         Me.TextBox_period.Location = New System.Drawing.Point(116, 111)
         Me.TextBox_period.Name = "TextBox_period"
         Me.TextBox_period.Size = New System.Drawing.Size(40, 20)
-        Me.TextBox_period.TabIndex = out1_pulse_pointer
+        Me.TextBox_period.TabIndex = 27
         '
         'TextBox_port
         '
         Me.TextBox_port.Location = New System.Drawing.Point(116, 85)
         Me.TextBox_port.Name = "TextBox_port"
         Me.TextBox_port.Size = New System.Drawing.Size(40, 20)
-        Me.TextBox_port.TabIndex = radio_g_send_flags_pointer
+        Me.TextBox_port.TabIndex = 26
         '
         'TextBox_ip
         '
@@ -1633,37 +1633,37 @@ Partial Public Class Form1
         'Label19
         '
         Me.Label19.AutoSize = True
-        Me.Label19.Location = New System.Drawing.Point(pointer_PULSE_D3, Dial_pointer4)
+        Me.Label19.Location = New System.Drawing.Point(19, 114)
         Me.Label19.Name = "Label19"
-        Me.Label19.Size = New System.Drawing.Size(85, DS_Ts_pointer)
+        Me.Label19.Size = New System.Drawing.Size(85, 13)
         Me.Label19.TabIndex = 24
         Me.Label19.Text = "Периодичность"
         '
         'Label20
         '
         Me.Label20.AutoSize = True
-        Me.Label20.Location = New System.Drawing.Point(pointer_PULSE_D3, r4_text_pointer)
+        Me.Label20.Location = New System.Drawing.Point(19, 88)
         Me.Label20.Name = "Label20"
-        Me.Label20.Size = New System.Drawing.Size(r3_text_pointer, DS_Ts_pointer)
-        Me.Label20.TabIndex = Mode2_flags_pointer
+        Me.Label20.Size = New System.Drawing.Size(77, 13)
+        Me.Label20.TabIndex = 23
         Me.Label20.Text = "Порт сервера"
         '
         'Label21
         '
         Me.Label21.AutoSize = True
-        Me.Label21.Location = New System.Drawing.Point(pointer_PULSE_D3, 61)
+        Me.Label21.Location = New System.Drawing.Point(19, 61)
         Me.Label21.Name = "Label21"
-        Me.Label21.Size = New System.Drawing.Size(83, DS_Ts_pointer)
+        Me.Label21.Size = New System.Drawing.Size(83, 13)
         Me.Label21.TabIndex = 22
         Me.Label21.Text = "Адрес сервера"
         '
         'Label22
         '
         Me.Label22.AutoSize = True
-        Me.Label22.Location = New System.Drawing.Point(pointer_PULSE_D3, 35)
+        Me.Label22.Location = New System.Drawing.Point(19, 35)
         Me.Label22.Name = "Label22"
-        Me.Label22.Size = New System.Drawing.Size(85, DS_Ts_pointer)
-        Me.Label22.TabIndex = pointer_PULSE_D1
+        Me.Label22.Size = New System.Drawing.Size(85, 13)
+        Me.Label22.TabIndex = 21
         Me.Label22.Text = "APN SIM-карты"
         '
         'TextBox_apn
@@ -1730,10 +1730,10 @@ Partial Public Class Form1
         '
         Me.Label27.AutoSize = True
         Me.Label27.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.Label27.Location = New System.Drawing.Point(465, pointer_PULSE_D5)
+        Me.Label27.Location = New System.Drawing.Point(465, 17)
         Me.Label27.Name = "Label27"
-        Me.Label27.Size = New System.Drawing.Size(t5_Tmin_pointer, DS_Ts_pointer)
-        Me.Label27.TabIndex = r4_text_pointer
+        Me.Label27.Size = New System.Drawing.Size(48, 13)
+        Me.Label27.TabIndex = 88
         Me.Label27.Text = "геркон"
         Me.Label27.Visible = False
         '
@@ -1742,9 +1742,9 @@ Partial Public Class Form1
         Me.CheckBox_gerkon_r7.AutoSize = True
         Me.CheckBox_gerkon_r7.Checked = True
         Me.CheckBox_gerkon_r7.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox_gerkon_r7.Location = New System.Drawing.Point(483, APN_sim_pointer)
+        Me.CheckBox_gerkon_r7.Location = New System.Drawing.Point(483, 192)
         Me.CheckBox_gerkon_r7.Name = "CheckBox_gerkon_r7"
-        Me.CheckBox_gerkon_r7.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_gerkon_r7.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_gerkon_r7.TabIndex = 87
         Me.CheckBox_gerkon_r7.UseVisualStyleBackColor = True
         Me.CheckBox_gerkon_r7.Visible = False
@@ -1754,9 +1754,9 @@ Partial Public Class Form1
         Me.CheckBox_gerkon_r8.AutoSize = True
         Me.CheckBox_gerkon_r8.Checked = True
         Me.CheckBox_gerkon_r8.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox_gerkon_r8.Location = New System.Drawing.Point(483, vxod3_norma)
+        Me.CheckBox_gerkon_r8.Location = New System.Drawing.Point(483, 220)
         Me.CheckBox_gerkon_r8.Name = "CheckBox_gerkon_r8"
-        Me.CheckBox_gerkon_r8.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_gerkon_r8.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_gerkon_r8.TabIndex = 86
         Me.CheckBox_gerkon_r8.UseVisualStyleBackColor = True
         Me.CheckBox_gerkon_r8.Visible = False
@@ -1766,9 +1766,9 @@ Partial Public Class Form1
         Me.CheckBox_gerkon_r6.AutoSize = True
         Me.CheckBox_gerkon_r6.Checked = True
         Me.CheckBox_gerkon_r6.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox_gerkon_r6.Location = New System.Drawing.Point(483, text_out3_pointer)
+        Me.CheckBox_gerkon_r6.Location = New System.Drawing.Point(483, 165)
         Me.CheckBox_gerkon_r6.Name = "CheckBox_gerkon_r6"
-        Me.CheckBox_gerkon_r6.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_gerkon_r6.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_gerkon_r6.TabIndex = 85
         Me.CheckBox_gerkon_r6.UseVisualStyleBackColor = True
         Me.CheckBox_gerkon_r6.Visible = False
@@ -1778,9 +1778,9 @@ Partial Public Class Form1
         Me.CheckBox_gerkon_r5.AutoSize = True
         Me.CheckBox_gerkon_r5.Checked = True
         Me.CheckBox_gerkon_r5.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox_gerkon_r5.Location = New System.Drawing.Point(483, vxod4_norma)
+        Me.CheckBox_gerkon_r5.Location = New System.Drawing.Point(483, 140)
         Me.CheckBox_gerkon_r5.Name = "CheckBox_gerkon_r5"
-        Me.CheckBox_gerkon_r5.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_gerkon_r5.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_gerkon_r5.TabIndex = 84
         Me.CheckBox_gerkon_r5.UseVisualStyleBackColor = True
         Me.CheckBox_gerkon_r5.Visible = False
@@ -1790,9 +1790,9 @@ Partial Public Class Form1
         Me.CheckBox_gerkon_r4.AutoSize = True
         Me.CheckBox_gerkon_r4.Checked = True
         Me.CheckBox_gerkon_r4.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox_gerkon_r4.Location = New System.Drawing.Point(483, Dial_pointer4)
+        Me.CheckBox_gerkon_r4.Location = New System.Drawing.Point(483, 114)
         Me.CheckBox_gerkon_r4.Name = "CheckBox_gerkon_r4"
-        Me.CheckBox_gerkon_r4.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_gerkon_r4.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_gerkon_r4.TabIndex = 83
         Me.CheckBox_gerkon_r4.UseVisualStyleBackColor = True
         Me.CheckBox_gerkon_r4.Visible = False
@@ -1802,9 +1802,9 @@ Partial Public Class Form1
         Me.CheckBox_gerkon_r3.AutoSize = True
         Me.CheckBox_gerkon_r3.Checked = True
         Me.CheckBox_gerkon_r3.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox_gerkon_r3.Location = New System.Drawing.Point(483, r4_text_pointer)
+        Me.CheckBox_gerkon_r3.Location = New System.Drawing.Point(483, 88)
         Me.CheckBox_gerkon_r3.Name = "CheckBox_gerkon_r3"
-        Me.CheckBox_gerkon_r3.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_gerkon_r3.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_gerkon_r3.TabIndex = 82
         Me.CheckBox_gerkon_r3.UseVisualStyleBackColor = True
         Me.CheckBox_gerkon_r3.Visible = False
@@ -1816,7 +1816,7 @@ Partial Public Class Form1
         Me.CheckBox_gerkon_r2.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_gerkon_r2.Location = New System.Drawing.Point(483, 62)
         Me.CheckBox_gerkon_r2.Name = "CheckBox_gerkon_r2"
-        Me.CheckBox_gerkon_r2.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_gerkon_r2.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_gerkon_r2.TabIndex = 81
         Me.CheckBox_gerkon_r2.UseVisualStyleBackColor = True
         Me.CheckBox_gerkon_r2.Visible = False
@@ -1826,10 +1826,10 @@ Partial Public Class Form1
         Me.CheckBox_gerkon_r1.AutoSize = True
         Me.CheckBox_gerkon_r1.Checked = True
         Me.CheckBox_gerkon_r1.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox_gerkon_r1.Location = New System.Drawing.Point(483, Charge_pointer)
+        Me.CheckBox_gerkon_r1.Location = New System.Drawing.Point(483, 36)
         Me.CheckBox_gerkon_r1.Name = "CheckBox_gerkon_r1"
-        Me.CheckBox_gerkon_r1.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
-        Me.CheckBox_gerkon_r1.TabIndex = vxod1_norma
+        Me.CheckBox_gerkon_r1.Size = New System.Drawing.Size(15, 14)
+        Me.CheckBox_gerkon_r1.TabIndex = 80
         Me.CheckBox_gerkon_r1.UseVisualStyleBackColor = True
         Me.CheckBox_gerkon_r1.Visible = False
         '
@@ -1837,9 +1837,9 @@ Partial Public Class Form1
         '
         Me.Label28.AutoSize = True
         Me.Label28.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.Label28.Location = New System.Drawing.Point(345, pointer_PULSE_D5)
+        Me.Label28.Location = New System.Drawing.Point(345, 17)
         Me.Label28.Name = "Label28"
-        Me.Label28.Size = New System.Drawing.Size(78, DS_Ts_pointer)
+        Me.Label28.Size = New System.Drawing.Size(78, 13)
         Me.Label28.TabIndex = 79
         Me.Label28.Text = "тест-сигнал"
         '
@@ -1848,9 +1848,9 @@ Partial Public Class Form1
         Me.CheckBox_test_r7.AutoSize = True
         Me.CheckBox_test_r7.Checked = True
         Me.CheckBox_test_r7.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox_test_r7.Location = New System.Drawing.Point(380, APN_sim_pointer)
+        Me.CheckBox_test_r7.Location = New System.Drawing.Point(380, 192)
         Me.CheckBox_test_r7.Name = "CheckBox_test_r7"
-        Me.CheckBox_test_r7.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_test_r7.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_test_r7.TabIndex = 78
         Me.CheckBox_test_r7.UseVisualStyleBackColor = True
         Me.CheckBox_test_r7.Visible = False
@@ -1860,10 +1860,10 @@ Partial Public Class Form1
         Me.CheckBox_test_r8.AutoSize = True
         Me.CheckBox_test_r8.Checked = True
         Me.CheckBox_test_r8.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox_test_r8.Location = New System.Drawing.Point(380, vxod3_norma)
+        Me.CheckBox_test_r8.Location = New System.Drawing.Point(380, 220)
         Me.CheckBox_test_r8.Name = "CheckBox_test_r8"
-        Me.CheckBox_test_r8.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
-        Me.CheckBox_test_r8.TabIndex = r3_text_pointer
+        Me.CheckBox_test_r8.Size = New System.Drawing.Size(15, 14)
+        Me.CheckBox_test_r8.TabIndex = 77
         Me.CheckBox_test_r8.UseVisualStyleBackColor = True
         Me.CheckBox_test_r8.Visible = False
         '
@@ -1872,10 +1872,10 @@ Partial Public Class Form1
         Me.CheckBox_test_r6.AutoSize = True
         Me.CheckBox_test_r6.Checked = True
         Me.CheckBox_test_r6.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox_test_r6.Location = New System.Drawing.Point(380, text_out3_pointer)
+        Me.CheckBox_test_r6.Location = New System.Drawing.Point(380, 165)
         Me.CheckBox_test_r6.Name = "CheckBox_test_r6"
-        Me.CheckBox_test_r6.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
-        Me.CheckBox_test_r6.TabIndex = Dial_pointer2
+        Me.CheckBox_test_r6.Size = New System.Drawing.Size(15, 14)
+        Me.CheckBox_test_r6.TabIndex = 76
         Me.CheckBox_test_r6.UseVisualStyleBackColor = True
         Me.CheckBox_test_r6.Visible = False
         '
@@ -1884,9 +1884,9 @@ Partial Public Class Form1
         Me.CheckBox_test_r5.AutoSize = True
         Me.CheckBox_test_r5.Checked = True
         Me.CheckBox_test_r5.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox_test_r5.Location = New System.Drawing.Point(380, vxod4_norma)
+        Me.CheckBox_test_r5.Location = New System.Drawing.Point(380, 140)
         Me.CheckBox_test_r5.Name = "CheckBox_test_r5"
-        Me.CheckBox_test_r5.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_test_r5.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_test_r5.TabIndex = 75
         Me.CheckBox_test_r5.UseVisualStyleBackColor = True
         Me.CheckBox_test_r5.Visible = False
@@ -1896,9 +1896,9 @@ Partial Public Class Form1
         Me.CheckBox_test_r4.AutoSize = True
         Me.CheckBox_test_r4.Checked = True
         Me.CheckBox_test_r4.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox_test_r4.Location = New System.Drawing.Point(380, Dial_pointer4)
+        Me.CheckBox_test_r4.Location = New System.Drawing.Point(380, 114)
         Me.CheckBox_test_r4.Name = "CheckBox_test_r4"
-        Me.CheckBox_test_r4.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_test_r4.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_test_r4.TabIndex = 74
         Me.CheckBox_test_r4.UseVisualStyleBackColor = True
         '
@@ -1907,9 +1907,9 @@ Partial Public Class Form1
         Me.CheckBox_test_r3.AutoSize = True
         Me.CheckBox_test_r3.Checked = True
         Me.CheckBox_test_r3.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox_test_r3.Location = New System.Drawing.Point(380, r4_text_pointer)
+        Me.CheckBox_test_r3.Location = New System.Drawing.Point(380, 88)
         Me.CheckBox_test_r3.Name = "CheckBox_test_r3"
-        Me.CheckBox_test_r3.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_test_r3.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_test_r3.TabIndex = 73
         Me.CheckBox_test_r3.UseVisualStyleBackColor = True
         '
@@ -1920,7 +1920,7 @@ Partial Public Class Form1
         Me.CheckBox_test_r2.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_test_r2.Location = New System.Drawing.Point(380, 62)
         Me.CheckBox_test_r2.Name = "CheckBox_test_r2"
-        Me.CheckBox_test_r2.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_test_r2.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_test_r2.TabIndex = 72
         Me.CheckBox_test_r2.UseVisualStyleBackColor = True
         '
@@ -1929,9 +1929,9 @@ Partial Public Class Form1
         Me.CheckBox_test_r1.AutoSize = True
         Me.CheckBox_test_r1.Checked = True
         Me.CheckBox_test_r1.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox_test_r1.Location = New System.Drawing.Point(380, Charge_pointer)
+        Me.CheckBox_test_r1.Location = New System.Drawing.Point(380, 36)
         Me.CheckBox_test_r1.Name = "CheckBox_test_r1"
-        Me.CheckBox_test_r1.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_test_r1.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_test_r1.TabIndex = 71
         Me.CheckBox_test_r1.UseVisualStyleBackColor = True
         '
@@ -1939,9 +1939,9 @@ Partial Public Class Form1
         '
         Me.Label29.AutoSize = True
         Me.Label29.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.Label29.Location = New System.Drawing.Point(sw_pointer, pointer_PULSE_D5)
+        Me.Label29.Location = New System.Drawing.Point(221, 17)
         Me.Label29.Name = "Label29"
-        Me.Label29.Size = New System.Drawing.Size(102, DS_Ts_pointer)
+        Me.Label29.Size = New System.Drawing.Size(102, 13)
         Me.Label29.TabIndex = 70
         Me.Label29.Text = "круглосуточный"
         Me.Label29.Visible = False
@@ -1951,9 +1951,9 @@ Partial Public Class Form1
         Me.CheckBox_24h_r7.AutoSize = True
         Me.CheckBox_24h_r7.Checked = True
         Me.CheckBox_24h_r7.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox_24h_r7.Location = New System.Drawing.Point(267, APN_sim_pointer)
+        Me.CheckBox_24h_r7.Location = New System.Drawing.Point(267, 192)
         Me.CheckBox_24h_r7.Name = "CheckBox_24h_r7"
-        Me.CheckBox_24h_r7.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_24h_r7.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_24h_r7.TabIndex = 69
         Me.CheckBox_24h_r7.UseVisualStyleBackColor = True
         Me.CheckBox_24h_r7.Visible = False
@@ -1963,9 +1963,9 @@ Partial Public Class Form1
         Me.CheckBox_24h_r8.AutoSize = True
         Me.CheckBox_24h_r8.Checked = True
         Me.CheckBox_24h_r8.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox_24h_r8.Location = New System.Drawing.Point(267, vxod3_norma)
+        Me.CheckBox_24h_r8.Location = New System.Drawing.Point(267, 220)
         Me.CheckBox_24h_r8.Name = "CheckBox_24h_r8"
-        Me.CheckBox_24h_r8.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_24h_r8.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_24h_r8.TabIndex = 68
         Me.CheckBox_24h_r8.UseVisualStyleBackColor = True
         Me.CheckBox_24h_r8.Visible = False
@@ -1975,9 +1975,9 @@ Partial Public Class Form1
         Me.CheckBox_24h_r6.AutoSize = True
         Me.CheckBox_24h_r6.Checked = True
         Me.CheckBox_24h_r6.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox_24h_r6.Location = New System.Drawing.Point(267, text_out3_pointer)
+        Me.CheckBox_24h_r6.Location = New System.Drawing.Point(267, 165)
         Me.CheckBox_24h_r6.Name = "CheckBox_24h_r6"
-        Me.CheckBox_24h_r6.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_24h_r6.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_24h_r6.TabIndex = 67
         Me.CheckBox_24h_r6.UseVisualStyleBackColor = True
         Me.CheckBox_24h_r6.Visible = False
@@ -1987,10 +1987,10 @@ Partial Public Class Form1
         Me.CheckBox_24h_r5.AutoSize = True
         Me.CheckBox_24h_r5.Checked = True
         Me.CheckBox_24h_r5.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox_24h_r5.Location = New System.Drawing.Point(267, vxod4_norma)
+        Me.CheckBox_24h_r5.Location = New System.Drawing.Point(267, 140)
         Me.CheckBox_24h_r5.Name = "CheckBox_24h_r5"
-        Me.CheckBox_24h_r5.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
-        Me.CheckBox_24h_r5.TabIndex = r2_text_pointer
+        Me.CheckBox_24h_r5.Size = New System.Drawing.Size(15, 14)
+        Me.CheckBox_24h_r5.TabIndex = 66
         Me.CheckBox_24h_r5.UseVisualStyleBackColor = True
         Me.CheckBox_24h_r5.Visible = False
         '
@@ -1999,9 +1999,9 @@ Partial Public Class Form1
         Me.CheckBox_24h_r4.AutoSize = True
         Me.CheckBox_24h_r4.Checked = True
         Me.CheckBox_24h_r4.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox_24h_r4.Location = New System.Drawing.Point(267, Dial_pointer4)
+        Me.CheckBox_24h_r4.Location = New System.Drawing.Point(267, 114)
         Me.CheckBox_24h_r4.Name = "CheckBox_24h_r4"
-        Me.CheckBox_24h_r4.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_24h_r4.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_24h_r4.TabIndex = 65
         Me.CheckBox_24h_r4.UseVisualStyleBackColor = True
         Me.CheckBox_24h_r4.Visible = False
@@ -2011,9 +2011,9 @@ Partial Public Class Form1
         Me.CheckBox_24h_r3.AutoSize = True
         Me.CheckBox_24h_r3.Checked = True
         Me.CheckBox_24h_r3.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox_24h_r3.Location = New System.Drawing.Point(267, r4_text_pointer)
+        Me.CheckBox_24h_r3.Location = New System.Drawing.Point(267, 88)
         Me.CheckBox_24h_r3.Name = "CheckBox_24h_r3"
-        Me.CheckBox_24h_r3.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_24h_r3.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_24h_r3.TabIndex = 64
         Me.CheckBox_24h_r3.UseVisualStyleBackColor = True
         Me.CheckBox_24h_r3.Visible = False
@@ -2025,7 +2025,7 @@ Partial Public Class Form1
         Me.CheckBox_24h_r2.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox_24h_r2.Location = New System.Drawing.Point(267, 62)
         Me.CheckBox_24h_r2.Name = "CheckBox_24h_r2"
-        Me.CheckBox_24h_r2.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_24h_r2.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_24h_r2.TabIndex = 63
         Me.CheckBox_24h_r2.UseVisualStyleBackColor = True
         Me.CheckBox_24h_r2.Visible = False
@@ -2042,9 +2042,9 @@ Partial Public Class Form1
         'Label31
         '
         Me.Label31.AutoSize = True
-        Me.Label31.Location = New System.Drawing.Point(Mode2_flags_pointer, vxod3_norma)
+        Me.Label31.Location = New System.Drawing.Point(23, 220)
         Me.Label31.Name = "Label31"
-        Me.Label31.Size = New System.Drawing.Size(71, DS_Ts_pointer)
+        Me.Label31.Size = New System.Drawing.Size(71, 13)
         Me.Label31.TabIndex = 61
         Me.Label31.Text = "Радиозона-8"
         Me.Label31.Visible = False
@@ -2052,19 +2052,19 @@ Partial Public Class Form1
         'Label32
         '
         Me.Label32.AutoSize = True
-        Me.Label32.Location = New System.Drawing.Point(Mode2_flags_pointer, APN_sim_pointer)
+        Me.Label32.Location = New System.Drawing.Point(23, 192)
         Me.Label32.Name = "Label32"
-        Me.Label32.Size = New System.Drawing.Size(71, DS_Ts_pointer)
-        Me.Label32.TabIndex = vxod4_obriv
+        Me.Label32.Size = New System.Drawing.Size(71, 13)
+        Me.Label32.TabIndex = 60
         Me.Label32.Text = "Радиозона-7"
         Me.Label32.Visible = False
         '
         'Label33
         '
         Me.Label33.AutoSize = True
-        Me.Label33.Location = New System.Drawing.Point(Mode2_flags_pointer, 166)
+        Me.Label33.Location = New System.Drawing.Point(23, 166)
         Me.Label33.Name = "Label33"
-        Me.Label33.Size = New System.Drawing.Size(71, DS_Ts_pointer)
+        Me.Label33.Size = New System.Drawing.Size(71, 13)
         Me.Label33.TabIndex = 59
         Me.Label33.Text = "Радиозона-6"
         Me.Label33.Visible = False
@@ -2072,9 +2072,9 @@ Partial Public Class Form1
         'Label34
         '
         Me.Label34.AutoSize = True
-        Me.Label34.Location = New System.Drawing.Point(Mode2_flags_pointer, vxod4_norma)
+        Me.Label34.Location = New System.Drawing.Point(23, 140)
         Me.Label34.Name = "Label34"
-        Me.Label34.Size = New System.Drawing.Size(71, DS_Ts_pointer)
+        Me.Label34.Size = New System.Drawing.Size(71, 13)
         Me.Label34.TabIndex = 58
         Me.Label34.Text = "Радиозона-5"
         Me.Label34.Visible = False
@@ -2082,36 +2082,36 @@ Partial Public Class Form1
         'Label35
         '
         Me.Label35.AutoSize = True
-        Me.Label35.Location = New System.Drawing.Point(Mode2_flags_pointer, Dial_pointer4)
+        Me.Label35.Location = New System.Drawing.Point(23, 114)
         Me.Label35.Name = "Label35"
-        Me.Label35.Size = New System.Drawing.Size(71, DS_Ts_pointer)
-        Me.Label35.TabIndex = Dial_pointer1
+        Me.Label35.Size = New System.Drawing.Size(71, 13)
+        Me.Label35.TabIndex = 57
         Me.Label35.Text = "Радиозона-4"
         '
         'Label36
         '
         Me.Label36.AutoSize = True
-        Me.Label36.Location = New System.Drawing.Point(Mode2_flags_pointer, 62)
+        Me.Label36.Location = New System.Drawing.Point(23, 62)
         Me.Label36.Name = "Label36"
-        Me.Label36.Size = New System.Drawing.Size(71, DS_Ts_pointer)
+        Me.Label36.Size = New System.Drawing.Size(71, 13)
         Me.Label36.TabIndex = 56
         Me.Label36.Text = "Радиозона-2"
         '
         'Label37
         '
         Me.Label37.AutoSize = True
-        Me.Label37.Location = New System.Drawing.Point(Mode2_flags_pointer, r4_text_pointer)
+        Me.Label37.Location = New System.Drawing.Point(23, 88)
         Me.Label37.Name = "Label37"
-        Me.Label37.Size = New System.Drawing.Size(71, DS_Ts_pointer)
-        Me.Label37.TabIndex = r1_text_pointer
+        Me.Label37.Size = New System.Drawing.Size(71, 13)
+        Me.Label37.TabIndex = 55
         Me.Label37.Text = "Радиозона-3"
         '
         'Label38
         '
         Me.Label38.AutoSize = True
-        Me.Label38.Location = New System.Drawing.Point(Mode2_flags_pointer, Charge_pointer)
+        Me.Label38.Location = New System.Drawing.Point(23, 36)
         Me.Label38.Name = "Label38"
-        Me.Label38.Size = New System.Drawing.Size(71, DS_Ts_pointer)
+        Me.Label38.Size = New System.Drawing.Size(71, 13)
         Me.Label38.TabIndex = 54
         Me.Label38.Text = "Радиозона-1"
         '
@@ -2120,9 +2120,9 @@ Partial Public Class Form1
         Me.CheckBox_24h_r1.AutoSize = True
         Me.CheckBox_24h_r1.Checked = True
         Me.CheckBox_24h_r1.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox_24h_r1.Location = New System.Drawing.Point(267, Charge_pointer)
+        Me.CheckBox_24h_r1.Location = New System.Drawing.Point(267, 36)
         Me.CheckBox_24h_r1.Name = "CheckBox_24h_r1"
-        Me.CheckBox_24h_r1.Size = New System.Drawing.Size(counter_GPRS_period_st, 14)
+        Me.CheckBox_24h_r1.Size = New System.Drawing.Size(15, 14)
         Me.CheckBox_24h_r1.TabIndex = 53
         Me.CheckBox_24h_r1.UseVisualStyleBackColor = True
         Me.CheckBox_24h_r1.Visible = False
@@ -2155,7 +2155,7 @@ Partial Public Class Form1
         Me.TextBox_r6.Location = New System.Drawing.Point(101, 163)
         Me.TextBox_r6.Name = "TextBox_r6"
         Me.TextBox_r6.Size = New System.Drawing.Size(90, 20)
-        Me.TextBox_r6.TabIndex = t5_Tmax_pointer
+        Me.TextBox_r6.TabIndex = 49
         Me.TextBox_r6.Visible = False
         '
         'TextBox_r5
@@ -2163,7 +2163,7 @@ Partial Public Class Form1
         Me.TextBox_r5.Location = New System.Drawing.Point(101, 137)
         Me.TextBox_r5.Name = "TextBox_r5"
         Me.TextBox_r5.Size = New System.Drawing.Size(90, 20)
-        Me.TextBox_r5.TabIndex = t5_Tmin_pointer
+        Me.TextBox_r5.TabIndex = 48
         Me.TextBox_r5.Visible = False
         '
         'TextBox_r4
@@ -2171,21 +2171,21 @@ Partial Public Class Form1
         Me.TextBox_r4.Location = New System.Drawing.Point(101, 111)
         Me.TextBox_r4.Name = "TextBox_r4"
         Me.TextBox_r4.Size = New System.Drawing.Size(90, 20)
-        Me.TextBox_r4.TabIndex = t4_Tmax_pointer
+        Me.TextBox_r4.TabIndex = 47
         '
         'TextBox_r3
         '
         Me.TextBox_r3.Location = New System.Drawing.Point(101, 85)
         Me.TextBox_r3.Name = "TextBox_r3"
         Me.TextBox_r3.Size = New System.Drawing.Size(90, 20)
-        Me.TextBox_r3.TabIndex = t4_Tmin_pointer
+        Me.TextBox_r3.TabIndex = 46
         '
         'TextBox_r2
         '
         Me.TextBox_r2.Location = New System.Drawing.Point(101, 59)
         Me.TextBox_r2.Name = "TextBox_r2"
         Me.TextBox_r2.Size = New System.Drawing.Size(90, 20)
-        Me.TextBox_r2.TabIndex = t3_Tmax_pointer
+        Me.TextBox_r2.TabIndex = 45
         '
         'TabPage4
         '
@@ -2235,7 +2235,7 @@ Partial Public Class Form1
         '
         Me.TextBox_Tn_Radio5.Location = New System.Drawing.Point(589, 184)
         Me.TextBox_Tn_Radio5.Name = "TextBox_Tn_Radio5"
-        Me.TextBox_Tn_Radio5.Size = New System.Drawing.Size(t2_Tmin_pointer, 20)
+        Me.TextBox_Tn_Radio5.Size = New System.Drawing.Size(42, 20)
         Me.TextBox_Tn_Radio5.TabIndex = 91
         '
         'Label49
@@ -2244,7 +2244,7 @@ Partial Public Class Form1
         Me.Label49.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
         Me.Label49.Location = New System.Drawing.Point(598, 38)
         Me.Label49.Name = "Label49"
-        Me.Label49.Size = New System.Drawing.Size(22, DS_Ts_pointer)
+        Me.Label49.Size = New System.Drawing.Size(22, 13)
         Me.Label49.TabIndex = 90
         Me.Label49.Text = "Tn"
         '
@@ -2252,7 +2252,7 @@ Partial Public Class Form1
         '
         Me.TextBox_Tn.Location = New System.Drawing.Point(589, 54)
         Me.TextBox_Tn.Name = "TextBox_Tn"
-        Me.TextBox_Tn.Size = New System.Drawing.Size(t2_Tmin_pointer, 20)
+        Me.TextBox_Tn.Size = New System.Drawing.Size(42, 20)
         Me.TextBox_Tn.TabIndex = 89
         '
         'Label48
@@ -2261,13 +2261,13 @@ Partial Public Class Form1
         Me.Label48.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
         Me.Label48.Location = New System.Drawing.Point(468, 38)
         Me.Label48.Name = "Label48"
-        Me.Label48.Size = New System.Drawing.Size(94, DS_Ts_pointer)
-        Me.Label48.TabIndex = r4_text_pointer
+        Me.Label48.Size = New System.Drawing.Size(94, 13)
+        Me.Label48.TabIndex = 88
         Me.Label48.Text = "Адрес датчика"
         '
         'TextBox_adres_1820_1
         '
-        Me.TextBox_adres_1820_1.Location = New System.Drawing.Point(460, vxod1_norma)
+        Me.TextBox_adres_1820_1.Location = New System.Drawing.Point(460, 80)
         Me.TextBox_adres_1820_1.Name = "TextBox_adres_1820_1"
         Me.TextBox_adres_1820_1.Size = New System.Drawing.Size(111, 20)
         Me.TextBox_adres_1820_1.TabIndex = 87
@@ -2288,7 +2288,7 @@ Partial Public Class Form1
         '
         'TextBox_adres_1820_3
         '
-        Me.TextBox_adres_1820_3.Location = New System.Drawing.Point(460, r8_text_pointer)
+        Me.TextBox_adres_1820_3.Location = New System.Drawing.Point(460, 132)
         Me.TextBox_adres_1820_3.Name = "TextBox_adres_1820_3"
         Me.TextBox_adres_1820_3.Size = New System.Drawing.Size(111, 20)
         Me.TextBox_adres_1820_3.TabIndex = 84
@@ -2304,70 +2304,70 @@ Partial Public Class Form1
         '
         Me.TextBox_Tmax_1820_5.Location = New System.Drawing.Point(389, 184)
         Me.TextBox_Tmax_1820_5.Name = "TextBox_Tmax_1820_5"
-        Me.TextBox_Tmax_1820_5.Size = New System.Drawing.Size(t2_Tmin_pointer, 20)
+        Me.TextBox_Tmax_1820_5.Size = New System.Drawing.Size(42, 20)
         Me.TextBox_Tmax_1820_5.TabIndex = 82
         '
         'TextBox_Tmin_1820_5
         '
         Me.TextBox_Tmin_1820_5.Location = New System.Drawing.Point(318, 184)
         Me.TextBox_Tmin_1820_5.Name = "TextBox_Tmin_1820_5"
-        Me.TextBox_Tmin_1820_5.Size = New System.Drawing.Size(t2_Tmin_pointer, 20)
+        Me.TextBox_Tmin_1820_5.Size = New System.Drawing.Size(42, 20)
         Me.TextBox_Tmin_1820_5.TabIndex = 81
         '
         'TextBox_Tmax_1820_4
         '
         Me.TextBox_Tmax_1820_4.Location = New System.Drawing.Point(389, 158)
         Me.TextBox_Tmax_1820_4.Name = "TextBox_Tmax_1820_4"
-        Me.TextBox_Tmax_1820_4.Size = New System.Drawing.Size(t2_Tmin_pointer, 20)
-        Me.TextBox_Tmax_1820_4.TabIndex = vxod1_norma
+        Me.TextBox_Tmax_1820_4.Size = New System.Drawing.Size(42, 20)
+        Me.TextBox_Tmax_1820_4.TabIndex = 80
         '
         'TextBox_Tmin_1820_4
         '
         Me.TextBox_Tmin_1820_4.Location = New System.Drawing.Point(318, 158)
         Me.TextBox_Tmin_1820_4.Name = "TextBox_Tmin_1820_4"
-        Me.TextBox_Tmin_1820_4.Size = New System.Drawing.Size(t2_Tmin_pointer, 20)
+        Me.TextBox_Tmin_1820_4.Size = New System.Drawing.Size(42, 20)
         Me.TextBox_Tmin_1820_4.TabIndex = 79
         '
         'TextBox_Tmax_1820_3
         '
-        Me.TextBox_Tmax_1820_3.Location = New System.Drawing.Point(389, r8_text_pointer)
+        Me.TextBox_Tmax_1820_3.Location = New System.Drawing.Point(389, 132)
         Me.TextBox_Tmax_1820_3.Name = "TextBox_Tmax_1820_3"
-        Me.TextBox_Tmax_1820_3.Size = New System.Drawing.Size(t2_Tmin_pointer, 20)
+        Me.TextBox_Tmax_1820_3.Size = New System.Drawing.Size(42, 20)
         Me.TextBox_Tmax_1820_3.TabIndex = 78
         '
         'TextBox_Tmin_1820_3
         '
-        Me.TextBox_Tmin_1820_3.Location = New System.Drawing.Point(318, r8_text_pointer)
+        Me.TextBox_Tmin_1820_3.Location = New System.Drawing.Point(318, 132)
         Me.TextBox_Tmin_1820_3.Name = "TextBox_Tmin_1820_3"
-        Me.TextBox_Tmin_1820_3.Size = New System.Drawing.Size(t2_Tmin_pointer, 20)
-        Me.TextBox_Tmin_1820_3.TabIndex = r3_text_pointer
+        Me.TextBox_Tmin_1820_3.Size = New System.Drawing.Size(42, 20)
+        Me.TextBox_Tmin_1820_3.TabIndex = 77
         '
         'TextBox_Tmax_1820_2
         '
         Me.TextBox_Tmax_1820_2.Location = New System.Drawing.Point(389, 106)
         Me.TextBox_Tmax_1820_2.Name = "TextBox_Tmax_1820_2"
-        Me.TextBox_Tmax_1820_2.Size = New System.Drawing.Size(t2_Tmin_pointer, 20)
-        Me.TextBox_Tmax_1820_2.TabIndex = Dial_pointer2
+        Me.TextBox_Tmax_1820_2.Size = New System.Drawing.Size(42, 20)
+        Me.TextBox_Tmax_1820_2.TabIndex = 76
         '
         'TextBox_Tmin_1820_2
         '
         Me.TextBox_Tmin_1820_2.Location = New System.Drawing.Point(318, 106)
         Me.TextBox_Tmin_1820_2.Name = "TextBox_Tmin_1820_2"
-        Me.TextBox_Tmin_1820_2.Size = New System.Drawing.Size(t2_Tmin_pointer, 20)
+        Me.TextBox_Tmin_1820_2.Size = New System.Drawing.Size(42, 20)
         Me.TextBox_Tmin_1820_2.TabIndex = 75
         '
         'TextBox_Tmax_1820_1
         '
-        Me.TextBox_Tmax_1820_1.Location = New System.Drawing.Point(389, vxod1_norma)
+        Me.TextBox_Tmax_1820_1.Location = New System.Drawing.Point(389, 80)
         Me.TextBox_Tmax_1820_1.Name = "TextBox_Tmax_1820_1"
-        Me.TextBox_Tmax_1820_1.Size = New System.Drawing.Size(t2_Tmin_pointer, 20)
+        Me.TextBox_Tmax_1820_1.Size = New System.Drawing.Size(42, 20)
         Me.TextBox_Tmax_1820_1.TabIndex = 74
         '
         'TextBox_Tmin_1820_1
         '
-        Me.TextBox_Tmin_1820_1.Location = New System.Drawing.Point(318, vxod1_norma)
+        Me.TextBox_Tmin_1820_1.Location = New System.Drawing.Point(318, 80)
         Me.TextBox_Tmin_1820_1.Name = "TextBox_Tmin_1820_1"
-        Me.TextBox_Tmin_1820_1.Size = New System.Drawing.Size(t2_Tmin_pointer, 20)
+        Me.TextBox_Tmin_1820_1.Size = New System.Drawing.Size(42, 20)
         Me.TextBox_Tmin_1820_1.TabIndex = 73
         '
         'Label47
@@ -2376,7 +2376,7 @@ Partial Public Class Form1
         Me.Label47.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
         Me.Label47.Location = New System.Drawing.Point(371, 38)
         Me.Label47.Name = "Label47"
-        Me.Label47.Size = New System.Drawing.Size(Dial_pointer2, DS_Ts_pointer)
+        Me.Label47.Size = New System.Drawing.Size(76, 13)
         Me.Label47.TabIndex = 72
         Me.Label47.Text = "Тмаксимум"
         '
@@ -2386,7 +2386,7 @@ Partial Public Class Form1
         Me.Label46.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
         Me.Label46.Location = New System.Drawing.Point(301, 38)
         Me.Label46.Name = "Label46"
-        Me.Label46.Size = New System.Drawing.Size(69, DS_Ts_pointer)
+        Me.Label46.Size = New System.Drawing.Size(69, 13)
         Me.Label46.TabIndex = 71
         Me.Label46.Text = "Тминимум"
         '
@@ -2394,7 +2394,7 @@ Partial Public Class Form1
         '
         Me.TextBox_Tmax_1821.Location = New System.Drawing.Point(389, 54)
         Me.TextBox_Tmax_1821.Name = "TextBox_Tmax_1821"
-        Me.TextBox_Tmax_1821.Size = New System.Drawing.Size(t2_Tmin_pointer, 20)
+        Me.TextBox_Tmax_1821.Size = New System.Drawing.Size(42, 20)
         Me.TextBox_Tmax_1821.TabIndex = 32
         '
         'Label39
@@ -2402,67 +2402,67 @@ Partial Public Class Form1
         Me.Label39.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
         Me.Label39.Location = New System.Drawing.Point(170, 11)
         Me.Label39.Name = "Label39"
-        Me.Label39.Size = New System.Drawing.Size(Dial_pointer5, 29)
-        Me.Label39.TabIndex = Radio5_Tnagrev_pointer
+        Me.Label39.Size = New System.Drawing.Size(133, 29)
+        Me.Label39.TabIndex = 31
         Me.Label39.Text = "название термодатчика в sms"
         '
         'Label40
         '
         Me.Label40.AutoSize = True
-        Me.Label40.Location = New System.Drawing.Point(DS_Tmin_pointer, Dial_pointer1)
+        Me.Label40.Location = New System.Drawing.Point(10, 57)
         Me.Label40.Name = "Label40"
-        Me.Label40.Size = New System.Drawing.Size(155, DS_Ts_pointer)
-        Me.Label40.TabIndex = DS_Tnagrev_pointer
+        Me.Label40.Size = New System.Drawing.Size(155, 13)
+        Me.Label40.TabIndex = 30
         Me.Label40.Text = "Безадресный датчик DS1821"
         '
         'Label41
         '
         Me.Label41.AutoSize = True
-        Me.Label41.Location = New System.Drawing.Point(pointer_PULSE_D4, 187)
+        Me.Label41.Location = New System.Drawing.Point(18, 187)
         Me.Label41.Name = "Label41"
-        Me.Label41.Size = New System.Drawing.Size(146, DS_Ts_pointer)
+        Me.Label41.Size = New System.Drawing.Size(146, 13)
         Me.Label41.TabIndex = 29
         Me.Label41.Text = "Адресный датчик DS1820-5"
         '
         'Label42
         '
         Me.Label42.AutoSize = True
-        Me.Label42.Location = New System.Drawing.Point(pointer_PULSE_D4, 161)
+        Me.Label42.Location = New System.Drawing.Point(18, 161)
         Me.Label42.Name = "Label42"
-        Me.Label42.Size = New System.Drawing.Size(146, DS_Ts_pointer)
-        Me.Label42.TabIndex = out2_pulse_pointer
+        Me.Label42.Size = New System.Drawing.Size(146, 13)
+        Me.Label42.TabIndex = 28
         Me.Label42.Text = "Адресный датчик DS1820-4"
         '
         'Label43
         '
         Me.Label43.AutoSize = True
-        Me.Label43.Location = New System.Drawing.Point(pointer_PULSE_D4, 109)
+        Me.Label43.Location = New System.Drawing.Point(18, 109)
         Me.Label43.Name = "Label43"
-        Me.Label43.Size = New System.Drawing.Size(146, DS_Ts_pointer)
-        Me.Label43.TabIndex = out1_pulse_pointer
+        Me.Label43.Size = New System.Drawing.Size(146, 13)
+        Me.Label43.TabIndex = 27
         Me.Label43.Text = "Адресный датчик DS1820-2"
         '
         'Label44
         '
         Me.Label44.AutoSize = True
-        Me.Label44.Location = New System.Drawing.Point(pointer_PULSE_D4, 135)
+        Me.Label44.Location = New System.Drawing.Point(18, 135)
         Me.Label44.Name = "Label44"
-        Me.Label44.Size = New System.Drawing.Size(146, DS_Ts_pointer)
-        Me.Label44.TabIndex = radio_g_send_flags_pointer
+        Me.Label44.Size = New System.Drawing.Size(146, 13)
+        Me.Label44.TabIndex = 26
         Me.Label44.Text = "Адресный датчик DS1820-3"
         '
         'Label45
         '
         Me.Label45.AutoSize = True
-        Me.Label45.Location = New System.Drawing.Point(pointer_PULSE_D4, 83)
+        Me.Label45.Location = New System.Drawing.Point(18, 83)
         Me.Label45.Name = "Label45"
-        Me.Label45.Size = New System.Drawing.Size(146, DS_Ts_pointer)
+        Me.Label45.Size = New System.Drawing.Size(146, 13)
         Me.Label45.TabIndex = 25
         Me.Label45.Text = "Адресный датчик DS1820-1"
         '
         'TextBox_1820_1
         '
-        Me.TextBox_1820_1.Location = New System.Drawing.Point(183, vxod1_norma)
+        Me.TextBox_1820_1.Location = New System.Drawing.Point(183, 80)
         Me.TextBox_1820_1.Name = "TextBox_1820_1"
         Me.TextBox_1820_1.Size = New System.Drawing.Size(93, 20)
         Me.TextBox_1820_1.TabIndex = 24
@@ -2471,8 +2471,8 @@ Partial Public Class Form1
         '
         Me.TextBox_Tmin_1821.Location = New System.Drawing.Point(318, 54)
         Me.TextBox_Tmin_1821.Name = "TextBox_Tmin_1821"
-        Me.TextBox_Tmin_1821.Size = New System.Drawing.Size(t2_Tmin_pointer, 20)
-        Me.TextBox_Tmin_1821.TabIndex = Mode2_flags_pointer
+        Me.TextBox_Tmin_1821.Size = New System.Drawing.Size(42, 20)
+        Me.TextBox_Tmin_1821.TabIndex = 23
         '
         'TextBox_1820_5
         '
@@ -2486,11 +2486,11 @@ Partial Public Class Form1
         Me.TextBox_1820_4.Location = New System.Drawing.Point(183, 158)
         Me.TextBox_1820_4.Name = "TextBox_1820_4"
         Me.TextBox_1820_4.Size = New System.Drawing.Size(93, 20)
-        Me.TextBox_1820_4.TabIndex = pointer_PULSE_D1
+        Me.TextBox_1820_4.TabIndex = 21
         '
         'TextBox_1820_3
         '
-        Me.TextBox_1820_3.Location = New System.Drawing.Point(183, r8_text_pointer)
+        Me.TextBox_1820_3.Location = New System.Drawing.Point(183, 132)
         Me.TextBox_1820_3.Name = "TextBox_1820_3"
         Me.TextBox_1820_3.Size = New System.Drawing.Size(93, 20)
         Me.TextBox_1820_3.TabIndex = 20
@@ -2500,7 +2500,7 @@ Partial Public Class Form1
         Me.TextBox_1820_2.Location = New System.Drawing.Point(183, 106)
         Me.TextBox_1820_2.Name = "TextBox_1820_2"
         Me.TextBox_1820_2.Size = New System.Drawing.Size(93, 20)
-        Me.TextBox_1820_2.TabIndex = pointer_PULSE_D3
+        Me.TextBox_1820_2.TabIndex = 19
         '
         'TabPage6
         '
@@ -2525,9 +2525,9 @@ Partial Public Class Form1
         'Label10
         '
         Me.Label10.AutoSize = True
-        Me.Label10.Location = New System.Drawing.Point(9, counter_GPRS_period_st)
+        Me.Label10.Location = New System.Drawing.Point(9, 15)
         Me.Label10.Name = "Label10"
-        Me.Label10.Size = New System.Drawing.Size(62, DS_Ts_pointer)
+        Me.Label10.Size = New System.Drawing.Size(62, 13)
         Me.Label10.TabIndex = 9
         Me.Label10.Text = "имя файла"
         '
@@ -2536,8 +2536,8 @@ Partial Public Class Form1
         Me.Button_default.BackColor = System.Drawing.SystemColors.ControlLightLight
         Me.Button_default.Location = New System.Drawing.Point(464, 2)
         Me.Button_default.Name = "Button_default"
-        Me.Button_default.Size = New System.Drawing.Size(Dial_pointer5, 38)
-        Me.Button_default.TabIndex = DS_Tmin_pointer
+        Me.Button_default.Size = New System.Drawing.Size(133, 38)
+        Me.Button_default.TabIndex = 10
         Me.Button_default.Text = "Настройки по умолчанию"
         Me.Button_default.UseVisualStyleBackColor = False
         '
@@ -2548,14 +2548,14 @@ Partial Public Class Form1
         Me.ToolTip1.InitialDelay = 50
         Me.ToolTip1.IsBalloon = True
         Me.ToolTip1.OwnerDraw = True
-        Me.ToolTip1.ReshowDelay = DS_Tmin_pointer
+        Me.ToolTip1.ReshowDelay = 10
         Me.ToolTip1.ShowAlways = True
         Me.ToolTip1.StripAmpersands = True
         '
         'Button_help
         '
         Me.Button_help.BackColor = System.Drawing.SystemColors.ControlLightLight
-        Me.Button_help.Location = New System.Drawing.Point(464, Charge_pointer)
+        Me.Button_help.Location = New System.Drawing.Point(464, 36)
         Me.Button_help.Name = "Button_help"
         Me.Button_help.Size = New System.Drawing.Size(222, 38)
         Me.Button_help.TabIndex = 11
