@@ -42,10 +42,10 @@ Partial Public Class Form1
                 Exit Sub
             End If
 
-            If Len(txtStatus.Text) >= (2000 + 50 + counter_GPRS_period_st) Then
+            If Len(txtStatus.Text) >= (2000 + 50 + 15) Then
                 ' The identifier at characters 2051-2065 sits past the checksum. It must be read
                 ' before the text is cut to 2050 characters below.
-                Label_imei_.Text = Mid(txtStatus.Text, 2049 + 2, counter_GPRS_period_st)
+                Label_imei_.Text = Mid(txtStatus.Text, 2049 + 2, 15)
             End If
 
             If Len(txtStatus.Text) < (2000 + 50) Then

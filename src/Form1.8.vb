@@ -50,9 +50,9 @@ Partial Public Class Form1
             j = j + 128
         End If
         ' Hex() has no zero padding. This branch adds a leading "0" to keep the byte at two
-        ' characters, with counter_GPRS_period_st as the limit. A value above 255 gives three or
+        ' characters for values up to 15 (F hex). A value above 255 gives three or
         ' more characters and overruns the next byte.
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -89,7 +89,7 @@ Partial Public Class Form1
         If CheckBox_sms8.Checked = True Then
             j = j + 128
         End If
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -124,7 +124,7 @@ Partial Public Class Form1
         If CheckBox_ring8.Checked = True Then
             j = j + 128
         End If
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -158,7 +158,7 @@ Partial Public Class Form1
         If CheckBox_ans8.Checked = True Then
             j = j + 128
         End If
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -169,7 +169,7 @@ Partial Public Class Form1
         j = ComboBox_vx3_delay.SelectedIndex
         ' SelectedIndex is stored directly, so the list order is the stored code. With no
         ' selection, SelectedIndex is -1 and does not fit one byte.
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -178,7 +178,7 @@ Partial Public Class Form1
         SEND_EEPROM = Mid(SEND_EEPROM, 1, i * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (i + 1) * 2, 2048 - ((i + 1) * 2))
         'vx1_delay
         j = ComboBox_vx1_delay.SelectedIndex
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -190,7 +190,7 @@ Partial Public Class Form1
         ' The text is converted to Double using the current culture's decimal separator, scaled by
         ' 10, then rounded by CInt. Example: "18.5" gives 185, stored as "B9". Up to 25.5 fits one
         ' byte.
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -200,7 +200,7 @@ Partial Public Class Form1
         'balanse
         j = CInt(TextBox_balanse.Text)
         ' Stored unscaled, so the value must be 0 to 255.
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -211,7 +211,7 @@ Partial Public Class Form1
         'akum_porog
         j = CInt(TextBox_akum_porog.Text * 10)
         ' Scaled by 10 like the 220 threshold. Example: "11.5" gives 115, stored as "73".
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -222,7 +222,7 @@ Partial Public Class Form1
         j = CInt(TextBox_Tmin_1821.Text) + 128
         ' Temperatures are stored with 128 added, so that −128 to 127 fits an unsigned byte.
         ' Example: "-20" gives 108, stored as "6C".
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -231,7 +231,7 @@ Partial Public Class Form1
         SEND_EEPROM = Mid(SEND_EEPROM, 1, i * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (i + 1) * 2, 2048 - ((i + 1) * 2))
         'Tmax_1821
         j = CInt(TextBox_Tmax_1821.Text) + 128
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -240,13 +240,11 @@ Partial Public Class Form1
         SEND_EEPROM = Mid(SEND_EEPROM, 1, i * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (i + 1) * 2, 2048 - ((i + 1) * 2))
         'period
         j = CInt(TextBox_period.Text)
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
         End If
-        ' The period byte is written at offset counter_GPRS_period_st. This is the same member
-        ' used as the padding limit for every byte in this method.
         i = counter_GPRS_period_st
         SEND_EEPROM = Mid(SEND_EEPROM, 1, i * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (i + 1) * 2, 2048 - ((i + 1) * 2))
         'pulse
@@ -254,7 +252,7 @@ Partial Public Class Form1
         j = CInt(Mid(TextBox_pulse.Text, 1, 1))
         ' TextBox_pulse must hold at least five digits, each becoming its own byte. A missing
         ' character makes Mid return "", and CInt("") throws.
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -263,7 +261,7 @@ Partial Public Class Form1
         SEND_EEPROM = Mid(SEND_EEPROM, 1, i * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (i + 1) * 2, 2048 - ((i + 1) * 2))
         'pulse_D4
         j = CInt(Mid(TextBox_pulse.Text, 2, 1))
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -272,7 +270,7 @@ Partial Public Class Form1
         SEND_EEPROM = Mid(SEND_EEPROM, 1, i * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (i + 1) * 2, 2048 - ((i + 1) * 2))
         'pulse_D3
         j = CInt(Mid(TextBox_pulse.Text, 3, 1))
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -281,7 +279,7 @@ Partial Public Class Form1
         SEND_EEPROM = Mid(SEND_EEPROM, 1, i * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (i + 1) * 2, 2048 - ((i + 1) * 2))
         'pulse_D1
         j = CInt(Mid(TextBox_pulse.Text, 4, 1))
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -290,7 +288,7 @@ Partial Public Class Form1
         SEND_EEPROM = Mid(SEND_EEPROM, 1, i * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (i + 1) * 2, 2048 - ((i + 1) * 2))
         'pulse_lost
         j = CInt(Mid(TextBox_pulse.Text, 5, 1))
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -307,7 +305,7 @@ Partial Public Class Form1
         If CDbl(Mid(TextBox_tx_code.Text, 3, 1)) = 1 Then j = j + 4
         If CDbl(Mid(TextBox_tx_code.Text, 2, 1)) = 1 Then j = j + 8
         If CDbl(Mid(TextBox_tx_code.Text, 1, 1)) = 1 Then j = j + 16
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -331,7 +329,7 @@ Partial Public Class Form1
         If CheckBox_sirena_oxr.Checked = True Then j = j + 128
         ' CheckBox_output3 is written twice, as bit 2 of the first flags byte and bit 3 of this
         ' one.
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -365,7 +363,7 @@ Partial Public Class Form1
         If CheckBox_24h_r8.Checked = True Then
             j = j + 128
         End If
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -399,7 +397,7 @@ Partial Public Class Form1
         If CheckBox_test_r8.Checked = True Then
             j = j + 128
         End If
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -434,7 +432,7 @@ Partial Public Class Form1
         If CheckBox_gerkon_r8.Checked = True Then
             j = j + 128
         End If
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -446,7 +444,7 @@ Partial Public Class Form1
         j = ComboBox_out1.SelectedIndex
         ' The combo's list position is the stored pulse code, so the three output combos must keep
         ' matching item orders.
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -456,7 +454,7 @@ Partial Public Class Form1
 
         'out2_pulse
         j = ComboBox_out2.SelectedIndex
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -466,7 +464,7 @@ Partial Public Class Form1
 
         'out3_pulse
         j = ComboBox_out3.SelectedIndex
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -480,7 +478,7 @@ Partial Public Class Form1
         ' −99 is stored as 0 instead of 29. Under the +128 offset, 0 would otherwise stand for
         ' −128, so −128 cannot be set distinctly.
         If CInt(TextBox_Tn.Text) = -99 Then j = 0
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -492,7 +490,7 @@ Partial Public Class Form1
         j = CInt(TextBox_Tn_Radio5.Text) + 128
         ' Same −99 rule as the line above, for the radio-5 value.
         If CInt(TextBox_Tn_Radio5.Text) = -99 Then j = 0
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -511,7 +509,7 @@ Partial Public Class Form1
         If CheckBox_220V6.Checked = True Then j = j + 32
         If CheckBox_220V7.Checked = True Then j = j + 64
         If CheckBox_220V8.Checked = True Then j = j + 128
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -528,7 +526,7 @@ Partial Public Class Form1
         If CheckBox_oxrana6.Checked = True Then j = j + 32
         If CheckBox_oxrana7.Checked = True Then j = j + 64
         If CheckBox_oxrana8.Checked = True Then j = j + 128
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -546,7 +544,7 @@ Partial Public Class Form1
         ' to 255 to stay one byte.
         For i = 1 To Len(str)
             j = Asc(Mid(str, i, 1))
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = eeprom_temp & "0" & Hex(j)
             Else
                 eeprom_temp = eeprom_temp & Hex(j)
@@ -568,7 +566,7 @@ Partial Public Class Form1
             eeprom_temp = ""
             For i = 1 To Len(str)
                 j = Asc(Mid(str, i, 1))
-                If j <= counter_GPRS_period_st Then
+                If j <= 15 Then
                     eeprom_temp = eeprom_temp & "0" & Hex(j)
                 Else
                     eeprom_temp = eeprom_temp & Hex(j)
@@ -579,7 +577,7 @@ Partial Public Class Form1
             ' slot keeps 00.
             str = "f"
             j = Asc(str)
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = "0" & Hex(j)
             Else
                 eeprom_temp = Hex(j)
@@ -597,7 +595,7 @@ Partial Public Class Form1
             eeprom_temp = ""
             For i = 1 To Len(str)
                 j = Asc(Mid(str, i, 1))
-                If j <= counter_GPRS_period_st Then
+                If j <= 15 Then
                     eeprom_temp = eeprom_temp & "0" & Hex(j)
                 Else
                     eeprom_temp = eeprom_temp & Hex(j)
@@ -606,7 +604,7 @@ Partial Public Class Form1
         Else
             str = "f"
             j = Asc(str)
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = "0" & Hex(j)
             Else
                 eeprom_temp = Hex(j)
@@ -622,7 +620,7 @@ Partial Public Class Form1
             eeprom_temp = ""
             For i = 1 To Len(str)
                 j = Asc(Mid(str, i, 1))
-                If j <= counter_GPRS_period_st Then
+                If j <= 15 Then
                     eeprom_temp = eeprom_temp & "0" & Hex(j)
                 Else
                     eeprom_temp = eeprom_temp & Hex(j)
@@ -631,7 +629,7 @@ Partial Public Class Form1
         Else
             str = "f"
             j = Asc(str)
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = "0" & Hex(j)
             Else
                 eeprom_temp = Hex(j)
@@ -647,7 +645,7 @@ Partial Public Class Form1
             eeprom_temp = ""
             For i = 1 To Len(str)
                 j = Asc(Mid(str, i, 1))
-                If j <= counter_GPRS_period_st Then
+                If j <= 15 Then
                     eeprom_temp = eeprom_temp & "0" & Hex(j)
                 Else
                     eeprom_temp = eeprom_temp & Hex(j)
@@ -656,7 +654,7 @@ Partial Public Class Form1
         Else
             str = "f"
             j = Asc(str)
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = "0" & Hex(j)
             Else
                 eeprom_temp = Hex(j)
@@ -671,7 +669,7 @@ Partial Public Class Form1
             eeprom_temp = ""
             For i = 1 To Len(str)
                 j = Asc(Mid(str, i, 1))
-                If j <= counter_GPRS_period_st Then
+                If j <= 15 Then
                     eeprom_temp = eeprom_temp & "0" & Hex(j)
                 Else
                     eeprom_temp = eeprom_temp & Hex(j)
@@ -680,7 +678,7 @@ Partial Public Class Form1
         Else
             str = "f"
             j = Asc(str)
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = "0" & Hex(j)
             Else
                 eeprom_temp = Hex(j)
@@ -695,7 +693,7 @@ Partial Public Class Form1
             eeprom_temp = ""
             For i = 1 To Len(str)
                 j = Asc(Mid(str, i, 1))
-                If j <= counter_GPRS_period_st Then
+                If j <= 15 Then
                     eeprom_temp = eeprom_temp & "0" & Hex(j)
                 Else
                     eeprom_temp = eeprom_temp & Hex(j)
@@ -704,7 +702,7 @@ Partial Public Class Form1
         Else
             str = "f"
             j = Asc(str)
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = "0" & Hex(j)
             Else
                 eeprom_temp = Hex(j)
@@ -719,7 +717,7 @@ Partial Public Class Form1
             eeprom_temp = ""
             For i = 1 To Len(str)
                 j = Asc(Mid(str, i, 1))
-                If j <= counter_GPRS_period_st Then
+                If j <= 15 Then
                     eeprom_temp = eeprom_temp & "0" & Hex(j)
                 Else
                     eeprom_temp = eeprom_temp & Hex(j)
@@ -728,7 +726,7 @@ Partial Public Class Form1
         Else
             str = "f"
             j = Asc(str)
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = "0" & Hex(j)
             Else
                 eeprom_temp = Hex(j)
@@ -743,7 +741,7 @@ Partial Public Class Form1
             eeprom_temp = ""
             For i = 1 To Len(str)
                 j = Asc(Mid(str, i, 1))
-                If j <= counter_GPRS_period_st Then
+                If j <= 15 Then
                     eeprom_temp = eeprom_temp & "0" & Hex(j)
                 Else
                     eeprom_temp = eeprom_temp & Hex(j)
@@ -752,7 +750,7 @@ Partial Public Class Form1
         Else
             str = "f"
             j = Asc(str)
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = "0" & Hex(j)
             Else
                 eeprom_temp = Hex(j)
@@ -767,7 +765,7 @@ Partial Public Class Form1
         ' Asc("") throws. Characters after the fourth are ignored.
         For i = 1 To 4
             j = Asc(Mid(TextBox_pin.Text, i, 1))
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = eeprom_temp & "0" & Hex(j)
             Else
                 eeprom_temp = eeprom_temp & Hex(j)
@@ -784,7 +782,7 @@ Partial Public Class Form1
         ' at least three.
         For i = 1 To 3
             j = Asc(Mid(Version, i, 1))
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = eeprom_temp & "0" & Hex(j)
             Else
                 eeprom_temp = eeprom_temp & Hex(j)
@@ -828,7 +826,7 @@ Partial Public Class Form1
         j = CInt(TextBox_Tmin_1820_1.Text) + 128
         ' Min and max limits sit as pairs: sensor n at 294+2n and 295+2n, giving 296 to 305. Each
         ' uses the same +128 offset as above.
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -838,7 +836,7 @@ Partial Public Class Form1
         SEND_EEPROM = Mid(SEND_EEPROM, 1, j * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (j + t) * 2, 2048 - ((j + t) * 2))
         '_1820_Tmax1
         j = CInt(TextBox_Tmax_1820_1.Text) + 128
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -848,7 +846,7 @@ Partial Public Class Form1
         SEND_EEPROM = Mid(SEND_EEPROM, 1, j * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (j + t) * 2, 2048 - ((j + t) * 2))
         '_1820_Tmin2
         j = CInt(TextBox_Tmin_1820_2.Text) + 128
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -858,7 +856,7 @@ Partial Public Class Form1
         SEND_EEPROM = Mid(SEND_EEPROM, 1, j * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (j + t) * 2, 2048 - ((j + t) * 2))
         '_1820_Tmax2
         j = CInt(TextBox_Tmax_1820_2.Text) + 128
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -868,7 +866,7 @@ Partial Public Class Form1
         SEND_EEPROM = Mid(SEND_EEPROM, 1, j * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (j + t) * 2, 2048 - ((j + t) * 2))
         '_1820_Tmin3
         j = CInt(TextBox_Tmin_1820_3.Text) + 128
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -878,7 +876,7 @@ Partial Public Class Form1
         SEND_EEPROM = Mid(SEND_EEPROM, 1, j * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (j + t) * 2, 2048 - ((j + t) * 2))
         '_1820_Tmax3
         j = CInt(TextBox_Tmax_1820_3.Text) + 128
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -888,7 +886,7 @@ Partial Public Class Form1
         SEND_EEPROM = Mid(SEND_EEPROM, 1, j * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (j + t) * 2, 2048 - ((j + t) * 2))
         '_1820_Tmin4
         j = CInt(TextBox_Tmin_1820_4.Text) + 128
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -898,7 +896,7 @@ Partial Public Class Form1
         SEND_EEPROM = Mid(SEND_EEPROM, 1, j * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (j + t) * 2, 2048 - ((j + t) * 2))
         '_1820_Tmax4
         j = CInt(TextBox_Tmax_1820_4.Text) + 128
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -908,7 +906,7 @@ Partial Public Class Form1
         SEND_EEPROM = Mid(SEND_EEPROM, 1, j * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (j + t) * 2, 2048 - ((j + t) * 2))
         '_1820_Tmin5
         j = CInt(TextBox_Tmin_1820_5.Text) + 128
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -918,7 +916,7 @@ Partial Public Class Form1
         SEND_EEPROM = Mid(SEND_EEPROM, 1, j * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (j + t) * 2, 2048 - ((j + t) * 2))
         '_1820_Tmax5
         j = CInt(TextBox_Tmax_1820_5.Text) + 128
-        If j <= counter_GPRS_period_st Then
+        If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
             eeprom_temp = Hex(j)
@@ -932,7 +930,7 @@ Partial Public Class Form1
         eeprom_temp = ""
         For i = 1 To Len(TextBox_apn.Text)
             j = Asc(Mid(TextBox_apn.Text, i, 1))
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = eeprom_temp & "0" & Hex(j)
             Else
                 eeprom_temp = eeprom_temp & Hex(j)
@@ -947,7 +945,7 @@ Partial Public Class Form1
         eeprom_temp = ""
         For i = 1 To Len(TextBox_ip.Text)
             j = Asc(Mid(TextBox_ip.Text, i, 1))
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = eeprom_temp & "0" & Hex(j)
             Else
                 eeprom_temp = eeprom_temp & Hex(j)
@@ -961,7 +959,7 @@ Partial Public Class Form1
         eeprom_temp = ""
         For i = 1 To Len(TextBox_port.Text)
             j = Asc(Mid(TextBox_port.Text, i, 1))
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = eeprom_temp & "0" & Hex(j)
             Else
                 eeprom_temp = eeprom_temp & Hex(j)
@@ -978,7 +976,7 @@ Partial Public Class Form1
         eeprom_temp = ""
         For i = 1 To Len(str)
             j = Asc(Mid(str, i, 1))
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = eeprom_temp & "0" & Hex(j)
             Else
                 eeprom_temp = eeprom_temp & Hex(j)
@@ -995,7 +993,7 @@ Partial Public Class Form1
         eeprom_temp = ""
         For i = 1 To Len(str)
             j = Asc(Mid(str, i, 1))
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = eeprom_temp & "0" & Hex(j)
             Else
                 eeprom_temp = eeprom_temp & Hex(j)
@@ -1010,7 +1008,7 @@ Partial Public Class Form1
         eeprom_temp = ""
         For i = 1 To Len(str)
             j = Asc(Mid(str, i, 1))
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = eeprom_temp & "0" & Hex(j)
             Else
                 eeprom_temp = eeprom_temp & Hex(j)
@@ -1025,7 +1023,7 @@ Partial Public Class Form1
         eeprom_temp = ""
         For i = 1 To Len(str)
             j = Asc(Mid(str, i, 1))
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = eeprom_temp & "0" & Hex(j)
             Else
                 eeprom_temp = eeprom_temp & Hex(j)
@@ -1040,7 +1038,7 @@ Partial Public Class Form1
         eeprom_temp = ""
         For i = 1 To Len(str)
             j = Asc(Mid(str, i, 1))
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = eeprom_temp & "0" & Hex(j)
             Else
                 eeprom_temp = eeprom_temp & Hex(j)
@@ -1054,7 +1052,7 @@ Partial Public Class Form1
         eeprom_temp = ""
         For i = 1 To Len(str)
             j = Asc(Mid(str, i, 1))
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = eeprom_temp & "0" & Hex(j)
             Else
                 eeprom_temp = eeprom_temp & Hex(j)
@@ -1068,7 +1066,7 @@ Partial Public Class Form1
         eeprom_temp = ""
         For i = 1 To Len(str)
             j = Asc(Mid(str, i, 1))
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = eeprom_temp & "0" & Hex(j)
             Else
                 eeprom_temp = eeprom_temp & Hex(j)
@@ -1084,7 +1082,7 @@ Partial Public Class Form1
         eeprom_temp = ""
         For i = 1 To Len(str)
             j = Asc(Mid(str, i, 1))
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = eeprom_temp & "0" & Hex(j)
             Else
                 eeprom_temp = eeprom_temp & Hex(j)
@@ -1098,7 +1096,7 @@ Partial Public Class Form1
         eeprom_temp = ""
         For i = 1 To Len(str)
             j = Asc(Mid(str, i, 1))
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = eeprom_temp & "0" & Hex(j)
             Else
                 eeprom_temp = eeprom_temp & Hex(j)
@@ -1113,7 +1111,7 @@ Partial Public Class Form1
         eeprom_temp = ""
         For i = 1 To Len(str)
             j = Asc(Mid(str, i, 1))
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = eeprom_temp & "0" & Hex(j)
             Else
                 eeprom_temp = eeprom_temp & Hex(j)
@@ -1127,7 +1125,7 @@ Partial Public Class Form1
         eeprom_temp = ""
         For i = 1 To Len(str)
             j = Asc(Mid(str, i, 1))
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = eeprom_temp & "0" & Hex(j)
             Else
                 eeprom_temp = eeprom_temp & Hex(j)
@@ -1144,7 +1142,7 @@ Partial Public Class Form1
         eeprom_temp = ""
         For i = 1 To Len(str)
             j = Asc(Mid(str, i, 1))
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = eeprom_temp & "0" & Hex(j)
             Else
                 eeprom_temp = eeprom_temp & Hex(j)
@@ -1158,7 +1156,7 @@ Partial Public Class Form1
         eeprom_temp = ""
         For i = 1 To Len(str)
             j = Asc(Mid(str, i, 1))
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = eeprom_temp & "0" & Hex(j)
             Else
                 eeprom_temp = eeprom_temp & Hex(j)
@@ -1174,7 +1172,7 @@ Partial Public Class Form1
         ' to r8 from 823, then out1 to out3 from 911.
         For i = 1 To Len(TextBox_1820_1.Text)
             j = Asc(Mid(TextBox_1820_1.Text, i, 1))
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = eeprom_temp & "0" & Hex(j)
             Else
                 eeprom_temp = eeprom_temp & Hex(j)
@@ -1187,7 +1185,7 @@ Partial Public Class Form1
         eeprom_temp = ""
         For i = 1 To Len(TextBox_1820_2.Text)
             j = Asc(Mid(TextBox_1820_2.Text, i, 1))
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = eeprom_temp & "0" & Hex(j)
             Else
                 eeprom_temp = eeprom_temp & Hex(j)
@@ -1200,7 +1198,7 @@ Partial Public Class Form1
         eeprom_temp = ""
         For i = 1 To Len(TextBox_1820_3.Text)
             j = Asc(Mid(TextBox_1820_3.Text, i, 1))
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = eeprom_temp & "0" & Hex(j)
             Else
                 eeprom_temp = eeprom_temp & Hex(j)
@@ -1213,7 +1211,7 @@ Partial Public Class Form1
         eeprom_temp = ""
         For i = 1 To Len(TextBox_1820_4.Text)
             j = Asc(Mid(TextBox_1820_4.Text, i, 1))
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = eeprom_temp & "0" & Hex(j)
             Else
                 eeprom_temp = eeprom_temp & Hex(j)
@@ -1226,7 +1224,7 @@ Partial Public Class Form1
         eeprom_temp = ""
         For i = 1 To Len(TextBox_1820_5.Text)
             j = Asc(Mid(TextBox_1820_5.Text, i, 1))
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = eeprom_temp & "0" & Hex(j)
             Else
                 eeprom_temp = eeprom_temp & Hex(j)
@@ -1240,7 +1238,7 @@ Partial Public Class Form1
         eeprom_temp = ""
         For i = 1 To Len(TextBox_r1.Text)
             j = Asc(Mid(TextBox_r1.Text, i, 1))
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = eeprom_temp & "0" & Hex(j)
             Else
                 eeprom_temp = eeprom_temp & Hex(j)
@@ -1253,7 +1251,7 @@ Partial Public Class Form1
         eeprom_temp = ""
         For i = 1 To Len(TextBox_r2.Text)
             j = Asc(Mid(TextBox_r2.Text, i, 1))
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = eeprom_temp & "0" & Hex(j)
             Else
                 eeprom_temp = eeprom_temp & Hex(j)
@@ -1266,7 +1264,7 @@ Partial Public Class Form1
         eeprom_temp = ""
         For i = 1 To Len(TextBox_r3.Text)
             j = Asc(Mid(TextBox_r3.Text, i, 1))
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = eeprom_temp & "0" & Hex(j)
             Else
                 eeprom_temp = eeprom_temp & Hex(j)
@@ -1279,7 +1277,7 @@ Partial Public Class Form1
         eeprom_temp = ""
         For i = 1 To Len(TextBox_r4.Text)
             j = Asc(Mid(TextBox_r4.Text, i, 1))
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = eeprom_temp & "0" & Hex(j)
             Else
                 eeprom_temp = eeprom_temp & Hex(j)
@@ -1292,7 +1290,7 @@ Partial Public Class Form1
         eeprom_temp = ""
         For i = 1 To Len(TextBox_r5.Text)
             j = Asc(Mid(TextBox_r5.Text, i, 1))
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = eeprom_temp & "0" & Hex(j)
             Else
                 eeprom_temp = eeprom_temp & Hex(j)
@@ -1305,7 +1303,7 @@ Partial Public Class Form1
         eeprom_temp = ""
         For i = 1 To Len(TextBox_r6.Text)
             j = Asc(Mid(TextBox_r6.Text, i, 1))
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = eeprom_temp & "0" & Hex(j)
             Else
                 eeprom_temp = eeprom_temp & Hex(j)
@@ -1318,7 +1316,7 @@ Partial Public Class Form1
         eeprom_temp = ""
         For i = 1 To Len(TextBox_r7.Text)
             j = Asc(Mid(TextBox_r7.Text, i, 1))
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = eeprom_temp & "0" & Hex(j)
             Else
                 eeprom_temp = eeprom_temp & Hex(j)
@@ -1331,7 +1329,7 @@ Partial Public Class Form1
         eeprom_temp = ""
         For i = 1 To Len(TextBox_r8.Text)
             j = Asc(Mid(TextBox_r8.Text, i, 1))
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = eeprom_temp & "0" & Hex(j)
             Else
                 eeprom_temp = eeprom_temp & Hex(j)
@@ -1344,7 +1342,7 @@ Partial Public Class Form1
         eeprom_temp = ""
         For i = 1 To Len(TextBox_out1.Text)
             j = Asc(Mid(TextBox_out1.Text, i, 1))
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = eeprom_temp & "0" & Hex(j)
             Else
                 eeprom_temp = eeprom_temp & Hex(j)
@@ -1357,7 +1355,7 @@ Partial Public Class Form1
         eeprom_temp = ""
         For i = 1 To Len(TextBox_out2.Text)
             j = Asc(Mid(TextBox_out2.Text, i, 1))
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = eeprom_temp & "0" & Hex(j)
             Else
                 eeprom_temp = eeprom_temp & Hex(j)
@@ -1370,7 +1368,7 @@ Partial Public Class Form1
         eeprom_temp = ""
         For i = 1 To Len(TextBox_out3.Text)
             j = Asc(Mid(TextBox_out3.Text, i, 1))
-            If j <= counter_GPRS_period_st Then
+            If j <= 15 Then
                 eeprom_temp = eeprom_temp & "0" & Hex(j)
             Else
                 eeprom_temp = eeprom_temp & Hex(j)

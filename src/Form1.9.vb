@@ -66,9 +66,8 @@ Partial Public Class Form1
                 End If
             Next
             ' Values 0 to 15 give a single hex digit, so a leading "0" keeps the checksum exactly
-            ' two characters, e.g. 10 becomes "0A". This relies on counter_GPRS_period_st being
-            ' 15.
-            If check_sum <= counter_GPRS_period_st Then inoth_s = "0" + Hex(check_sum) Else inoth_s = Hex(check_sum)
+            ' two characters, e.g. 10 becomes "0A".
+            If check_sum <= 15 Then inoth_s = "0" + Hex(check_sum) Else inoth_s = Hex(check_sum)
 
             TextFile.write("<?php" + vbCrLf)
             TextFile.write("//config for oko-u, version 3.4, " + CStr(Now()) + vbCrLf)
