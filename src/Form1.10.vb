@@ -109,7 +109,7 @@ Partial Public Class Form1
 
         ''' <summary>
         ''' Keeps the TextBox_i1_no alert text to character codes 32 through 126 and at most
-        ''' pointer_PULSE_D3 characters. Everything from the first rejected character onward is
+        ''' 19 characters. Everything from the first rejected character onward is
         ''' dropped, as in the phone fields.
         ''' </summary>
         Private Sub TextBox_i1_no_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_i1_no.TextChanged
@@ -130,16 +130,13 @@ Partial Public Class Form1
                         End If
                     End If
                 Next
-                ' The cap is whatever pointer_PULSE_D3 holds at the moment the text changes, and
-                ' it must not be negative, because Mid rejects a negative length. Changing that
-                ' value changes the limit in every handler here that reads it.
-                If Len(Me.TextBox_i1_no.Text) > pointer_PULSE_D3 Then
-                    Me.TextBox_i1_no.Text = Mid(Me.TextBox_i1_no.Text, 1, pointer_PULSE_D3)
+                If Len(Me.TextBox_i1_no.Text) > 19 Then
+                    Me.TextBox_i1_no.Text = Mid(Me.TextBox_i1_no.Text, 1, 19)
                 End If
             End If
         End Sub
         ''' <summary>
-        ''' Same 32 to 126 filter and pointer_PULSE_D3 cap as TextBox_i1_no.
+        ''' Same 32 to 126 filter and 19-character cap as TextBox_i1_no.
         ''' </summary>
         Private Sub TextBox_i1_ok_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_i1_ok.TextChanged
             Dim i, j As Integer
@@ -155,13 +152,13 @@ Partial Public Class Form1
                         End If
                     End If
                 Next
-                If Len(Me.TextBox_i1_ok.Text) > pointer_PULSE_D3 Then
-                    Me.TextBox_i1_ok.Text = Mid(Me.TextBox_i1_ok.Text, 1, pointer_PULSE_D3)
+                If Len(Me.TextBox_i1_ok.Text) > 19 Then
+                    Me.TextBox_i1_ok.Text = Mid(Me.TextBox_i1_ok.Text, 1, 19)
                 End If
             End If
         End Sub
         ''' <summary>
-        ''' Same 32 to 126 filter and pointer_PULSE_D3 cap as TextBox_i1_no.
+        ''' Same 32 to 126 filter and 19-character cap as TextBox_i1_no.
         ''' </summary>
         Private Sub TextBox_i2_no_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_i2_no.TextChanged
             Dim i, j As Integer
@@ -177,13 +174,13 @@ Partial Public Class Form1
                         End If
                     End If
                 Next
-                If Len(Me.TextBox_i2_no.Text) > pointer_PULSE_D3 Then
-                    Me.TextBox_i2_no.Text = Mid(Me.TextBox_i2_no.Text, 1, pointer_PULSE_D3)
+                If Len(Me.TextBox_i2_no.Text) > 19 Then
+                    Me.TextBox_i2_no.Text = Mid(Me.TextBox_i2_no.Text, 1, 19)
                 End If
             End If
         End Sub
         ''' <summary>
-        ''' Same 32 to 126 filter and pointer_PULSE_D3 cap as TextBox_i1_no.
+        ''' Same 32 to 126 filter and 19-character cap as TextBox_i1_no.
         ''' </summary>
         Private Sub TextBox_i2_ok_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_i2_ok.TextChanged
             Dim i, j As Integer
@@ -199,13 +196,13 @@ Partial Public Class Form1
                         End If
                     End If
                 Next
-                If Len(Me.TextBox_i2_ok.Text) > pointer_PULSE_D3 Then
-                    Me.TextBox_i2_ok.Text = Mid(Me.TextBox_i2_ok.Text, 1, pointer_PULSE_D3)
+                If Len(Me.TextBox_i2_ok.Text) > 19 Then
+                    Me.TextBox_i2_ok.Text = Mid(Me.TextBox_i2_ok.Text, 1, 19)
                 End If
             End If
         End Sub
         ''' <summary>
-        ''' Same 32 to 126 filter and pointer_PULSE_D3 cap as TextBox_i1_no.
+        ''' Same 32 to 126 filter and 19-character cap as TextBox_i1_no.
         ''' </summary>
         Private Sub TextBox_i4_no_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_i4_no.TextChanged
             Dim i, j As Integer
@@ -221,13 +218,13 @@ Partial Public Class Form1
                         End If
                     End If
                 Next
-                If Len(Me.TextBox_i4_no.Text) > pointer_PULSE_D3 Then
-                    Me.TextBox_i4_no.Text = Mid(Me.TextBox_i4_no.Text, 1, pointer_PULSE_D3)
+                If Len(Me.TextBox_i4_no.Text) > 19 Then
+                    Me.TextBox_i4_no.Text = Mid(Me.TextBox_i4_no.Text, 1, 19)
                 End If
             End If
         End Sub
         ''' <summary>
-        ''' Same 32 to 126 filter and pointer_PULSE_D3 cap as TextBox_i1_no.
+        ''' Same 32 to 126 filter and 19-character cap as TextBox_i1_no.
         ''' </summary>
         Private Sub TextBox_i4_ok_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_i4_ok.TextChanged
             Dim i, j As Integer
@@ -243,13 +240,13 @@ Partial Public Class Form1
                         End If
                     End If
                 Next
-                If Len(Me.TextBox_i4_ok.Text) > pointer_PULSE_D3 Then
-                    Me.TextBox_i4_ok.Text = Mid(Me.TextBox_i4_ok.Text, 1, pointer_PULSE_D3)
+                If Len(Me.TextBox_i4_ok.Text) > 19 Then
+                    Me.TextBox_i4_ok.Text = Mid(Me.TextBox_i4_ok.Text, 1, 19)
                 End If
             End If
         End Sub
         ''' <summary>
-        ''' Same 32 to 126 filter and pointer_PULSE_D3 cap as TextBox_i1_no.
+        ''' Same 32 to 126 filter and 19-character cap as TextBox_i1_no.
         ''' </summary>
         Private Sub TextBox_220_off_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_220_off.TextChanged
             Dim i, j As Integer
@@ -265,13 +262,13 @@ Partial Public Class Form1
                         End If
                     End If
                 Next
-                If Len(Me.TextBox_220_off.Text) > pointer_PULSE_D3 Then
-                    Me.TextBox_220_off.Text = Mid(Me.TextBox_220_off.Text, 1, pointer_PULSE_D3)
+                If Len(Me.TextBox_220_off.Text) > 19 Then
+                    Me.TextBox_220_off.Text = Mid(Me.TextBox_220_off.Text, 1, 19)
                 End If
             End If
         End Sub
         ''' <summary>
-        ''' Same 32 to 126 filter and pointer_PULSE_D3 cap as TextBox_i1_no.
+        ''' Same 32 to 126 filter and 19-character cap as TextBox_i1_no.
         ''' </summary>
         Private Sub TextBox_220_on_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_220_on.TextChanged
             Dim i, j As Integer
@@ -287,13 +284,13 @@ Partial Public Class Form1
                         End If
                     End If
                 Next
-                If Len(Me.TextBox_220_on.Text) > pointer_PULSE_D3 Then
-                    Me.TextBox_220_on.Text = Mid(Me.TextBox_220_on.Text, 1, pointer_PULSE_D3)
+                If Len(Me.TextBox_220_on.Text) > 19 Then
+                    Me.TextBox_220_on.Text = Mid(Me.TextBox_220_on.Text, 1, 19)
                 End If
             End If
         End Sub
         ''' <summary>
-        ''' Same 32 to 126 filter and pointer_PULSE_D3 cap as TextBox_i1_no.
+        ''' Same 32 to 126 filter and 19-character cap as TextBox_i1_no.
         ''' </summary>
         Private Sub TextBox_oxrana_of_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_oxrana_of.TextChanged
             Dim i, j As Integer
@@ -309,13 +306,13 @@ Partial Public Class Form1
                         End If
                     End If
                 Next
-                If Len(Me.TextBox_oxrana_of.Text) > pointer_PULSE_D3 Then
-                    Me.TextBox_oxrana_of.Text = Mid(Me.TextBox_oxrana_of.Text, 1, pointer_PULSE_D3)
+                If Len(Me.TextBox_oxrana_of.Text) > 19 Then
+                    Me.TextBox_oxrana_of.Text = Mid(Me.TextBox_oxrana_of.Text, 1, 19)
                 End If
             End If
         End Sub
         ''' <summary>
-        ''' Same 32 to 126 filter and pointer_PULSE_D3 cap as TextBox_i1_no.
+        ''' Same 32 to 126 filter and 19-character cap as TextBox_i1_no.
         ''' </summary>
         Private Sub TextBox_oxrana_on_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_oxrana_on.TextChanged
             Dim i, j As Integer
@@ -331,13 +328,13 @@ Partial Public Class Form1
                         End If
                     End If
                 Next
-                If Len(Me.TextBox_oxrana_on.Text) > pointer_PULSE_D3 Then
-                    Me.TextBox_oxrana_on.Text = Mid(Me.TextBox_oxrana_on.Text, 1, pointer_PULSE_D3)
+                If Len(Me.TextBox_oxrana_on.Text) > 19 Then
+                    Me.TextBox_oxrana_on.Text = Mid(Me.TextBox_oxrana_on.Text, 1, 19)
                 End If
             End If
         End Sub
         ''' <summary>
-        ''' Same 32 to 126 filter and pointer_PULSE_D3 cap as TextBox_i1_no.
+        ''' Same 32 to 126 filter and 19-character cap as TextBox_i1_no.
         ''' </summary>
         Private Sub TextBox_acum_low_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_acum_low.TextChanged
             Dim i, j As Integer
@@ -353,14 +350,14 @@ Partial Public Class Form1
                         End If
                     End If
                 Next
-                If Len(Me.TextBox_acum_low.Text) > pointer_PULSE_D3 Then
-                    Me.TextBox_acum_low.Text = Mid(Me.TextBox_acum_low.Text, 1, pointer_PULSE_D3)
+                If Len(Me.TextBox_acum_low.Text) > 19 Then
+                    Me.TextBox_acum_low.Text = Mid(Me.TextBox_acum_low.Text, 1, 19)
                 End If
             End If
         End Sub
         ''' <summary>
         ''' Same filter as the alert texts above, but the length cap for relay texts is
-        ''' DS_Tmin_pointer rather than pointer_PULSE_D3.
+        ''' 10 rather than 19.
         ''' </summary>
         Private Sub TextBox_r1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_r1.TextChanged
             Dim i, j As Integer
@@ -376,15 +373,13 @@ Partial Public Class Form1
                         End If
                     End If
                 Next
-                ' DS_Tmin_pointer is read on each change and must not be negative, because Mid
-                ' rejects a negative length.
-                If Len(Me.TextBox_r1.Text) > DS_Tmin_pointer Then
-                    Me.TextBox_r1.Text = Mid(Me.TextBox_r1.Text, 1, DS_Tmin_pointer)
+                If Len(Me.TextBox_r1.Text) > 10 Then
+                    Me.TextBox_r1.Text = Mid(Me.TextBox_r1.Text, 1, 10)
                 End If
             End If
         End Sub
         ''' <summary>
-        ''' Same filter and DS_Tmin_pointer cap as TextBox_r1.
+        ''' Same filter and 10-character cap as TextBox_r1.
         ''' </summary>
         Private Sub TextBox_r2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_r2.TextChanged
             Dim i, j As Integer
@@ -400,13 +395,13 @@ Partial Public Class Form1
                         End If
                     End If
                 Next
-                If Len(Me.TextBox_r2.Text) > DS_Tmin_pointer Then
-                    Me.TextBox_r2.Text = Mid(Me.TextBox_r2.Text, 1, DS_Tmin_pointer)
+                If Len(Me.TextBox_r2.Text) > 10 Then
+                    Me.TextBox_r2.Text = Mid(Me.TextBox_r2.Text, 1, 10)
                 End If
             End If
         End Sub
         ''' <summary>
-        ''' Same filter and DS_Tmin_pointer cap as TextBox_r1.
+        ''' Same filter and 10-character cap as TextBox_r1.
         ''' </summary>
         Private Sub TextBox_r3_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_r3.TextChanged
             Dim i, j As Integer
@@ -422,13 +417,13 @@ Partial Public Class Form1
                         End If
                     End If
                 Next
-                If Len(Me.TextBox_r3.Text) > DS_Tmin_pointer Then
-                    Me.TextBox_r3.Text = Mid(Me.TextBox_r3.Text, 1, DS_Tmin_pointer)
+                If Len(Me.TextBox_r3.Text) > 10 Then
+                    Me.TextBox_r3.Text = Mid(Me.TextBox_r3.Text, 1, 10)
                 End If
             End If
         End Sub
         ''' <summary>
-        ''' Same filter and DS_Tmin_pointer cap as TextBox_r1.
+        ''' Same filter and 10-character cap as TextBox_r1.
         ''' </summary>
         Private Sub TextBox_r4_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_r4.TextChanged
             Dim i, j As Integer
@@ -444,13 +439,13 @@ Partial Public Class Form1
                         End If
                     End If
                 Next
-                If Len(Me.TextBox_r4.Text) > DS_Tmin_pointer Then
-                    Me.TextBox_r4.Text = Mid(Me.TextBox_r4.Text, 1, DS_Tmin_pointer)
+                If Len(Me.TextBox_r4.Text) > 10 Then
+                    Me.TextBox_r4.Text = Mid(Me.TextBox_r4.Text, 1, 10)
                 End If
             End If
         End Sub
         ''' <summary>
-        ''' Same filter and DS_Tmin_pointer cap as TextBox_r1.
+        ''' Same filter and 10-character cap as TextBox_r1.
         ''' </summary>
         Private Sub TextBox_r5_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_r5.TextChanged
             Dim i, j As Integer
@@ -466,13 +461,13 @@ Partial Public Class Form1
                         End If
                     End If
                 Next
-                If Len(Me.TextBox_r5.Text) > DS_Tmin_pointer Then
-                    Me.TextBox_r5.Text = Mid(Me.TextBox_r5.Text, 1, DS_Tmin_pointer)
+                If Len(Me.TextBox_r5.Text) > 10 Then
+                    Me.TextBox_r5.Text = Mid(Me.TextBox_r5.Text, 1, 10)
                 End If
             End If
         End Sub
         ''' <summary>
-        ''' Same filter and DS_Tmin_pointer cap as TextBox_r1.
+        ''' Same filter and 10-character cap as TextBox_r1.
         ''' </summary>
         Private Sub TextBox_r6_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_r6.TextChanged
             Dim i, j As Integer
@@ -488,8 +483,8 @@ Partial Public Class Form1
                         End If
                     End If
                 Next
-                If Len(Me.TextBox_r6.Text) > DS_Tmin_pointer Then
-                    Me.TextBox_r6.Text = Mid(Me.TextBox_r6.Text, 1, DS_Tmin_pointer)
+                If Len(Me.TextBox_r6.Text) > 10 Then
+                    Me.TextBox_r6.Text = Mid(Me.TextBox_r6.Text, 1, 10)
                 End If
             End If
         End Sub

@@ -205,8 +205,8 @@ Partial Public Class Form1
             End If
         Next i
         ' The cap runs after the character filter, so both cuts can apply in one call.
-        If Len(TextBox_apn.Text) > out2_pulse_pointer Then
-            TextBox_apn.Text = Mid(TextBox_apn.Text, 1, out2_pulse_pointer)
+        If Len(TextBox_apn.Text) > 28 Then
+            TextBox_apn.Text = Mid(TextBox_apn.Text, 1, 28)
         End If
     End Sub
 
@@ -238,7 +238,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Same filter as TextBox_apn, capped at DS_Tmin_pointer (10) characters.
+    ''' Same filter as TextBox_apn, capped at 10 characters.
     ''' </summary>
     Private Sub TextBox_r7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) handles TextBox_r7.TextChanged
         Dim text1 As String
@@ -259,13 +259,13 @@ Partial Public Class Form1
                 TextBox_r7.Text = Mid(TextBox_r7.Text, 1, i - 1)
             End If
         Next i
-        If Len(TextBox_r7.Text) > DS_Tmin_pointer Then
-            TextBox_r7.Text = Mid(TextBox_r7.Text, 1, DS_Tmin_pointer)
+        If Len(TextBox_r7.Text) > 10 Then
+            TextBox_r7.Text = Mid(TextBox_r7.Text, 1, 10)
         End If
     End Sub
 
     ''' <summary>
-    ''' Same filter as TextBox_apn, capped at DS_Tmin_pointer (10) characters.
+    ''' Same filter as TextBox_apn, capped at 10 characters.
     ''' </summary>
     Private Sub TextBox_r8_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) handles TextBox_r8.TextChanged
         Dim text1 As String
@@ -286,13 +286,13 @@ Partial Public Class Form1
                 TextBox_r8.Text = Mid(TextBox_r8.Text, 1, i - 1)
             End If
         Next i
-        If Len(TextBox_r8.Text) > DS_Tmin_pointer Then
-            TextBox_r8.Text = Mid(TextBox_r8.Text, 1, DS_Tmin_pointer)
+        If Len(TextBox_r8.Text) > 10 Then
+            TextBox_r8.Text = Mid(TextBox_r8.Text, 1, 10)
         End If
     End Sub
 
     ''' <summary>
-    ''' Same filter as TextBox_apn, capped at DS_Tmin_pointer (10) characters.
+    ''' Same filter as TextBox_apn, capped at 10 characters.
     ''' </summary>
     Private Sub TextBox_1820_1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) handles TextBox_1820_1.TextChanged
         Dim text1 As String
@@ -313,14 +313,14 @@ Partial Public Class Form1
                 TextBox_1820_1.Text = Mid(TextBox_1820_1.Text, 1, i - 1)
             End If
         Next i
-        If Len(TextBox_1820_1.Text) > DS_Tmin_pointer Then
-            TextBox_1820_1.Text = Mid(TextBox_1820_1.Text, 1, DS_Tmin_pointer)
+        If Len(TextBox_1820_1.Text) > 10 Then
+            TextBox_1820_1.Text = Mid(TextBox_1820_1.Text, 1, 10)
         End If
     End Sub
 
 
     ''' <summary>
-    ''' Same filter as TextBox_apn, capped at DS_Tmin_pointer (10) characters.
+    ''' Same filter as TextBox_apn, capped at 10 characters.
     ''' </summary>
     Private Sub TextBox_1820_2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) handles TextBox_1820_2.TextChanged
         Dim text1 As String
@@ -341,14 +341,14 @@ Partial Public Class Form1
                 TextBox_1820_2.Text = Mid(TextBox_1820_2.Text, 1, i - 1)
             End If
         Next i
-        If Len(TextBox_1820_2.Text) > DS_Tmin_pointer Then
-            TextBox_1820_2.Text = Mid(TextBox_1820_2.Text, 1, DS_Tmin_pointer)
+        If Len(TextBox_1820_2.Text) > 10 Then
+            TextBox_1820_2.Text = Mid(TextBox_1820_2.Text, 1, 10)
         End If
     End Sub
 
 
     ''' <summary>
-    ''' Same filter as TextBox_apn, capped at DS_Tmin_pointer (10) characters.
+    ''' Same filter as TextBox_apn, capped at 10 characters.
     ''' </summary>
     Private Sub TextBox_1820_3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) handles TextBox_1820_3.TextChanged
         Dim text1 As String
@@ -369,14 +369,14 @@ Partial Public Class Form1
                 TextBox_1820_3.Text = Mid(TextBox_1820_3.Text, 1, i - 1)
             End If
         Next i
-        If Len(TextBox_1820_3.Text) > DS_Tmin_pointer Then
-            TextBox_1820_3.Text = Mid(TextBox_1820_3.Text, 1, DS_Tmin_pointer)
+        If Len(TextBox_1820_3.Text) > 10 Then
+            TextBox_1820_3.Text = Mid(TextBox_1820_3.Text, 1, 10)
         End If
     End Sub
 
 
     ''' <summary>
-    ''' Same filter as TextBox_apn, capped at DS_Tmin_pointer (10) characters.
+    ''' Same filter as TextBox_apn, capped at 10 characters.
     ''' </summary>
     Private Sub TextBox_1820_4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) handles TextBox_1820_4.TextChanged
         Dim text1 As String
@@ -397,14 +397,14 @@ Partial Public Class Form1
                 TextBox_1820_4.Text = Mid(TextBox_1820_4.Text, 1, i - 1)
             End If
         Next i
-        If Len(TextBox_1820_4.Text) > DS_Tmin_pointer Then
-            TextBox_1820_4.Text = Mid(TextBox_1820_4.Text, 1, DS_Tmin_pointer)
+        If Len(TextBox_1820_4.Text) > 10 Then
+            TextBox_1820_4.Text = Mid(TextBox_1820_4.Text, 1, 10)
         End If
     End Sub
 
 
     ''' <summary>
-    ''' Same filter as TextBox_apn, capped at DS_Tmin_pointer (10) characters.
+    ''' Same filter as TextBox_apn, capped at 10 characters.
     ''' </summary>
     Private Sub TextBox_1820_5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) handles TextBox_1820_5.TextChanged
         Dim text1 As String
@@ -425,8 +425,8 @@ Partial Public Class Form1
                 TextBox_1820_5.Text = Mid(TextBox_1820_5.Text, 1, i - 1)
             End If
         Next i
-        If Len(TextBox_1820_5.Text) > DS_Tmin_pointer Then
-            TextBox_1820_5.Text = Mid(TextBox_1820_5.Text, 1, DS_Tmin_pointer)
+        If Len(TextBox_1820_5.Text) > 10 Then
+            TextBox_1820_5.Text = Mid(TextBox_1820_5.Text, 1, 10)
         End If
     End Sub
 End Class

@@ -243,7 +243,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Digits only, with no sign and no numeric range. At most six characters are kept, and invalid
-    ''' text falls back to vxod1_norma.
+    ''' text falls back to 80.
     ''' </summary>
     Private Sub TextBox_port_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_port.TextChanged
 
@@ -260,7 +260,7 @@ Partial Public Class Form1
                 ' re-runs this handler on the shorter text.
                 massiv = Mid(massiv, 1, i - 1)
                 If i = 1 Then
-                    massiv = vxod1_norma
+                    massiv = 80
                 End If
                 TextBox_port.Text = massiv
                 Exit For
@@ -268,7 +268,7 @@ Partial Public Class Form1
         Next i
         If massiv = "" Then Exit Sub
         ' Over six digits the whole entry is replaced by 80 rather than trimmed.
-        If Len(massiv) > 6 Then TextBox_port.Text = vxod1_norma
+        If Len(massiv) > 6 Then TextBox_port.Text = 80
 
 
     End Sub

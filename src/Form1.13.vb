@@ -31,7 +31,7 @@ Partial Public Class Form1
             If (ss <> "") Then
                 ' The length test also catches leading zeros. "007" is only 7 by value but is
                 ' three characters long, so it resets to 0.
-                If (Len(ss) > 2) OrElse (CInt(ss) > r5_text_pointer) Then
+                If (Len(ss) > 2) OrElse (CInt(ss) > 99) Then
                     ' The integer 0 is converted implicitly to the string "0".
                     TextBox_period.Text = 0
                 End If
@@ -57,7 +57,7 @@ Partial Public Class Form1
                 End If
             Next
             If (ss <> "") Then
-                If (Len(ss) > 2) OrElse (CInt(ss) > r5_text_pointer) Then
+                If (Len(ss) > 2) OrElse (CInt(ss) > 99) Then
                     TextBox_balanse.Text = 0
                 End If
             End If

@@ -140,8 +140,8 @@ Partial Public Class Form1
                 End If
             End If
         Next
-        ' After filtering, the label is capped at DS_Tmin_pointer characters, 10.
-        If Len(TextBox_out1.Text) > DS_Tmin_pointer Then TextBox_out1.Text = Microsoft.VisualBasic.Left(TextBox_out1.Text, DS_Tmin_pointer)
+        ' After filtering, the label is capped at 10 characters.
+        If Len(TextBox_out1.Text) > 10 Then TextBox_out1.Text = Microsoft.VisualBasic.Left(TextBox_out1.Text, 10)
     End Sub
 
     Private Sub TextBox_out2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_out2.TextChanged
@@ -159,7 +159,7 @@ Partial Public Class Form1
                 End If
             End If
         Next
-        If Len(TextBox_out2.Text) > DS_Tmin_pointer Then TextBox_out2.Text = Microsoft.VisualBasic.Left(TextBox_out2.Text, DS_Tmin_pointer)
+        If Len(TextBox_out2.Text) > 10 Then TextBox_out2.Text = Microsoft.VisualBasic.Left(TextBox_out2.Text, 10)
     End Sub
 
     Private Sub TextBox_out3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_out3.TextChanged
@@ -177,7 +177,7 @@ Partial Public Class Form1
                 End If
             End If
         Next
-        If Len(TextBox_out3.Text) > DS_Tmin_pointer Then TextBox_out3.Text = Microsoft.VisualBasic.Left(TextBox_out3.Text, DS_Tmin_pointer)
+        If Len(TextBox_out3.Text) > 10 Then TextBox_out3.Text = Microsoft.VisualBasic.Left(TextBox_out3.Text, 10)
     End Sub
 
     Private Sub ComboBox_vx3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_vx3.SelectedIndexChanged
@@ -228,8 +228,8 @@ Partial Public Class Form1
                 End If
             End If
         Next
-        ' Capped at pointer_PULSE_D3 characters, 19.
-        If Len(TextBox_i3_ok.Text) > pointer_PULSE_D3 Then TextBox_i3_ok.Text = Microsoft.VisualBasic.Left(TextBox_i3_ok.Text, pointer_PULSE_D3)
+        ' Capped at 19 characters.
+        If Len(TextBox_i3_ok.Text) > 19 Then TextBox_i3_ok.Text = Microsoft.VisualBasic.Left(TextBox_i3_ok.Text, 19)
     End Sub
 
     Private Sub TextBox_Tn_Radio5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_Tn_Radio5.TextChanged

@@ -104,7 +104,7 @@ Partial Public Class Form1
         CheckBox_gprs.Checked = False
         TextBox_apn.Text = ""
         TextBox_ip.Text = ""
-        TextBox_port.Text = vxod1_norma
+        TextBox_port.Text = 80
         TextBox_period.Text = "0"
 
         'Радиодатчики

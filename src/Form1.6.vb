@@ -37,15 +37,15 @@ Partial Public Class Form1
         ComboBox_out3.Items.Add("пользовательский, бистабильный режим")
         ComboBox_vx1_delay.Items.Clear()
         ComboBox_vx1_delay.Items.Add("выключена задержка тревоги")
-        ' Index 0 turns the delay off and index i gives i*DS_Tmin_pointer seconds, so index 9 is
+        ' Index 0 turns the delay off and index i gives i*10 seconds, so index 9 is
         ' 90 s.
         For i = 1 To 9
-            ComboBox_vx1_delay.Items.Add("задержка на тревогу " & i * DS_Tmin_pointer & "с")
+            ComboBox_vx1_delay.Items.Add("задержка на тревогу " & i * 10 & "с")
         Next
         ComboBox_vx3_delay.Items.Clear()
         ComboBox_vx3_delay.Items.Add("выключена задержка постановки на охрану")
         For i = 1 To 9
-            ComboBox_vx3_delay.Items.Add("задержка постановки на охрану " & i * DS_Tmin_pointer & "с")
+            ComboBox_vx3_delay.Items.Add("задержка постановки на охрану " & i * 10 & "с")
         Next
 
         'Устанавливаем значения по умолчанию
