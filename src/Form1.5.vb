@@ -14,7 +14,7 @@ Partial Public Class Form1
      
         temp = CInt("&H" & Mid(txtStatus.Text, 1, 2))
         ' The final index depends on which assignment runs last: 0 by default, 1 for bit 7 of this
-        ' byte, 2 for bit 1 of this byte, 3 for bit 0 of the byte at t4_Tmax_pointer. When several
+        ' byte, 2 for bit 1 of this byte, 3 for bit 0 of the Mode2 flags byte. When several
         ' flags are set the later one wins, so reordering these steps changes the result.
         ComboBox_vx3.SelectedIndex = 0
       
@@ -64,7 +64,7 @@ Partial Public Class Form1
             a = temp \ 4
         End If
         ' The three outputs are cleared here and afterwards only ever set to True. Output 3 is set
-        ' by bit 2 of this byte or bit 3 of the t4_Tmax_pointer byte; outputs 2 and 1 by bits 2
+        ' by bit 2 of this byte or bit 3 of the Mode2 flags byte; outputs 2 and 1 by bits 2
         ' and 1 of that byte. The clear has to stay before both, or ticks from the previous dump
         ' would survive.
         CheckBox_output1.Checked = False
@@ -283,24 +283,22 @@ Partial Public Class Form1
         ComboBox_vx3_delay.SelectedIndex = temp
         temp = CInt("&H" & Mid(txtStatus.Text, 11, 2))
         ComboBox_vx1_delay.SelectedIndex = temp
-        ' The named variables here are passed straight to Mid, so they act as character positions
-        ' in the text. The numeric offsets further down are byte numbers that go through 2*n+1.
         ' This value is stored in tenths, and / is floating division, so 231 shows as 23.1 using
         ' the current culture's decimal separator.
-        temp = CInt("&H" & Mid(txtStatus.Text, DS_Ts_pointer, 2))
+        temp = CInt("&H" & Mid(txtStatus.Text, 13, 2))
         TextBox_220_porog.Text = temp / 10
-        temp = CInt("&H" & Mid(txtStatus.Text, pointer_PULSE_D5, 2))
+        temp = CInt("&H" & Mid(txtStatus.Text, 17, 2))
         TextBox_balanse.Text = temp
-        temp = CInt("&H" & Mid(txtStatus.Text, pointer_PULSE_D3, 2))
+        temp = CInt("&H" & Mid(txtStatus.Text, 19, 2))
         TextBox_akum_porog.Text = temp / 10
         ' Temperatures are stored offset by 128: 0x80 is 0, 0x7B is -5 and 0x9E is 30, covering
         ' -128 to 127.
-        temp = CInt("&H" & Mid(txtStatus.Text, pointer_PULSE_D1, 2))
+        temp = CInt("&H" & Mid(txtStatus.Text, 21, 2))
         TextBox_Tmin_1821.Text = temp - 128
-        temp = CInt("&H" & Mid(txtStatus.Text, Mode2_flags_pointer, 2))
+        temp = CInt("&H" & Mid(txtStatus.Text, 23, 2))
         TextBox_Tmax_1821.Text = temp - 128
 
-        temp = CInt("&H" & Mid(txtStatus.Text, Radio5_Tnagrev_pointer, 2))
+        temp = CInt("&H" & Mid(txtStatus.Text, 31, 2))
         TextBox_period.Text = temp
 
 
@@ -313,12 +311,12 @@ Partial Public Class Form1
         tip = tip & temp
         temp = CInt("&H" & Mid(txtStatus.Text, 39, 2))
         tip = tip & temp
-        temp = CInt("&H" & Mid(txtStatus.Text, t1_Tmax_pointer, 2))
+        temp = CInt("&H" & Mid(txtStatus.Text, 41, 2))
         tip = tip & temp
-        temp = CInt("&H" & Mid(txtStatus.Text, t2_Tmax_pointer, 2))
+        temp = CInt("&H" & Mid(txtStatus.Text, 43, 2))
         tip = tip & temp
         TextBox_pulse.Text = tip
-        temp = CInt("&H" & Mid(txtStatus.Text, t3_Tmax_pointer, 2))
+        temp = CInt("&H" & Mid(txtStatus.Text, 45, 2))
         ' Only bits 4 to 0 are shown, as five characters of 0 and 1 with bit 4 first. Bits 7 to 5
         ' are stripped and dropped, so 0x13 and 0xF3 both show "10011".
         tip = ""
@@ -386,7 +384,7 @@ Partial Public Class Form1
         tip = tip & bad
         TextBox_tx_code.Text = tip
 
-        temp = CInt("&H" & Mid(txtStatus.Text, t4_Tmax_pointer, 2))
+        temp = CInt("&H" & Mid(txtStatus.Text, 47, 2))
 
         a = temp \ 128
         bad = a
@@ -465,7 +463,7 @@ Partial Public Class Form1
             ComboBox_vx3.SelectedIndex = 3
         End If
 
-        temp = CInt("&H" & Mid(txtStatus.Text, t5_Tmax_pointer, 2))
+        temp = CInt("&H" & Mid(txtStatus.Text, 49, 2))
         a = temp \ 128
         bad = a
         CheckBox_24h_r8.Checked = bad
@@ -647,9 +645,9 @@ Partial Public Class Form1
         CheckBox_gerkon_r1.Checked = bad
 
         ' Raw bytes as list indexes again, with the same out-of-range throw.
-        temp = CInt("&H" & Mid(txtStatus.Text, r1_text_pointer, 2))
+        temp = CInt("&H" & Mid(txtStatus.Text, 55, 2))
         ComboBox_out1.SelectedIndex = temp
-        temp = CInt("&H" & Mid(txtStatus.Text, Dial_pointer1, 2))
+        temp = CInt("&H" & Mid(txtStatus.Text, 57, 2))
         ComboBox_out2.SelectedIndex = temp
         temp = CInt("&H" & Mid(txtStatus.Text, 59, 2))
         ComboBox_out3.SelectedIndex = temp
@@ -795,11 +793,11 @@ Partial Public Class Form1
         a1 = Mid(txtStatus.Text, 73, 2)
         ' The text is read only when byte 36 (character 73) holds 41 hex; otherwise the box is
         ' cleared. Up to 14 characters are taken, stopping before the first 22 hex byte, which is
-        ' not kept. With no stop byte all 14 are kept. The position expression adds each term
-        ' twice, so it reads byte Charge_pointer + DS_Tmin_pointer + bad.
+        ' not kept. With no stop byte all 14 are kept. Character k of the code is byte 46 + k,
+        ' just past the 11 bytes of AT+CUSD=1," from byte 36.
         If (a1 = "41") Then
             For bad = 1 To 14
-                a1 = Mid(txtStatus.Text, Charge_pointer + bad + DS_Tmin_pointer + Charge_pointer + bad + DS_Tmin_pointer + 1, 2)
+                a1 = Mid(txtStatus.Text, 2 * (46 + bad) + 1, 2)
                 If (a1 = "22") Then Exit For
                 ' Chr maps bytes above 127 through the current ANSI code page, so the same dump
                 ' can show different characters on machines with other code pages.
@@ -1002,9 +1000,9 @@ Partial Public Class Form1
         TextBox_Tmax_1820_5.Text = temp - 128
 
         tip = ""
-        ' Zero-terminated text starting at byte 448, at most out2_pulse_pointer characters. The
+        ' Zero-terminated text starting at byte 448, at most 28 characters. The
         ' zero byte ends it and is not kept.
-        For bad = 1 To out2_pulse_pointer
+        For bad = 1 To 28
 
 
             temp = CInt("&H" & Mid(txtStatus.Text, 2 * (448 + bad - 1) + 1, 2))
@@ -1033,17 +1031,17 @@ Partial Public Class Form1
         TextBox_port.Text = tip
 
         ' The message texts share one layout: slots start 20 bytes apart, from byte 512 to byte
-        ' 752. Each is read up to a zero byte or pointer_PULSE_D3 characters. The slots are not
+        ' 752. Each is read up to a zero byte or 19 characters. The slots are not
         ' read in address order, so each start offset must match its own box.
         tip = ""
-        For bad = 1 To pointer_PULSE_D3
+        For bad = 1 To 19
             temp = CInt("&H" & Mid(txtStatus.Text, 2 * (672 + bad - 1) + 1, 2))
             If temp = 0 Then Exit For
             tip = tip & Chr(temp)
         Next bad
         TextBox_220_on.Text = tip
         tip = ""
-        For bad = 1 To pointer_PULSE_D3
+        For bad = 1 To 19
             temp = CInt("&H" & Mid(txtStatus.Text, 2 * (692 + bad - 1) + 1, 2))
             If temp = 0 Then Exit For
             tip = tip & Chr(temp)
@@ -1051,77 +1049,77 @@ Partial Public Class Form1
         TextBox_220_off.Text = tip
         tip = ""
 
-        For bad = 1 To pointer_PULSE_D3
+        For bad = 1 To 19
             temp = CInt("&H" & Mid(txtStatus.Text, 2 * (712 + bad - 1) + 1, 2))
             If temp = 0 Then Exit For
             tip = tip & Chr(temp)
         Next bad
         TextBox_acum_low.Text = tip
         tip = ""
-        For bad = 1 To pointer_PULSE_D3
+        For bad = 1 To 19
             temp = CInt("&H" & Mid(txtStatus.Text, 2 * (552 + bad - 1) + 1, 2))
             If temp = 0 Then Exit For
             tip = tip & Chr(temp)
         Next bad
         TextBox_oxrana_on.Text = tip
         tip = ""
-        For bad = 1 To pointer_PULSE_D3
+        For bad = 1 To 19
             temp = CInt("&H" & Mid(txtStatus.Text, 2 * (632 + bad - 1) + 1, 2))
             If temp = 0 Then Exit For
             tip = tip & Chr(temp)
         Next bad
         TextBox_oxrana_of.Text = tip
         tip = ""
-        For bad = 1 To pointer_PULSE_D3
+        For bad = 1 To 19
             temp = CInt("&H" & Mid(txtStatus.Text, 2 * (592 + bad - 1) + 1, 2))
             If temp = 0 Then Exit For
             tip = tip & Chr(temp)
         Next bad
         TextBox_i1_ok.Text = tip
         tip = ""
-        For bad = 1 To pointer_PULSE_D3
+        For bad = 1 To 19
             temp = CInt("&H" & Mid(txtStatus.Text, 2 * (512 + bad - 1) + 1, 2))
             If temp = 0 Then Exit For
             tip = tip & Chr(temp)
         Next bad
         TextBox_i1_no.Text = tip
         tip = ""
-        For bad = 1 To pointer_PULSE_D3
+        For bad = 1 To 19
             temp = CInt("&H" & Mid(txtStatus.Text, 2 * (612 + bad - 1) + 1, 2))
             If temp = 0 Then Exit For
             tip = tip & Chr(temp)
         Next bad
         TextBox_i2_ok.Text = tip
         tip = ""
-        For bad = 1 To pointer_PULSE_D3
+        For bad = 1 To 19
             temp = CInt("&H" & Mid(txtStatus.Text, 2 * (532 + bad - 1) + 1, 2))
             If temp = 0 Then Exit For
             tip = tip & Chr(temp)
         Next bad
         TextBox_i2_no.Text = tip
         tip = ""
-        For bad = 1 To pointer_PULSE_D3
+        For bad = 1 To 19
             temp = CInt("&H" & Mid(txtStatus.Text, 2 * (732 + bad - 1) + 1, 2))
             If temp = 0 Then Exit For
             tip = tip & Chr(temp)
         Next bad
         TextBox_i3_ok.Text = tip
         tip = ""
-        For bad = 1 To pointer_PULSE_D3
+        For bad = 1 To 19
             temp = CInt("&H" & Mid(txtStatus.Text, 2 * (752 + bad - 1) + 1, 2))
             If temp = 0 Then Exit For
             tip = tip & Chr(temp)
         Next bad
         TextBox_i3_no.Text = tip
         tip = ""
-        For bad = 1 To pointer_PULSE_D3
+        For bad = 1 To 19
             temp = CInt("&H" & Mid(txtStatus.Text, 2 * (652 + bad - 1) + 1, 2))
             If temp = 0 Then Exit For
             tip = tip & Chr(temp)
         Next bad
         TextBox_i4_ok.Text = tip
         tip = ""
-        For bad = 1 To pointer_PULSE_D3
+        For bad = 1 To 19
             temp = CInt("&H" & Mid(txtStatus.Text, 2 * (572 + bad - 1) + 1, 2))
             If temp = 0 Then Exit For
             tip = tip & Chr(temp)
@@ -1130,8 +1128,8 @@ Partial Public Class Form1
 
         tip = ""
         ' Names for the five sensors, the eight inputs and the three outputs fill 11-byte slots
-        ' from byte 768 to 943. Each is read up to a zero byte or DS_Tmin_pointer characters.
-        For bad = 1 To DS_Tmin_pointer
+        ' from byte 768 to 943. Each is read up to a zero byte or 10 characters.
+        For bad = 1 To 10
 
             temp = CInt("&H" & Mid(txtStatus.Text, 2 * (768 + bad - 1) + 1, 2))
             If temp = 0 Then Exit For
@@ -1140,7 +1138,7 @@ Partial Public Class Form1
         TextBox_1820_1.Text = tip
 
         tip = ""
-        For bad = 1 To DS_Tmin_pointer
+        For bad = 1 To 10
 
             temp = CInt("&H" & Mid(txtStatus.Text, 2 * (779 + bad - 1) + 1, 2))
             If temp = 0 Then Exit For
@@ -1150,7 +1148,7 @@ Partial Public Class Form1
 
 
         tip = ""
-        For bad = 1 To DS_Tmin_pointer
+        For bad = 1 To 10
 
             temp = CInt("&H" & Mid(txtStatus.Text, 2 * (790 + bad - 1) + 1, 2))
             If temp = 0 Then Exit For
@@ -1158,7 +1156,7 @@ Partial Public Class Form1
         Next bad
         TextBox_1820_3.Text = tip
         tip = ""
-        For bad = 1 To DS_Tmin_pointer
+        For bad = 1 To 10
 
             temp = CInt("&H" & Mid(txtStatus.Text, 2 * (801 + bad - 1) + 1, 2))
             If temp = 0 Then Exit For
@@ -1166,7 +1164,7 @@ Partial Public Class Form1
         Next bad
         TextBox_1820_4.Text = tip
         tip = ""
-        For bad = 1 To DS_Tmin_pointer
+        For bad = 1 To 10
 
             temp = CInt("&H" & Mid(txtStatus.Text, 2 * (812 + bad - 1) + 1, 2))
             If temp = 0 Then Exit For
@@ -1175,7 +1173,7 @@ Partial Public Class Form1
         TextBox_1820_5.Text = tip
 
         tip = ""
-        For bad = 1 To DS_Tmin_pointer
+        For bad = 1 To 10
 
             temp = CInt("&H" & Mid(txtStatus.Text, 2 * (823 + bad - 1) + 1, 2))
             If temp = 0 Then Exit For
@@ -1184,7 +1182,7 @@ Partial Public Class Form1
         TextBox_r1.Text = tip
 
         tip = ""
-        For bad = 1 To DS_Tmin_pointer
+        For bad = 1 To 10
 
             temp = CInt("&H" & Mid(txtStatus.Text, 2 * (834 + bad - 1) + 1, 2))
             If temp = 0 Then Exit For
@@ -1193,7 +1191,7 @@ Partial Public Class Form1
         TextBox_r2.Text = tip
 
         tip = ""
-        For bad = 1 To DS_Tmin_pointer
+        For bad = 1 To 10
 
             temp = CInt("&H" & Mid(txtStatus.Text, 2 * (845 + bad - 1) + 1, 2))
             If temp = 0 Then Exit For
@@ -1203,7 +1201,7 @@ Partial Public Class Form1
 
 
         tip = ""
-        For bad = 1 To DS_Tmin_pointer
+        For bad = 1 To 10
 
             temp = CInt("&H" & Mid(txtStatus.Text, 2 * (856 + bad - 1) + 1, 2))
             If temp = 0 Then Exit For
@@ -1212,7 +1210,7 @@ Partial Public Class Form1
         TextBox_r4.Text = tip
 
         tip = ""
-        For bad = 1 To DS_Tmin_pointer
+        For bad = 1 To 10
 
             temp = CInt("&H" & Mid(txtStatus.Text, 2 * (867 + bad - 1) + 1, 2))
             If temp = 0 Then Exit For
@@ -1220,7 +1218,7 @@ Partial Public Class Form1
         Next bad
         TextBox_r5.Text = tip
         tip = ""
-        For bad = 1 To DS_Tmin_pointer
+        For bad = 1 To 10
 
             temp = CInt("&H" & Mid(txtStatus.Text, 2 * (878 + bad - 1) + 1, 2))
             If temp = 0 Then Exit For
@@ -1228,7 +1226,7 @@ Partial Public Class Form1
         Next bad
         TextBox_r6.Text = tip
         tip = ""
-        For bad = 1 To DS_Tmin_pointer
+        For bad = 1 To 10
 
             temp = CInt("&H" & Mid(txtStatus.Text, 2 * (889 + bad - 1) + 1, 2))
             If temp = 0 Then Exit For
@@ -1236,7 +1234,7 @@ Partial Public Class Form1
         Next bad
         TextBox_r7.Text = tip
         tip = ""
-        For bad = 1 To DS_Tmin_pointer
+        For bad = 1 To 10
 
             temp = CInt("&H" & Mid(txtStatus.Text, 2 * (900 + bad - 1) + 1, 2))
             If temp = 0 Then Exit For
@@ -1244,7 +1242,7 @@ Partial Public Class Form1
         Next bad
         TextBox_r8.Text = tip
         tip = ""
-        For bad = 1 To DS_Tmin_pointer
+        For bad = 1 To 10
 
             temp = CInt("&H" & Mid(txtStatus.Text, 2 * (911 + bad - 1) + 1, 2))
             If temp = 0 Then Exit For
@@ -1252,7 +1250,7 @@ Partial Public Class Form1
         Next bad
         TextBox_out1.Text = tip
         tip = ""
-        For bad = 1 To DS_Tmin_pointer
+        For bad = 1 To 10
 
             temp = CInt("&H" & Mid(txtStatus.Text, 2 * (922 + bad - 1) + 1, 2))
             If temp = 0 Then Exit For
@@ -1260,7 +1258,7 @@ Partial Public Class Form1
         Next bad
         TextBox_out2.Text = tip
         tip = ""
-        For bad = 1 To DS_Tmin_pointer
+        For bad = 1 To 10
 
             temp = CInt("&H" & Mid(txtStatus.Text, 2 * (933 + bad - 1) + 1, 2))
             If temp = 0 Then Exit For

@@ -534,7 +534,7 @@ Partial Public Class Form1
         i = 33
         SEND_EEPROM = Mid(SEND_EEPROM, 1, i * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (i + 1) * 2, 2048 - ((i + 1) * 2))
 
-        'Charge
+        'ussd
         Dim str As String
         ' The USSD request is stored as a complete modem command ending in a carriage return (0D).
         ' Its length, and so the bytes written, grows with the code typed.
@@ -550,7 +550,7 @@ Partial Public Class Form1
                 eeprom_temp = eeprom_temp & Hex(j)
             End If
         Next i
-        j = Charge_pointer
+        j = 36
         t = Len(str)
         ' Multi-byte splice. t bytes from offset j are replaced, so j + t must not exceed 1024, or
         ' the last Mid gets a negative length and throws. Nothing limits t to the gap before the
