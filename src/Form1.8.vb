@@ -57,7 +57,7 @@ Partial Public Class Form1
         Else
             eeprom_temp = Hex(j)
         End If
-        i = 0
+        i = Mode_flags_pointer
         ' Replaces one byte at offset i. It keeps the first 2i characters, inserts two, then
         ' resumes at character 2i+3. Example, i = 3: 6 kept + 2 inserted + 2040 remaining = 2048.
         SEND_EEPROM = Mid(SEND_EEPROM, 1, i * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (i + 1) * 2, 2048 - ((i + 1) * 2))
@@ -94,7 +94,7 @@ Partial Public Class Form1
         Else
             eeprom_temp = Hex(j)
         End If
-        i = 1
+        i = sms_send_flags_pointer
         SEND_EEPROM = Mid(SEND_EEPROM, 1, i * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (i + 1) * 2, 2048 - ((i + 1) * 2))
 
         'flags3 (RING):
@@ -129,7 +129,7 @@ Partial Public Class Form1
         Else
             eeprom_temp = Hex(j)
         End If
-        i = 2
+        i = ring_flags_pointer
         SEND_EEPROM = Mid(SEND_EEPROM, 1, i * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (i + 1) * 2, 2048 - ((i + 1) * 2))
         'flags4 (ANS):
         j = 0
@@ -163,7 +163,7 @@ Partial Public Class Form1
         Else
             eeprom_temp = Hex(j)
         End If
-        i = 3
+        i = owners_call_answer_pointer
         SEND_EEPROM = Mid(SEND_EEPROM, 1, i * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (i + 1) * 2, 2048 - ((i + 1) * 2))
         'vx3_delay
         j = ComboBox_vx3_delay.SelectedIndex
@@ -174,7 +174,7 @@ Partial Public Class Form1
         Else
             eeprom_temp = Hex(j)
         End If
-        i = 4
+        i = Len_Oxrana_delay_pointer
         SEND_EEPROM = Mid(SEND_EEPROM, 1, i * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (i + 1) * 2, 2048 - ((i + 1) * 2))
         'vx1_delay
         j = ComboBox_vx1_delay.SelectedIndex
@@ -183,7 +183,7 @@ Partial Public Class Form1
         Else
             eeprom_temp = Hex(j)
         End If
-        i = 5
+        i = Len_alarm_delay_pointer
         SEND_EEPROM = Mid(SEND_EEPROM, 1, i * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (i + 1) * 2, 2048 - ((i + 1) * 2))
         '220_porog
         j = CInt(TextBox_220_porog.Text * 10)
@@ -195,7 +195,7 @@ Partial Public Class Form1
         Else
             eeprom_temp = Hex(j)
         End If
-        i = 6
+        i = Lev_12v_pointer
         SEND_EEPROM = Mid(SEND_EEPROM, 1, i * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (i + 1) * 2, 2048 - ((i + 1) * 2))
         'balanse
         j = CInt(TextBox_balanse.Text)
@@ -206,7 +206,7 @@ Partial Public Class Form1
             eeprom_temp = Hex(j)
         End If
         ' Offset 7 is skipped and keeps its 00 from the initial fill.
-        i = 8
+        i = balance_pointer
         SEND_EEPROM = Mid(SEND_EEPROM, 1, i * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (i + 1) * 2, 2048 - ((i + 1) * 2))
         'akum_porog
         j = CInt(TextBox_akum_porog.Text * 10)
@@ -216,7 +216,7 @@ Partial Public Class Form1
         Else
             eeprom_temp = Hex(j)
         End If
-        i = 9
+        i = Lev_low_batt_pointer
         SEND_EEPROM = Mid(SEND_EEPROM, 1, i * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (i + 1) * 2, 2048 - ((i + 1) * 2))
         'Tmin_1821
         j = CInt(TextBox_Tmin_1821.Text) + 128
@@ -236,7 +236,7 @@ Partial Public Class Form1
         Else
             eeprom_temp = Hex(j)
         End If
-        i = 11
+        i = DS_Tmax_pointer
         SEND_EEPROM = Mid(SEND_EEPROM, 1, i * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (i + 1) * 2, 2048 - ((i + 1) * 2))
         'period
         j = CInt(TextBox_period.Text)
@@ -284,7 +284,7 @@ Partial Public Class Form1
         Else
             eeprom_temp = Hex(j)
         End If
-        i = 20
+        i = pointer_PULSE_D2
         SEND_EEPROM = Mid(SEND_EEPROM, 1, i * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (i + 1) * 2, 2048 - ((i + 1) * 2))
         'pulse_lost
         j = CInt(Mid(TextBox_pulse.Text, 5, 1))
@@ -310,7 +310,7 @@ Partial Public Class Form1
         Else
             eeprom_temp = Hex(j)
         End If
-        i = 22
+        i = pointer_code_rf
         SEND_EEPROM = Mid(SEND_EEPROM, 1, i * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (i + 1) * 2, 2048 - ((i + 1) * 2))
         'mode2 flags:
         'vx3_delay>30
@@ -368,7 +368,7 @@ Partial Public Class Form1
         Else
             eeprom_temp = Hex(j)
         End If
-        i = 24
+        i = radio_h_send_flags_pointer
         SEND_EEPROM = Mid(SEND_EEPROM, 1, i * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (i + 1) * 2, 2048 - ((i + 1) * 2))
         'test_radio
         j = 0
@@ -402,7 +402,7 @@ Partial Public Class Form1
         Else
             eeprom_temp = Hex(j)
         End If
-        i = 25
+        i = radio_t_send_flags_pointer
         SEND_EEPROM = Mid(SEND_EEPROM, 1, i * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (i + 1) * 2, 2048 - ((i + 1) * 2))
 
         'radio_g_send_flags
@@ -469,8 +469,7 @@ Partial Public Class Form1
         Else
             eeprom_temp = Hex(j)
         End If
-        ' The third output uses a fixed offset of 29, while the first two use pointers.
-        i = 29
+        i = out3_pulse_pointer
         SEND_EEPROM = Mid(SEND_EEPROM, 1, i * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (i + 1) * 2, 2048 - ((i + 1) * 2))
 
         'Tn_1821
@@ -514,7 +513,7 @@ Partial Public Class Form1
         Else
             eeprom_temp = Hex(j)
         End If
-        i = 32
+        i = sms_220_to_owner_pointer
         SEND_EEPROM = Mid(SEND_EEPROM, 1, i * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (i + 1) * 2, 2048 - ((i + 1) * 2))
         'Flags Oxrana:
         j = 0
@@ -531,7 +530,7 @@ Partial Public Class Form1
         Else
             eeprom_temp = Hex(j)
         End If
-        i = 33
+        i = sms_oxrana_to_owner_pointer
         SEND_EEPROM = Mid(SEND_EEPROM, 1, i * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (i + 1) * 2, 2048 - ((i + 1) * 2))
 
         'ussd
@@ -772,7 +771,7 @@ Partial Public Class Form1
             End If
         Next i
         ' The PIN occupies bytes 249 to 252.
-        j = 249
+        j = PIN_pointer
         t = 4
         SEND_EEPROM = Mid(SEND_EEPROM, 1, j * 2) & eeprom_temp & Mid(SEND_EEPROM, 1 + (j + t) * 2, 2048 - ((j + t) * 2))
 
