@@ -234,7 +234,7 @@ Partial Public Class Form1
             ComboBox_out3.SelectedIndex = 0
             ComboBox_out3.Enabled = False
         End If
-        If CDbl(TextBox_Tn.Text) = -99 Then
+        If TextBox_Tn.Text = -99 Then
             ComboBox_out3.Enabled = True
         End If
 

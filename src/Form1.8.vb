@@ -300,11 +300,11 @@ Partial Public Class Form1
         ' Reads five characters as a binary number, with the first character as bit 4 and the
         ' fifth as bit 0. Example: "10110" gives 16+4+2 = 22, stored as "16". Any digit other than
         ' 1 counts as 0, and a non-numeric character throws.
-        If CDbl(Mid(TextBox_tx_code.Text, 5, 1)) = 1 Then j = j + 1
-        If CDbl(Mid(TextBox_tx_code.Text, 4, 1)) = 1 Then j = j + 2
-        If CDbl(Mid(TextBox_tx_code.Text, 3, 1)) = 1 Then j = j + 4
-        If CDbl(Mid(TextBox_tx_code.Text, 2, 1)) = 1 Then j = j + 8
-        If CDbl(Mid(TextBox_tx_code.Text, 1, 1)) = 1 Then j = j + 16
+        If Mid(TextBox_tx_code.Text, 5, 1) = 1 Then j = j + 1
+        If Mid(TextBox_tx_code.Text, 4, 1) = 1 Then j = j + 2
+        If Mid(TextBox_tx_code.Text, 3, 1) = 1 Then j = j + 4
+        If Mid(TextBox_tx_code.Text, 2, 1) = 1 Then j = j + 8
+        If Mid(TextBox_tx_code.Text, 1, 1) = 1 Then j = j + 16
         If j <= 15 Then
             eeprom_temp = "0" & Hex(j)
         Else
