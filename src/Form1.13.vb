@@ -2,7 +2,7 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
 
-#Region "ïîëÿ ââîäà"
+#Region "поля ввода"
 
     ''' <summary>
     ''' Keeps the period field to one or two decimal digits. An empty field is left empty, so

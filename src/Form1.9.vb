@@ -1,12 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-
-    'public
-
-
-
-
     Private Sub save_file_php()
 
         ' These are untyped Objects used through late binding, which requires Option Strict Off.
@@ -85,7 +79,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_default.Click
+    Private Sub Button_default_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_default.Click
         set_default()
     End Sub
 
