@@ -57,21 +57,21 @@ Partial Public Class Form1
 
             txtStatus.Text = Mid(txtStatus.Text, 1, 2000 + 50)
             Dim summ_data As Integer
-            Dim impulse As Integer
+            Dim data_byte As Integer
             summ_data = 0
             ' The 1024 hex pairs in characters 1-2048 are summed modulo 256. The expected sum is
             ' the pair at 2049-2050.
             For index = 1 To (32 * 32)
-                impulse = "&H" & Mid(txtStatus.Text, index * 2 - 1, 2)
-                summ_data = summ_data + impulse
+                data_byte = "&H" & Mid(txtStatus.Text, index * 2 - 1, 2)
+                summ_data = summ_data + data_byte
 
                 If (summ_data > 255) Then
                     summ_data = summ_data - 256
                 End If
             Next
 
-            impulse = "&H" & Mid(txtStatus.Text, 2049, 2)
-            If (summ_data <> impulse) Then
+            data_byte = "&H" & Mid(txtStatus.Text, 2049, 2)
+            If (summ_data <> data_byte) Then
                 MsgBox("В файле неверная контрольная сумма!!!")
 
             End If

@@ -27,7 +27,6 @@ Partial Public Class Form1
                 SaveFileDialog1.FileName = SaveFileDialog1.FileName + Mid(strName, j, 1)
             End If
         Next
-        SaveFileDialog1.FileName = SaveFileDialog1.FileName
         ' Cancel leaves the proposed name in FileName, so only OK goes on to write the file.
         If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
 
@@ -42,7 +41,7 @@ Partial Public Class Form1
             TextFile = TextFile.OpenAsTextStream(8, -2)
 
             Dim j_2 As Int16
-            Dim inoth_s As String
+            Dim check_sum_hex As String
 
             Dim check_sum
             check_sum = 0
@@ -61,13 +60,13 @@ Partial Public Class Form1
             Next
             ' Values 0 to 15 give a single hex digit, so a leading "0" keeps the checksum exactly
             ' two characters, e.g. 10 becomes "0A".
-            If check_sum <= 15 Then inoth_s = "0" + Hex(check_sum) Else inoth_s = Hex(check_sum)
+            If check_sum <= 15 Then check_sum_hex = "0" + Hex(check_sum) Else check_sum_hex = Hex(check_sum)
 
             TextFile.write("<?php" + vbCrLf)
             TextFile.write("//config for oko-u, version 3.4, " + CStr(Now()) + vbCrLf)
             ' The payload is "UZ", then the configuration hex, then the two-digit checksum. The
             ' checksum covers only SEND_EEPROM, not the "UZ" prefix.
-            TextFile.write("echo " + Chr(34) + "UZ" + SEND_EEPROM + inoth_s + Chr(34) + ";" + vbCrLf)
+            TextFile.write("echo " + Chr(34) + "UZ" + SEND_EEPROM + check_sum_hex + Chr(34) + ";" + vbCrLf)
 
             TextFile.write("?>" + vbCrLf)
 
