@@ -42,26 +42,26 @@ Partial Public Class Form1
                 Exit Sub
             End If
 
-            If Len(txtStatus.Text) >= (2000 + 50 + 15) Then
+            If Len(txtStatus.Text) >= 2065 Then
                 ' The identifier at characters 2051-2065 sits past the checksum. It must be read
                 ' before the text is cut to 2050 characters below.
-                Label_imei_.Text = Mid(txtStatus.Text, 2049 + 2, 15)
+                Label_imei_.Text = Mid(txtStatus.Text, 2051, 15)
             End If
 
-            If Len(txtStatus.Text) < (2000 + 50) Then
+            If Len(txtStatus.Text) < 2050 Then
                 txtStatus.Text = ""
                 Text_file_name.Text = ""
                 MsgBox("Файл не верного формата")
                 Exit Sub
             End If
 
-            txtStatus.Text = Mid(txtStatus.Text, 1, 2000 + 50)
+            txtStatus.Text = Mid(txtStatus.Text, 1, 2050)
             Dim summ_data As Integer
             Dim data_byte As Integer
             summ_data = 0
             ' The 1024 hex pairs in characters 1-2048 are summed modulo 256. The expected sum is
             ' the pair at 2049-2050.
-            For index = 1 To (32 * 32)
+            For index = 1 To 1024
                 data_byte = "&H" & Mid(txtStatus.Text, index * 2 - 1, 2)
                 summ_data = summ_data + data_byte
 
