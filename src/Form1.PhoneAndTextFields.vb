@@ -35,8 +35,8 @@ Partial Public Class Form1
                 ' The cap runs after the filter, so it applies to the kept prefix. The "+" counts
                 ' toward the 14, which leaves room for 13 digits after it. A paste of 20 valid
                 ' digits keeps its first 14.
-                If Len(Me.TextBox_phone5.Text) > 14 Then
-                    Me.TextBox_phone5.Text = Mid(Me.TextBox_phone5.Text, 1, 14)
+                If Len(Me.TextBox_phone5.Text) > max_len_phone Then
+                    Me.TextBox_phone5.Text = Mid(Me.TextBox_phone5.Text, 1, max_len_phone)
                 End If
             End If
         End Sub
@@ -57,8 +57,8 @@ Partial Public Class Form1
                         End If
                     End If
                 Next
-                If Len(Me.TextBox_phone6.Text) > 14 Then
-                    Me.TextBox_phone6.Text = Mid(Me.TextBox_phone6.Text, 1, 14)
+                If Len(Me.TextBox_phone6.Text) > max_len_phone Then
+                    Me.TextBox_phone6.Text = Mid(Me.TextBox_phone6.Text, 1, max_len_phone)
                 End If
             End If
         End Sub
@@ -79,8 +79,8 @@ Partial Public Class Form1
                         End If
                     End If
                 Next
-                If Len(Me.TextBox_phone7.Text) > 14 Then
-                    Me.TextBox_phone7.Text = Mid(Me.TextBox_phone7.Text, 1, 14)
+                If Len(Me.TextBox_phone7.Text) > max_len_phone Then
+                    Me.TextBox_phone7.Text = Mid(Me.TextBox_phone7.Text, 1, max_len_phone)
                 End If
             End If
         End Sub
@@ -101,8 +101,8 @@ Partial Public Class Form1
                         End If
                     End If
                 Next
-                If Len(Me.TextBox_phone8.Text) > 14 Then
-                    Me.TextBox_phone8.Text = Mid(Me.TextBox_phone8.Text, 1, 14)
+                If Len(Me.TextBox_phone8.Text) > max_len_phone Then
+                    Me.TextBox_phone8.Text = Mid(Me.TextBox_phone8.Text, 1, max_len_phone)
                 End If
             End If
         End Sub

@@ -265,8 +265,8 @@ max_err:
                 End If
             Next
             ' A number is capped at 14 characters, for example "+" followed by 13 digits.
-            If Len(TextBox_phone1.Text) > 14 Then
-                TextBox_phone1.Text = Mid(TextBox_phone1.Text, 1, 14)
+            If Len(TextBox_phone1.Text) > max_len_phone Then
+                TextBox_phone1.Text = Mid(TextBox_phone1.Text, 1, max_len_phone)
             End If
         End If
     End Sub
@@ -288,8 +288,8 @@ max_err:
                     TextBox_phone2.Text = Mid(TextBox_phone2.Text, 1, x - 1)
                 End If
             Next
-            If Len(TextBox_phone2.Text) > 14 Then
-                TextBox_phone2.Text = Mid(TextBox_phone2.Text, 1, 14)
+            If Len(TextBox_phone2.Text) > max_len_phone Then
+                TextBox_phone2.Text = Mid(TextBox_phone2.Text, 1, max_len_phone)
             End If
         End If
     End Sub
@@ -310,8 +310,8 @@ max_err:
                     TextBox_phone3.Text = Mid(TextBox_phone3.Text, 1, x - 1)
                 End If
             Next
-            If Len(TextBox_phone3.Text) > 14 Then
-                TextBox_phone3.Text = Mid(TextBox_phone3.Text, 1, 14)
+            If Len(TextBox_phone3.Text) > max_len_phone Then
+                TextBox_phone3.Text = Mid(TextBox_phone3.Text, 1, max_len_phone)
             End If
         End If
     End Sub
@@ -331,8 +331,8 @@ max_err:
                     TextBox_phone4.Text = Mid(TextBox_phone4.Text, 1, x - 1)
                 End If
             Next
-            If Len(TextBox_phone4.Text) > 14 Then
-                TextBox_phone4.Text = Mid(TextBox_phone4.Text, 1, 14)
+            If Len(TextBox_phone4.Text) > max_len_phone Then
+                TextBox_phone4.Text = Mid(TextBox_phone4.Text, 1, max_len_phone)
             End If
         End If
     End Sub

@@ -813,7 +813,7 @@ Partial Public Class Form1
         ' bytes apart, at characters 115, 153 and so on up to 381 (bytes 57 to 190). The digits
         ' are read from 3 bytes past each Dial_pointer value.
         If (a1 = "41") Then
-            For bad = 1 To 14
+            For bad = 1 To max_len_phone
                 a1 = Mid(txtStatus.Text, 2 * (Dial_pointer1 + bad + 2) + 1, 2)
                 If (a1 = "3B") Then Exit For
                 tip = tip & Chr(CInt("&H" & a1))
@@ -825,7 +825,7 @@ Partial Public Class Form1
         tip = ""
         a1 = Mid(txtStatus.Text, 153, 2)
         If (a1 = "41") Then
-            For bad = 1 To 14
+            For bad = 1 To max_len_phone
                 a1 = Mid(txtStatus.Text, 2 * (Dial_pointer2 + bad + 2) + 1, 2)
                 If (a1 = "3B") Then Exit For
                 tip = tip & Chr(CInt("&H" & a1))
@@ -837,7 +837,7 @@ Partial Public Class Form1
         tip = ""
         a1 = Mid(txtStatus.Text, 191, 2)
         If (a1 = "41") Then
-            For bad = 1 To 14
+            For bad = 1 To max_len_phone
                 a1 = Mid(txtStatus.Text, 2 * (Dial_pointer3 + bad + 2) + 1, 2)
                 If (a1 = "3B") Then Exit For
                 tip = tip & Chr(CInt("&H" & a1))
@@ -848,7 +848,7 @@ Partial Public Class Form1
         tip = ""
         a1 = Mid(txtStatus.Text, 229, 2)
         If (a1 = "41") Then
-            For bad = 1 To 14
+            For bad = 1 To max_len_phone
                 a1 = Mid(txtStatus.Text, 2 * (Dial_pointer4 + bad + 2) + 1, 2)
                 If (a1 = "3B") Then Exit For
                 tip = tip & Chr(CInt("&H" & a1))
@@ -859,7 +859,7 @@ Partial Public Class Form1
         tip = ""
         a1 = Mid(txtStatus.Text, 267, 2)
         If (a1 = "41") Then
-            For bad = 1 To 14
+            For bad = 1 To max_len_phone
                 a1 = Mid(txtStatus.Text, 2 * (Dial_pointer5 + bad + 2) + 1, 2)
                 If (a1 = "3B") Then Exit For
                 tip = tip & Chr(CInt("&H" & a1))
@@ -870,7 +870,7 @@ Partial Public Class Form1
         tip = ""
         a1 = Mid(txtStatus.Text, 305, 2)
         If (a1 = "41") Then
-            For bad = 1 To 14
+            For bad = 1 To max_len_phone
                 a1 = Mid(txtStatus.Text, 2 * (Dial_pointer6 + bad + 2) + 1, 2)
                 If (a1 = "3B") Then Exit For
                 tip = tip & Chr(CInt("&H" & a1))
@@ -881,7 +881,7 @@ Partial Public Class Form1
         tip = ""
         a1 = Mid(txtStatus.Text, 343, 2)
         If (a1 = "41") Then
-            For bad = 1 To 14
+            For bad = 1 To max_len_phone
                 a1 = Mid(txtStatus.Text, 2 * (Dial_pointer7 + bad + 2) + 1, 2)
                 If (a1 = "3B") Then Exit For
                 tip = tip & Chr(CInt("&H" & a1))
@@ -892,7 +892,7 @@ Partial Public Class Form1
         tip = ""
         a1 = Mid(txtStatus.Text, 381, 2)
         If (a1 = "41") Then
-            For bad = 1 To 14
+            For bad = 1 To max_len_phone
                 a1 = Mid(txtStatus.Text, 2 * (Dial_pointer8 + bad + 2) + 1, 2)
                 If (a1 = "3B") Then Exit For
                 tip = tip & Chr(CInt("&H" & a1))
